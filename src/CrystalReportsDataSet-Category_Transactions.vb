@@ -1,0 +1,223 @@
+'''<summary>
+'''<para>
+'''Required for maintaining the VS.NET Report Designer support. When deploying 
+'''the application make sure the ReportMappingXmlPath is set to the RptToXml 
+'''directory (or set this value overriding the getXmlMappingPath function).
+'''</para>
+'''<para></para>
+'''<para>
+'''Inherits from CrystalDecisions.CrystalReports.Engine.ReportClass.
+'''</para>
+'''<para></para>
+'''<para>
+'''Example of usage:
+'''</para>
+'''<example>
+'''Dim rpt As New MyReport()
+'''Conrols(0) = rpt
+'''<para></para>
+'''</example>
+'''</summary>
+Public Class Category_Transactions 
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+#Region " CrystalReport Component Designer Generated Code "
+    
+    ''' <summary>
+    ''' The designer and CachedCategory_Transactions both rely on this parameterless constructor.
+    ''' </summary>
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Overrides Property ResourceName() As String
+        Get
+            ' Must equal the embedded .rpt file name exactly. The setter ignores values.
+            Return "Category Transactions.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+    
+    Public Overrides Property NewGenerator() As Boolean
+        Get
+            ' Always True; the setter discards assignments.
+            Return true
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+    
+    Public Overrides Property FullResourceName() As String
+        Get
+            ' "VallaFen." + "Category Transactions.rpt". Renaming the file or the root namespace
+            ' without updating this string breaks loading.
+            Return "VallaFen.Category Transactions.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+    
+    ''' <summary>
+    ''' Hidden from the property grid and from designer serialization.
+    ''' </summary>
+    <System.ComponentModel.Browsable(false),  _
+     System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property Section1() As CrystalDecisions.CrystalReports.Engine.Section
+        Get
+            ' Positional lookup: editing the section layout of the .rpt changes which section each
+            ' property returns.
+            Return Me.ReportDefinition.Sections(0)
+        End Get
+    End Property
+    
+    <System.ComponentModel.Browsable(false),  _
+     System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property Section2() As CrystalDecisions.CrystalReports.Engine.Section
+        Get
+            Return Me.ReportDefinition.Sections(1)
+        End Get
+    End Property
+    
+    <System.ComponentModel.Browsable(false),  _
+     System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property Section3() As CrystalDecisions.CrystalReports.Engine.Section
+        Get
+            Return Me.ReportDefinition.Sections(2)
+        End Get
+    End Property
+    
+    <System.ComponentModel.Browsable(false),  _
+     System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property Section4() As CrystalDecisions.CrystalReports.Engine.Section
+        Get
+            Return Me.ReportDefinition.Sections(3)
+        End Get
+    End Property
+    
+    <System.ComponentModel.Browsable(false),  _
+     System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property Section5() As CrystalDecisions.CrystalReports.Engine.Section
+        Get
+            ' Index 4, the fifth section. Reading this throws if the definition has fewer
+            ' sections.
+            Return Me.ReportDefinition.Sections(4)
+        End Get
+    End Property
+#End Region
+    
+End Class
+
+'''<summary>
+'''<para>
+'''Required for maintaining the VS.NET Report Designer support. When deploying 
+'''the application make sure the ReportMappingXmlPath is set to the RptToXml 
+'''directory (or set this value overriding the getXmlMappingPath function).
+'''</para>
+'''<para></para>
+'''<para>
+'''Inherits from System.ComponentModel.Component, 
+''' implements CrystalDecisions.ReportSource.ICachedReport.
+'''</para>
+'''<para></para>
+'''<para>
+'''Example of usage:
+'''</para>
+'''<example>
+'''Dim myObj as New MyCachedReport()
+'''Dim ReportSource as New ReportDocument
+'''ReportSource.ReportSource = myObj.CreateReport()
+'''CrystalReportViewer1.ReportSource = ReportSource
+'''<para></para>
+'''</example>
+'''</summary>
+<System.Drawing.ToolboxBitmap(GetType(CrystalDecisions.Shared.ExportOptions), "report.bmp")>  _
+Public Class CachedCategory_Transactions 
+    Inherits System.ComponentModel.Component
+    Implements CrystalDecisions.ReportSource.ICachedReport
+    
+    ''' <summary>
+    ''' Holds only cache settings; the report is created in CreateReport.
+    ''' </summary>
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    '''<summary>
+    '''<para>
+    '''Returns a boolean value to tell the caller whether the Report is a Cached Report or not.
+    '''</para>
+    '''</summary>
+    Public Overridable Property IsCacheable() As Boolean Implements CrystalDecisions.ReportSource.ICachedReport.IsCacheable
+        Get
+            ' Marks instances as cacheable and reusable.
+            Return true
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+    
+    '''<summary>
+    '''<para>
+    '''Returns a boolean value to tell the caller whether or not to share the Database Logon 
+    '''information that is stored inside the Report with the current report instance or not.
+    '''</para>
+    '''</summary>
+    '''<value></value>
+    Public Overridable Property ShareDBLogonInfo() As Boolean Implements CrystalDecisions.ReportSource.ICachedReport.ShareDBLogonInfo
+        Get
+            ' The logon stored in the report is not shared with cached instances.
+            Return false
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+    
+    '''<summary>
+    '''<para>
+    '''Returns a System.TimeSpan value to tell the caller when this Report's Instance will 
+    '''expire in the Cache.
+    '''</para>
+    '''</summary>
+    '''<value></value>
+    Public Overridable Property CacheTimeOut() As System.TimeSpan Implements CrystalDecisions.ReportSource.ICachedReport.CacheTimeOut
+        Get
+            ' Default library expiry; the setter is a no-op.
+            Return CrystalDecisions.ReportSource.CachedReportConstants.DEFAULT_TIMEOUT
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+    
+    '''<summary>
+    '''<para>
+    '''Returns the Report Document associated with this Cached Report.
+    '''</para>
+    '''</summary>
+    Public Overridable Function CreateReport() As CrystalDecisions.CrystalReports.Engine.ReportDocument Implements CrystalDecisions.ReportSource.ICachedReport.CreateReport
+        ' Builds a new Category_Transactions on each call.
+        Dim report As Category_Transactions = New Category_Transactions
+        ' Copies the wrapper's Site, possibly Nothing, so the report joins the same container.
+        report.Site = Me.Site
+        Return report
+    End Function
+    
+    '''<summary>
+    '''<para>
+    '''Returns a String value that is used to further scope the Report Instance Sharing.
+    '''per user or per pcoustomer etc.
+    '''</para>
+    '''</summary>
+    Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
+        Dim key As String = Nothing
+        ' Nothing adds no scoping key. The request is ignored and sharing is not narrowed per
+        ' user.
+        Return key
+    End Function
+End Class

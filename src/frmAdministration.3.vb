@@ -1,0 +1,244 @@
+Imports CrystalDecisions.CrystalReports.Engine
+Partial Public Class frmAdministration
+    Inherits System.Windows.Forms.Form
+
+    Private Sub cmdUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Call GetUserPriv()
+        locks = 0
+        [lock] = False
+        Try
+            Dim dt As DataTable
+            Dim schoolcode As String = ""
+            Dim s As Integer
+            Dim m As Integer
+            v11DataSet.Reset()
+
+            v11DataAdapter.SelectCommand.CommandText = "SELECT * FROM " & Me.tabTable & " WHERE " & Me.tabID & " ='" & Trim(Me.tabIDTextBox.Text) & "'"
+            v11DataAdapter.Fill(v11DataSet)
+            dt = v11DataSet.Tables(0)
+
+            If dt.Rows.Count <> 1 Then
+                MsgBox("There is no " & adminType & " with ID: " & Trim(Me.tabIDTextBox.Text) & ".", MsgBoxStyle.Exclamation, "Request ignored")
+                Exit Sub
+            End If
+
+            If adminType = "School" Then
+
+                If Trim(Me.txtEmail.Text) <> "" Then
+                    If isEmailField(Trim(Me.txtEmail.Text)) = False Then
+                        MsgBox("Please enter a correct email address.", MsgBoxStyle.Exclamation, "Email address")
+                        Me.txtEmail.Focus()
+                        Exit Sub
+                    End If
+                End If
+
+                schoolcode = Trim(Me.txtSchoolCode.Text)
+                If f_manage_school <> "Yes" Then
+                    MsgBox("You have no privilege to do this task. Contact the administrator for help.", MsgBoxStyle.Exclamation, "Not allowed")
+                    Exit Sub
+                End If
+                v11DataAdapter.UpdateCommand.CommandText = "UPDATE  " & tabTable & _
+                          " SET fSchoolName='" & Trim(Me.txtSchoolName.Text) & "', fLocation='" & Trim(Me.txtSchoolLocation.Text) & _
+                          "', fPostalAddress='" & Trim(Me.txtSchoolPostal.Text) & "', fContactName='" & Trim(Me.txtContactName.Text) & _
+                          "', fTelephone='" & Trim(Me.txtTelephone.Text) & "', fUserID='" & fappuserid & _
+                          "', fCreatedDate='" & GetCurrentServerDateTime() & "', fCreatedTime='" & GetCurrentServerDateTime() & "', fFax='" & Trim(Me.txtSchoolFax.Text) & _
+                          "', fMission='" & Trim(Me.txtMission.Text) & "', fMotto='" & Trim(Me.txtMotto.Text) & "', fVision='" & Trim(Me.txtVision.Text) & _
+                          "', fSchoolTypeNumber='" & Trim(Me.cmbSchoolType.Text) & "', fAcademicYearFounded='" & Trim(Me.cmbFirstAcaYear.Text) & _
+                          "', fDateFounded='" & Me.dateDateFounded.Value & _
+                          "', fNote='" & Trim(Me.txtSchoolNote.Text) & "', fEmail='" & Trim(Me.txtEmail.Text) & _
+                          "' WHERE fSchoolNumber= '" & Trim(Me.txtSchoolCode.Text) & "'"
+
+            ElseIf adminType = "Class" Then
+
+                If Trim(Me.txtClassEmail.Text) <> "" Then
+                    If isEmailField(Trim(Me.txtClassEmail.Text)) = False Then
+                        MsgBox("Please enter a correct email address.", MsgBoxStyle.Exclamation, "Email address")
+                        Me.txtClassEmail.Focus()
+                        Exit Sub
+                    End If
+                End If
+
+                schoolcode = Trim(Me.txtClassCode.Text)
+                If f_manage_class <> "Yes" Then
+                    MsgBox("You have no privilege to do this task. Contact the administrator for help.", MsgBoxStyle.Exclamation, "Not allowed")
+                    Exit Sub
+                End If
+                s = Trim(Me.txtClassCode.Text).Length
+                If Trim(Me.txtClassName.Text).Length > s AndAlso (Trim(Me.txtClassName.Text).Substring(0, s + 1) = Trim(Me.txtClassCode.Text) & "_") Then
+                Else
+                    Me.txtClassName.Text = Trim(Me.txtClassCode.Text) & "_" & Trim(Me.cmbClass.Text) & "_" & Trim(Me.cmbAcademicYear.Text)
+                End If
+
+                v11DataAdapter.UpdateCommand.CommandText = "UPDATE  " & tabTable & _
+" SET fClassName='" & Trim(Me.txtClassName.Text) & _
+"', fAcademicYear='" & Trim(Me.cmbAcademicYear.Text) & _
+"', fDefaultSize='" & Val(Me.cmbDefaultSize.Text) & _
+"', fDefaultTeachers='" & Val(Me.cmbDefaultNoTeachers.Text) & "', fUserID='" & fappuserid & "', fCreatedDate='" & GetCurrentServerDateTime() & "', fCreatedTime='" & GetCurrentServerDateTime() & _
+"', fNoDoors='" & Val(Me.cmbDoors.Text) & _
+"', fNoWindows='" & Val(Me.cmbWindows.Text) & _
+"', fNoAirConditioner='" & Val(Me.cmbAirConditioner.Text) & _
+"', fNoFans='" & Val(Me.cmbFans.Text) & _
+"', fBoardType='" & Trim(Me.cmbBoardType.Text) & _
+"', fMarkerType='" & Trim(Me.cmbMarkerType.Text) & _
+"', fNoChairs='" & Val(Me.cmbChairs.Text) & _
+"', fNoTables='" & Val(Me.cmbTables.Text) & _
+"', fNoBookShelf='" & Val(Me.cmbBookShelves.Text) & _
+"', fNoLight='" & Val(Me.cmbLights.Text) & _
+"', fNoTeacherTable='" & Val(Me.cmbTeacherTables.Text) & _
+"', fNoTeacherChair='" & Val(Me.cmbTeacherChairs.Text) & _
+"', fFloorType='" & Trim(Me.cmbFloorType.Text) & _
+"', fWallColour='" & Trim(Me.cmbWallColour.Text) & _
+"', fNoWallClock='" & Val(Me.cmbWallClocks.Text) & _
+"', fNote='" & Trim(Me.txtClassNote.Text) & _
+"', fArchive='" & Trim(Me.cmbArchive.Text) & _
+"', fClass='" & Trim(Me.cmbClass.Text) & _
+"', fClassTelephone='" & Trim(Me.txtClassTelephone.Text) & _
+"', fClassEmail='" & Trim(Me.txtClassEmail.Text) & _
+"', fClassMaster='" & Trim(Me.cmbClassMaster.Text) & _
+           "' WHERE fClassCode= '" & Trim(Me.txtClassCode.Text) & "'"
+
+            ElseIf adminType = "Term" Then
+
+                Call GetNoTermDays()
+                schoolcode = Trim(Me.txtTermCode.Text)
+                If f_manage_term <> "Yes" Then
+                    MsgBox("You have no privilege to do this task. Contact the administrator for help.", MsgBoxStyle.Exclamation, "Not allowed")
+                    Exit Sub
+                End If
+                m = Trim(Me.txtTermCode.Text).Length
+                If Trim(Me.txtTermName.Text).Length > m AndAlso (Trim(Me.txtTermName.Text).Substring(0, m + 1) = Trim(Me.txtTermCode.Text) & "_") Then
+                Else
+                    Me.txtTermName.Text = Trim(Me.txtTermCode.Text) & "_" & Trim(Me.cmbTerm.Text) & "_" & className
+                End If
+
+                v11DataAdapter.UpdateCommand.CommandText = "UPDATE  " & Me.tabTable & _
+                        " SET fTermName='" & Trim(Me.txtTermName.Text) & _
+                        "', fClassCode='" & Trim(Me.cmbClassCode.Text) & _
+                        "', fStartDate='" & Me.dateTermStart.Value & _
+                        "', fEndDate='" & Me.dateTermEnd.Value & _
+                        "', fNoDays='" & Val(Me.cmbTermDays.Text) & _
+                        "', fHolidays='" & Val(Me.cmbHolidays.Text) & _
+                        "', fNoWeeks='" & Val(Me.cmbNoWeeks.Text) & _
+                        "', fMidTermDate='" & Me.dateMidTermStart.Value & _
+                        "', fUserID='" & fappuserid & "', fCreatedDate='" & GetCurrentServerDateTime() & "', fCreatedTime='" & GetCurrentServerDateTime() & _
+                        "', fPromotionClass='" & Me.cmbPromotionClass.Text & _
+                        "', fDemotionClass='" & Me.cmbDemotionClass.Text & _
+                        "', fNextTermDate='" & Me.dateNextTerm.Value & _
+                        "', fNoMidDays='" & Val(Me.cmbMidTermDays.Text) & _
+                        "', fNote='" & Trim(Me.txtTermNote.Text) & _
+                        "', fArchive='" & Trim(Me.cmbTermArchive.Text) & _
+                        "', fTerm='" & Trim(Me.cmbTerm.Text) & _
+                        "', fSubject_1_Name='" & Trim(Me.txtS1.Text) & _
+                        "', fSubject_2_Name='" & Trim(Me.txtS2.Text) & _
+                        "', fSubject_3_Name='" & Trim(Me.txtS3.Text) & _
+                        "', fSubject_4_Name='" & Trim(Me.txtS4.Text) & _
+                        "', fSubject_5_Name='" & Trim(Me.txtS5.Text) & _
+                        "', fSubject_6_Name='" & Trim(Me.txtS6.Text) & _
+                        "', fSubject_7_Name='" & Trim(Me.txtS7.Text) & _
+                        "', fSubject_8_Name='" & Trim(Me.txtS8.Text) & _
+                        "', fSubject_9_Name='" & Trim(Me.txtS9.Text) & _
+                        "', fSubject_10_Name='" & Trim(Me.txtS10.Text) & _
+                        "', fSubject_11_Name='" & Trim(Me.txtS11.Text) & _
+                        "', fSubject_12_Name='" & Trim(Me.txtS12.Text) & _
+                        "', fNoSubjects='" & Trim(Me.cmbNoSubjects.Text) & _
+                        "', fSubject_1='" & Trim(Me.cmbS1.Text) & _
+                       "', fSubject_2='" & Trim(Me.cmbS2.Text) & _
+                       "', fSubject_3='" & Trim(Me.cmbS3.Text) & _
+                       "', fSubject_4='" & Trim(Me.cmbS4.Text) & _
+                       "', fSubject_5='" & Trim(Me.cmbS5.Text) & _
+                       "', fSubject_6='" & Trim(Me.cmbS6.Text) & _
+                       "', fSubject_7='" & Trim(Me.cmbS7.Text) & _
+                       "', fSubject_8='" & Trim(Me.cmbS8.Text) & _
+                       "', fSubject_9='" & Trim(Me.cmbS9.Text) & _
+                       "', fSubject_10='" & Trim(Me.cmbS10.Text) & _
+                       "', fSubject_11='" & Trim(Me.cmbS11.Text) & _
+                       "', fSubject_12='" & Trim(Me.cmbS12.Text) & _
+                       "' WHERE fTermCode= '" & Trim(Me.txtTermCode.Text) & "'"
+
+            End If
+
+            v11Connection.Open()
+            v11DataAdapter.UpdateCommand.ExecuteNonQuery()
+            v11Connection.Close()
+
+            If adminType = "School" Then
+                Call SaveSchoolCrest()
+            ElseIf adminType = "Class" Then
+                Call SaveClassPicture()
+            End If
+
+            Call LogUserActivityInMonitor("Updates " & adminType)
+
+            MsgBox(adminType & " successfully updated.", MsgBoxStyle.Information, "Update")
+
+            'Logging starts
+            If floggingstatus = "Yes" Then   'Logging
+                Dim activity As String = adminType & " updated successfully"
+                v11DataAdapter.InsertCommand.CommandText = "INSERT INTO tbLog(fuserid, frecordid, factivity,ftime,  fdate)" & _
+                           "VALUES('" & fappuserid & "' , '" & schoolcode & "' , '" & activity & "' , '" & GetCurrentServerDateTime() & "' , '" & GetCurrentServerDateTime() & "')"
+                v11Connection.Open()
+                v11DataAdapter.InsertCommand.ExecuteNonQuery()
+                v11Connection.Close()
+            End If
+
+        Catch ex As Exception
+            If v11Connection.State = ConnectionState.Open Then
+                v11Connection.Close()
+            End If
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Update " & adminType)
+        End Try
+    End Sub
+
+    Private Sub GenerateID()
+        Try
+            Dim n As Integer = 1000
+            Dim nextid As String = ""
+            Dim dt As DataTable
+
+            For i As Integer = 1 To n
+                LovDataSet.Clear()
+                If tabTable = "tbSchool" Then
+                    nextid = "SC"
+                    LovDataAdapter.SelectCommand.CommandText = "SELECT fSchoolNumber FROM " & tabTable & " WHERE fSchoolNumber = '" & nextid & i & "'"
+                ElseIf tabTable = "tbClass" Then
+                    nextid = "CLC"
+                    LovDataAdapter.SelectCommand.CommandText = "SELECT fClassCode FROM " & tabTable & " WHERE fClassCode = '" & nextid & i & "'"
+                ElseIf tabTable = "tbTerm" Then
+                    nextid = "TMC"
+                    LovDataAdapter.SelectCommand.CommandText = "SELECT fTermCode FROM " & tabTable & " WHERE fTermCode = '" & nextid & i & "'"
+                Else
+                    LovDataAdapter.SelectCommand.CommandText = "SELECT fNo FROM " & lov_Table & " WHERE fNo = '" & nextid & i & "'"
+                End If
+
+                LovDataAdapter.Fill(LovDataSet)
+                dt = LovDataSet.Tables(0)
+                If dt.Rows.Count = 0 Then
+                    Me.tabIDTextBox.Text = nextid & i
+                    Exit For
+                End If
+            Next
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Generate ID")
+        End Try
+    End Sub
+
+    Private Sub GetNoTermDays()
+        Dim noc As Integer = 0
+        noc = DateDiff(DateInterval.Day, Me.dateTermStart.Value, Me.dateTermEnd.Value) - Val(Me.cmbMidTermDays.Text) - Val(cmbHolidays.Text) - (2 * Val(cmbNoWeeks.Text) - 1) + 2
+        If Me.cmbTermDays.Items.Contains(noc) = True Then
+        Else
+            Me.cmbTermDays.Items.Add(noc)
+        End If
+        Me.cmbTermDays.Text = noc
+    End Sub
+
+    Private Sub LogUserActivityInMonitor(ByVal activity As String)
+
+        v11DataAdapter.UpdateCommand.CommandText = "UPDATE tbUserMonitor SET fCurrentActivity ='" & activity & "' WHERE fUserID = '" & fappuserid & "'"
+        v11Connection.Open()
+        v11DataAdapter.UpdateCommand.ExecuteNonQuery()
+        v11Connection.Close()
+
+    End Sub
+End Class
