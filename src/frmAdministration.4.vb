@@ -219,15 +219,4 @@ Partial Public Class frmAdministration
         Return Replace(value, "'", "''")
     End Function
 
-    Function isEmailField(ByVal emalAddress As String) As Boolean
-        Dim vaildCheck As New Regex("^[a-zA-Z][\w\.-]*[a-zA-Z0-9]@[a-zA-Z0-9][\w\.-]*[a-zA-Z0-9]\.[a-zA-Z][a-zA-Z\.]*[a-zA-Z]$")
-
-        If vaildCheck.IsMatch(emalAddress) = True Then
-            Return True
-        Else
-            Return False
-        End If
-
-    End Function
-
 End Class

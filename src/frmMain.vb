@@ -203,4 +203,18 @@ Partial Public Class frmMain
         End Try
     End Sub
 
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        LovConnection.ConnectionString = appServer
+        Try
+            LovDataAdapter.SelectCommand = New System.Data.OleDb.OleDbCommand("SELECT fSchoolName FROM tbClientSchool", LovConnection)
+            LovDataSet.Reset()
+            LovDataAdapter.Fill(LovDataSet)
+            If LovDataSet.Tables(0).Rows.Count > 0 Then lblSchoolName.Text = Convert.ToString(LovDataSet.Tables(0).Rows(0).Item(0))
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "School")
+        End Try
+        lblUserLoggedIn.Text = "Logged in: " & fappusername & " [" & fappuserid & "]"
+        chkLoggingStatus.Checked = (floggingstatus = "Yes")
+    End Sub
+
 End Class

@@ -1,0 +1,62 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+
+''' <summary>
+''' Points the program at a new database file of the test's own, made from the shipped schema, and
+''' calls a form's own handlers the way its controls would, answering the dialogs they open.
+''' </summary>
+Public Module TestDatabase
+
+    ''' <summary>The texts of the message boxes shown during the last Raise.</summary>
+    Public ReadOnly Messages As New List(Of String)
+
+    ''' <summary>Makes a fresh database and points appServer at it.</summary>
+    Public Function UseNewDatabase() As String
+        Dim file As String = Path.Combine(Path.GetTempPath(), "vallafen-test-" & Guid.NewGuid().ToString("N") & ".accdb")
+        Dim connection As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & file
+        FenririoSchooTime.appServer = connection
+        Return connection
+    End Function
+
+    ''' <summary>
+    ''' Runs a form's event handler by name, as a click or a load would. A message box it shows is
+    ''' noted in Messages and closed; any other dialog goes to onDialog, or is closed.
+    ''' </summary>
+    Public Sub Raise(ByVal target As Object, ByVal handler As String, Optional ByVal onDialog As Action(Of Form) = Nothing)
+        Messages.Clear()
+        Dim handled As New List(Of Form)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If Not open.Modal OrElse handled.Contains(open) Then Continue For
+                    handled.Add(open)
+                    If open.GetType().FullName.Contains("MessageBox") Then
+                        Messages.Add(String.Join(" ", open.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & " " & open.Text)
+                        open.Close()
+                    ElseIf onDialog IsNot Nothing Then
+                        onDialog(open)
+                    Else
+                        open.Close()
+                    End If
+                Next
+            End Sub
+        timer.Start()
+        Try
+            Dim method As MethodInfo = target.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+            method.Invoke(target, New Object() {target, EventArgs.Empty})
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>A control or field of a form, by name.</summary>
+    Public Function Field(Of T)(ByVal target As Object, ByVal name As String) As T
+        Dim prop As PropertyInfo = target.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+        If prop IsNot Nothing Then Return CType(prop.GetValue(target), T)
+        Return CType(target.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(target), T)
+    End Function
+
+End Module
