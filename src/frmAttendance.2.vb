@@ -100,34 +100,6 @@ Partial Public Class frmAttendance
         Me.myProgressBar.Visible = False
     End Sub
 
-    ''' <summary>
-    ''' Each filter choice reloads the whole register through the term handler.
-    ''' </summary>
-    Private Sub rdAllStudents_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        cmbTermCode_SelectedIndexChanged(sender, e)
-    End Sub
-
-    Private Sub rdLeftSchool_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        cmbTermCode_SelectedIndexChanged(sender, e)
-    End Sub
-
-    Private Sub rdRegistered_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        cmbTermCode_SelectedIndexChanged(sender, e)
-    End Sub
-
-    Private Sub cmdLookupTermCodeImport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-
-        If Trim(cmbTermCode.Text) = "" Then
-            MsgBox("Please select the term you want to enrol students in.", MsgBoxStyle.Critical, "Term")
-        Else
-            lov_add = False
-            lov_type = "Term"
-            lov_Table = "tbTerm"
-            Dim lov_Look As New me_LOV
-            lov_Look.ShowDialog()
-        End If
-    End Sub
-
     Private Sub cmdLookup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLookup.Click
         Try
             lov_type = "Student"
