@@ -1,0 +1,706 @@
+-- VallaFen database schema (SQLite), run by the OLE DB stand-in (stubs/OleDb.vb) when the
+-- database file named in the connection string does not exist. Statements end with a
+-- semicolon, so none appears inside a comment or a text value here.
+--
+-- It holds every table and column that the SQL in src/*.vb reads or writes, also SQL built by
+-- concatenation (fS<n>_Part1, fcs_<n>, fSubject_<n>_SBA ... for subjects 1 to 12), and the
+-- tables that the code names through variables (lov_Table, table_Option, tabTable, my_table,
+-- my_rpt_table). The report staging tables (rpt*) are in the same file, because the database
+-- that My.Settings._tempDB names is made from it too.
+--
+-- Types follow the use: text is TEXT COLLATE NOCASE (Access compares text without case),
+-- numbers INTEGER or REAL, dates DATETIME, pictures BLOB, Yes/No flags TEXT ("Yes"/"No").
+-- Keys are autonumbers (INTEGER PRIMARY KEY AUTOINCREMENT) only where no code inserts them.
+-- Column order matters where the code reads SELECT * by position: those tables say so.
+--
+-- The seed at the end is what the program needs to start: the single-row settings tables, one
+-- user group with every right and one administrator (user Admin, password admin, stored
+-- through Simple3DES with the program's key).
+
+-- ==== Settings (single rows, read and updated without a key)
+CREATE TABLE tbOFFICE (
+    f_current_AY TEXT COLLATE NOCASE, f_current_Term TEXT COLLATE NOCASE,
+    floggingstatus TEXT COLLATE NOCASE, f_login_no INTEGER, f_owner TEXT COLLATE NOCASE,
+    f_telephone TEXT COLLATE NOCASE, f_website TEXT COLLATE NOCASE, f_email TEXT COLLATE NOCASE
+);
+CREATE TABLE tbClientSchool (
+    fSchoolNumber TEXT COLLATE NOCASE, fSchoolName TEXT COLLATE NOCASE
+);
+CREATE TABLE tbSBA (
+    fEnableSBA TEXT COLLATE NOCASE
+);
+CREATE TABLE tbTimeCheckIn (
+    fHour INTEGER, fMinute INTEGER
+);
+CREATE TABLE tbStudentAttendanceSettings (
+    fEnableAutoAttendance TEXT COLLATE NOCASE, fAttendanceStatus TEXT COLLATE NOCASE
+);
+
+-- ==== Users, rights, monitor and log
+CREATE TABLE tbApplicationUsers (
+    fappuserid TEXT COLLATE NOCASE, fappusername TEXT COLLATE NOCASE,
+    fappuserpass TEXT COLLATE NOCASE, fappusergroup TEXT COLLATE NOCASE, fEmail TEXT COLLATE NOCASE,
+    ffreeze TEXT COLLATE NOCASE, fpassexpires TEXT COLLATE NOCASE,
+    f_login_notice TEXT COLLATE NOCASE, fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME,
+    fCreatedTime DATETIME
+);
+-- tbApplicationUserGroups: read by position (GetUserPriv): 0 fusergroup, 1 fdesc, 2..21 the rights, 22..24 fUserID/fCreatedDate/fCreatedTime, 25..27 account rights
+CREATE TABLE tbApplicationUserGroups (
+    fusergroup TEXT COLLATE NOCASE, fdesc TEXT COLLATE NOCASE, f_view_stud_info TEXT COLLATE NOCASE,
+    f_manage_stud_info TEXT COLLATE NOCASE, f_view_stud_hist TEXT COLLATE NOCASE,
+    f_view_enroll TEXT COLLATE NOCASE, f_enroll TEXT COLLATE NOCASE, f_disenroll TEXT COLLATE NOCASE,
+    f_view_assess TEXT COLLATE NOCASE, f_manage_assess TEXT COLLATE NOCASE,
+    f_cipher_assess TEXT COLLATE NOCASE, f_report TEXT COLLATE NOCASE,
+    f_manage_school TEXT COLLATE NOCASE, f_select_school TEXT COLLATE NOCASE,
+    f_manage_class TEXT COLLATE NOCASE, f_manage_term TEXT COLLATE NOCASE,
+    f_gen_option TEXT COLLATE NOCASE, f_aggregate TEXT COLLATE NOCASE, f_grading TEXT COLLATE NOCASE,
+    f_subject TEXT COLLATE NOCASE, f_users TEXT COLLATE NOCASE, f_user_groups TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME,
+    f_acct_view TEXT COLLATE NOCASE, f_acct_manage TEXT COLLATE NOCASE,
+    f_acct_transactions TEXT COLLATE NOCASE
+);
+CREATE TABLE tbUserMonitor (
+    fUserID TEXT COLLATE NOCASE, fOpenedForms TEXT COLLATE NOCASE,
+    fCurrentActivity TEXT COLLATE NOCASE, fLastLoginDateTime DATETIME, fLastLogoutDateTime DATETIME
+);
+CREATE TABLE tbLog (
+    flogid INTEGER PRIMARY KEY AUTOINCREMENT, fuserid TEXT COLLATE NOCASE,
+    frecordid TEXT COLLATE NOCASE, factivity TEXT COLLATE NOCASE, ftime DATETIME, fdate DATETIME
+);
+
+-- ==== School, classes, terms
+CREATE TABLE tbSchool (
+    fSchoolNumber TEXT COLLATE NOCASE, fSchoolName TEXT COLLATE NOCASE,
+    fLocation TEXT COLLATE NOCASE, fPostalAddress TEXT COLLATE NOCASE,
+    fContactName TEXT COLLATE NOCASE, fTelephone TEXT COLLATE NOCASE, fFax TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME,
+    fMotto TEXT COLLATE NOCASE, fMission TEXT COLLATE NOCASE, fVision TEXT COLLATE NOCASE,
+    fSchoolTypeNumber TEXT COLLATE NOCASE, fAcademicYearFounded TEXT COLLATE NOCASE,
+    fDateFounded DATETIME, fNote TEXT COLLATE NOCASE, fEmail TEXT COLLATE NOCASE,
+    fSchoolCrestImagePath BLOB
+);
+CREATE TABLE tbClass (
+    fClassCode TEXT COLLATE NOCASE, fClassName TEXT COLLATE NOCASE, fClass TEXT COLLATE NOCASE,
+    fAcademicYear TEXT COLLATE NOCASE, fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME,
+    fCreatedTime DATETIME, fDefaultSize INTEGER, fDefaultTeachers INTEGER, fNoDoors INTEGER,
+    fNoWindows INTEGER, fNoAirConditioner INTEGER, fNoFans INTEGER, fBoardType TEXT COLLATE NOCASE,
+    fMarkerType TEXT COLLATE NOCASE, fNoChairs INTEGER, fNoTables INTEGER, fNoBookShelf INTEGER,
+    fNoLight INTEGER, fNoTeacherTable INTEGER, fNoTeacherChair INTEGER,
+    fFloorType TEXT COLLATE NOCASE, fWallColour TEXT COLLATE NOCASE, fNoWallClock INTEGER,
+    fNote TEXT COLLATE NOCASE, fArchive TEXT COLLATE NOCASE, fClassTelephone TEXT COLLATE NOCASE,
+    fClassEmail TEXT COLLATE NOCASE, fClassMaster TEXT COLLATE NOCASE,
+    fClassMasterID TEXT COLLATE NOCASE, fAlias TEXT COLLATE NOCASE, fClassPicture BLOB
+);
+-- tbTerm: read by position (SELECT *): 10 fNoSubjects, 11..22 subject codes, 23..34 subject names, 44..55 the per-subject "has a subject teacher" flags
+CREATE TABLE tbTerm (
+    fTermCode TEXT COLLATE NOCASE, fTermName TEXT COLLATE NOCASE, fClassCode TEXT COLLATE NOCASE,
+    fTerm TEXT COLLATE NOCASE, fHolidays INTEGER, fNoWeeks INTEGER, fUserID TEXT COLLATE NOCASE,
+    fCreatedDate DATETIME, fCreatedTime DATETIME, fStartDate DATETIME, fNoSubjects INTEGER,
+    fSubject_1 TEXT COLLATE NOCASE, fSubject_2 TEXT COLLATE NOCASE, fSubject_3 TEXT COLLATE NOCASE,
+    fSubject_4 TEXT COLLATE NOCASE, fSubject_5 TEXT COLLATE NOCASE, fSubject_6 TEXT COLLATE NOCASE,
+    fSubject_7 TEXT COLLATE NOCASE, fSubject_8 TEXT COLLATE NOCASE, fSubject_9 TEXT COLLATE NOCASE,
+    fSubject_10 TEXT COLLATE NOCASE, fSubject_11 TEXT COLLATE NOCASE,
+    fSubject_12 TEXT COLLATE NOCASE, fSubject_1_Name TEXT COLLATE NOCASE,
+    fSubject_2_Name TEXT COLLATE NOCASE, fSubject_3_Name TEXT COLLATE NOCASE,
+    fSubject_4_Name TEXT COLLATE NOCASE, fSubject_5_Name TEXT COLLATE NOCASE,
+    fSubject_6_Name TEXT COLLATE NOCASE, fSubject_7_Name TEXT COLLATE NOCASE,
+    fSubject_8_Name TEXT COLLATE NOCASE, fSubject_9_Name TEXT COLLATE NOCASE,
+    fSubject_10_Name TEXT COLLATE NOCASE, fSubject_11_Name TEXT COLLATE NOCASE,
+    fSubject_12_Name TEXT COLLATE NOCASE, fEndDate DATETIME, fNoDays INTEGER, fMidTermDate DATETIME,
+    fNoMidDays INTEGER, fNote TEXT COLLATE NOCASE, fPromotionClass TEXT COLLATE NOCASE,
+    fDemotionClass TEXT COLLATE NOCASE, fNextTermDate DATETIME, fArchive TEXT COLLATE NOCASE,
+    fSubject_1_CS TEXT COLLATE NOCASE, fSubject_2_CS TEXT COLLATE NOCASE,
+    fSubject_3_CS TEXT COLLATE NOCASE, fSubject_4_CS TEXT COLLATE NOCASE,
+    fSubject_5_CS TEXT COLLATE NOCASE, fSubject_6_CS TEXT COLLATE NOCASE,
+    fSubject_7_CS TEXT COLLATE NOCASE, fSubject_8_CS TEXT COLLATE NOCASE,
+    fSubject_9_CS TEXT COLLATE NOCASE, fSubject_10_CS TEXT COLLATE NOCASE,
+    fSubject_11_CS TEXT COLLATE NOCASE, fSubject_12_CS TEXT COLLATE NOCASE,
+    fSubject_1_SBA TEXT COLLATE NOCASE, fSubject_2_SBA TEXT COLLATE NOCASE,
+    fSubject_3_SBA TEXT COLLATE NOCASE, fSubject_4_SBA TEXT COLLATE NOCASE,
+    fSubject_5_SBA TEXT COLLATE NOCASE, fSubject_6_SBA TEXT COLLATE NOCASE,
+    fSubject_7_SBA TEXT COLLATE NOCASE, fSubject_8_SBA TEXT COLLATE NOCASE,
+    fSubject_9_SBA TEXT COLLATE NOCASE, fSubject_10_SBA TEXT COLLATE NOCASE,
+    fSubject_11_SBA TEXT COLLATE NOCASE, fSubject_12_SBA TEXT COLLATE NOCASE,
+    fEnableAutoAttendance TEXT COLLATE NOCASE, fType TEXT COLLATE NOCASE
+);
+-- tbTermDates: read by position 0..13
+CREATE TABLE tbTermDates (
+    fNo INTEGER PRIMARY KEY AUTOINCREMENT, fAcademicYear TEXT COLLATE NOCASE,
+    fTerm TEXT COLLATE NOCASE, fTermStart DATETIME, fTermEnd DATETIME, fTermDays INTEGER,
+    fMidTermStart DATETIME, fMidTermDays INTEGER, fHolidays INTEGER, fNumberOfWeeks INTEGER,
+    fNextTermBegins DATETIME, fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME,
+    fCreatedTime DATETIME
+);
+CREATE TABLE tbTermFees (
+    fTermFeeID INTEGER PRIMARY KEY AUTOINCREMENT, fFeeName TEXT COLLATE NOCASE,
+    fTermCode TEXT COLLATE NOCASE, fStudents TEXT COLLATE NOCASE, fAddToFees TEXT COLLATE NOCASE,
+    fAmount REAL, fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME
+);
+
+-- ==== Students, sponsors, enrolment
+CREATE TABLE tbStudent (
+    fStudentNo TEXT COLLATE NOCASE, fLastName TEXT COLLATE NOCASE, fFirstName TEXT COLLATE NOCASE,
+    fMiddleName TEXT COLLATE NOCASE, fOrderOfName TEXT COLLATE NOCASE, fFullName TEXT COLLATE NOCASE,
+    feyelenses TEXT COLLATE NOCASE, fheight REAL, fweight REAL, fleftie TEXT COLLATE NOCASE,
+    fcomplexion TEXT COLLATE NOCASE, fscholarship TEXT COLLATE NOCASE, fbatch TEXT COLLATE NOCASE,
+    fAllergies TEXT COLLATE NOCASE, fMobile TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fCityTown TEXT COLLATE NOCASE, fSuburb TEXT COLLATE NOCASE, fHouseNo TEXT COLLATE NOCASE,
+    fGender TEXT COLLATE NOCASE, fEmail TEXT COLLATE NOCASE, fPrevClass TEXT COLLATE NOCASE,
+    fClassAdmittedInto TEXT COLLATE NOCASE, fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME,
+    fCreatedTime DATETIME, fDOB DATETIME, fExitDate DATETIME, fAdmissionDate DATETIME,
+    fStatus TEXT COLLATE NOCASE, fReligion TEXT COLLATE NOCASE, fPreviousSchool TEXT COLLATE NOCASE,
+    fMaternal TEXT COLLATE NOCASE, fPaternal TEXT COLLATE NOCASE, fGuardian TEXT COLLATE NOCASE,
+    fAcademicStatus TEXT COLLATE NOCASE, fPhysicalStatus TEXT COLLATE NOCASE,
+    fBloodGroup TEXT COLLATE NOCASE, fSickler TEXT COLLATE NOCASE, fSpecialDiet TEXT COLLATE NOCASE,
+    fLikes TEXT COLLATE NOCASE, fDislikes TEXT COLLATE NOCASE, fHobies TEXT COLLATE NOCASE,
+    fPersonality TEXT COLLATE NOCASE, fNationality TEXT COLLATE NOCASE, fRegion TEXT COLLATE NOCASE,
+    fDistrict TEXT COLLATE NOCASE, fSiblings INTEGER, fPayForBus TEXT COLLATE NOCASE,
+    fPayForFeeding TEXT COLLATE NOCASE, fPayForOnlyBooks TEXT COLLATE NOCASE,
+    fAcademicYearAdmitted TEXT COLLATE NOCASE, fAcademicYearTermAdmitted TEXT COLLATE NOCASE,
+    fpicturepath BLOB
+);
+-- tbMother: read by position 0..15
+CREATE TABLE tbMother (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fGender TEXT COLLATE NOCASE, fMaritalStatus TEXT COLLATE NOCASE, fProfession TEXT COLLATE NOCASE,
+    fPlaceOfWork TEXT COLLATE NOCASE, fBusiness TEXT COLLATE NOCASE,
+    fPlaceOfBusiness TEXT COLLATE NOCASE, fContact TEXT COLLATE NOCASE,
+    fResidentialAddress TEXT COLLATE NOCASE, fPostalAddress TEXT COLLATE NOCASE,
+    fEmail TEXT COLLATE NOCASE, fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME,
+    fCreatedTime DATETIME
+);
+CREATE TABLE tbFather (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fGender TEXT COLLATE NOCASE, fMaritalStatus TEXT COLLATE NOCASE, fProfession TEXT COLLATE NOCASE,
+    fPlaceOfWork TEXT COLLATE NOCASE, fBusiness TEXT COLLATE NOCASE,
+    fPlaceOfBusiness TEXT COLLATE NOCASE, fContact TEXT COLLATE NOCASE,
+    fResidentialAddress TEXT COLLATE NOCASE, fPostalAddress TEXT COLLATE NOCASE,
+    fEmail TEXT COLLATE NOCASE, fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME,
+    fCreatedTime DATETIME
+);
+CREATE TABLE tbGuardian (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fGender TEXT COLLATE NOCASE, fMaritalStatus TEXT COLLATE NOCASE, fProfession TEXT COLLATE NOCASE,
+    fPlaceOfWork TEXT COLLATE NOCASE, fBusiness TEXT COLLATE NOCASE,
+    fPlaceOfBusiness TEXT COLLATE NOCASE, fContact TEXT COLLATE NOCASE,
+    fResidentialAddress TEXT COLLATE NOCASE, fPostalAddress TEXT COLLATE NOCASE,
+    fEmail TEXT COLLATE NOCASE, fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME,
+    fCreatedTime DATETIME
+);
+-- tbEnrolledStudent: read by position 0..9
+CREATE TABLE tbEnrolledStudent (
+    fStudentEnrolledNo TEXT COLLATE NOCASE, fStudentNo TEXT COLLATE NOCASE,
+    fStudentName TEXT COLLATE NOCASE, fTermCode TEXT COLLATE NOCASE, fUserID TEXT COLLATE NOCASE,
+    fCreatedDate DATETIME, fCreatedTime DATETIME, fAcademicYear TEXT COLLATE NOCASE,
+    fTerm TEXT COLLATE NOCASE, fClass TEXT COLLATE NOCASE
+);
+
+-- ==== Assessment
+CREATE TABLE tbTermResults (
+    fStudentNo TEXT COLLATE NOCASE, fStudentName TEXT COLLATE NOCASE,
+    fStudentEnrolledNo TEXT COLLATE NOCASE, fTermCode TEXT COLLATE NOCASE,
+    fS1_Name TEXT COLLATE NOCASE, fS1_Part1 REAL, fS1_Part2 REAL, fS1_Total REAL,
+    fS1_Grade TEXT COLLATE NOCASE, fS1_Position TEXT COLLATE NOCASE, fS1_Remark TEXT COLLATE NOCASE,
+    fS2_Name TEXT COLLATE NOCASE, fS2_Part1 REAL, fS2_Part2 REAL, fS2_Total REAL,
+    fS2_Grade TEXT COLLATE NOCASE, fS2_Position TEXT COLLATE NOCASE, fS2_Remark TEXT COLLATE NOCASE,
+    fS3_Name TEXT COLLATE NOCASE, fS3_Part1 REAL, fS3_Part2 REAL, fS3_Total REAL,
+    fS3_Grade TEXT COLLATE NOCASE, fS3_Position TEXT COLLATE NOCASE, fS3_Remark TEXT COLLATE NOCASE,
+    fS4_Name TEXT COLLATE NOCASE, fS4_Part1 REAL, fS4_Part2 REAL, fS4_Total REAL,
+    fS4_Grade TEXT COLLATE NOCASE, fS4_Position TEXT COLLATE NOCASE, fS4_Remark TEXT COLLATE NOCASE,
+    fS5_Name TEXT COLLATE NOCASE, fS5_Part1 REAL, fS5_Part2 REAL, fS5_Total REAL,
+    fS5_Grade TEXT COLLATE NOCASE, fS5_Position TEXT COLLATE NOCASE, fS5_Remark TEXT COLLATE NOCASE,
+    fS6_Name TEXT COLLATE NOCASE, fS6_Part1 REAL, fS6_Part2 REAL, fS6_Total REAL,
+    fS6_Grade TEXT COLLATE NOCASE, fS6_Position TEXT COLLATE NOCASE, fS6_Remark TEXT COLLATE NOCASE,
+    fS7_Name TEXT COLLATE NOCASE, fS7_Part1 REAL, fS7_Part2 REAL, fS7_Total REAL,
+    fS7_Grade TEXT COLLATE NOCASE, fS7_Position TEXT COLLATE NOCASE, fS7_Remark TEXT COLLATE NOCASE,
+    fS8_Name TEXT COLLATE NOCASE, fS8_Part1 REAL, fS8_Part2 REAL, fS8_Total REAL,
+    fS8_Grade TEXT COLLATE NOCASE, fS8_Position TEXT COLLATE NOCASE, fS8_Remark TEXT COLLATE NOCASE,
+    fS9_Name TEXT COLLATE NOCASE, fS9_Part1 REAL, fS9_Part2 REAL, fS9_Total REAL,
+    fS9_Grade TEXT COLLATE NOCASE, fS9_Position TEXT COLLATE NOCASE, fS9_Remark TEXT COLLATE NOCASE,
+    fS10_Name TEXT COLLATE NOCASE, fS10_Part1 REAL, fS10_Part2 REAL, fS10_Total REAL,
+    fS10_Grade TEXT COLLATE NOCASE, fS10_Position TEXT COLLATE NOCASE,
+    fS10_Remark TEXT COLLATE NOCASE, fS11_Name TEXT COLLATE NOCASE, fS11_Part1 REAL, fS11_Part2 REAL,
+    fS11_Total REAL, fS11_Grade TEXT COLLATE NOCASE, fS11_Position TEXT COLLATE NOCASE,
+    fS11_Remark TEXT COLLATE NOCASE, fS12_Name TEXT COLLATE NOCASE, fS12_Part1 REAL, fS12_Part2 REAL,
+    fS12_Total REAL, fS12_Grade TEXT COLLATE NOCASE, fS12_Position TEXT COLLATE NOCASE,
+    fS12_Remark TEXT COLLATE NOCASE, fcs_1 REAL, fcs_2 REAL, fcs_3 REAL, fcs_4 REAL, fcs_5 REAL,
+    fcs_6 REAL, fcs_7 REAL, fcs_8 REAL, fcs_9 REAL, fcs_10 REAL, fcs_11 REAL, fcs_12 REAL,
+    fes_1 REAL, fes_2 REAL, fes_3 REAL, fes_4 REAL, fes_5 REAL, fes_6 REAL, fes_7 REAL, fes_8 REAL,
+    fes_9 REAL, fes_10 REAL, fes_11 REAL, fes_12 REAL, fSumMarkTotal REAL,
+    fExpectedSumMarkTotal REAL, fPosition TEXT COLLATE NOCASE, fAggregate INTEGER,
+    fNextClass TEXT COLLATE NOCASE, fAttendance INTEGER, fExpectedAttendance INTEGER,
+    fConduct TEXT COLLATE NOCASE, fAttitude TEXT COLLATE NOCASE, fInterest TEXT COLLATE NOCASE,
+    fClassTeacherRemarks TEXT COLLATE NOCASE, fHeadTeacherRemarks TEXT COLLATE NOCASE,
+    fPromoted TEXT COLLATE NOCASE, fNextTermStartDate DATETIME, fUserID TEXT COLLATE NOCASE,
+    fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbTotalScores (
+    ftermcode TEXT COLLATE NOCASE, fsubjno INTEGER, ftotalcs REAL, ftotales REAL
+);
+CREATE TABLE tbSBAScore (
+    fTermCode TEXT COLLATE NOCASE, fStudentNo TEXT COLLATE NOCASE, fSubjNo INTEGER, fSBA_1 REAL,
+    fSBA_2 REAL, fSBA_3 REAL, fSBA_4 REAL, fTest_1 REAL, fTest_2 REAL, fTest_3 REAL, fTest_4 REAL,
+    fAchieved_1 REAL, fAchieved_2 REAL, fAchieved_3 REAL, fAchieved_4 REAL, fRawExamsScore REAL,
+    fSetExamTotal REAL, fFinalES REAL, fSBA_Total REAL, fStudentName TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbSubjectTeacher (
+    fNo INTEGER PRIMARY KEY AUTOINCREMENT, fEmpID TEXT COLLATE NOCASE, fEmpName TEXT COLLATE NOCASE,
+    fTermCode TEXT COLLATE NOCASE, fClass TEXT COLLATE NOCASE, fTerm TEXT COLLATE NOCASE,
+    fAYear TEXT COLLATE NOCASE, fSubjectCode TEXT COLLATE NOCASE, fSubjectName TEXT COLLATE NOCASE
+);
+CREATE TABLE tbClassTermAssessmentTeachers (
+    fappuserid TEXT COLLATE NOCASE, fTermCode TEXT COLLATE NOCASE
+);
+CREATE TABLE tbElectronicSignature (
+    fTermCode TEXT COLLATE NOCASE, fElectronicSignature BLOB
+);
+
+-- ==== Observation, attendance, time table, duty roster
+-- tbTermObs: read by position: 4, 7..10, 12..25
+CREATE TABLE tbTermObs (
+    fStudentNo TEXT COLLATE NOCASE, fStudentEnrolledNo TEXT COLLATE NOCASE,
+    fStudentName TEXT COLLATE NOCASE, fTermCode TEXT COLLATE NOCASE, fAttendance INTEGER,
+    fExpectedAttendance INTEGER, fNextTermStartDate DATETIME, fNextClass TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME, fNoAbsents INTEGER,
+    fAchievement TEXT COLLATE NOCASE, fObsDate DATETIME, fObsTime DATETIME,
+    fObsLocation TEXT COLLATE NOCASE, fObsSetting TEXT COLLATE NOCASE,
+    fObsObserved TEXT COLLATE NOCASE, fObsSpecial TEXT COLLATE NOCASE,
+    fObsPrediction TEXT COLLATE NOCASE, fConduct TEXT COLLATE NOCASE, fAttitude TEXT COLLATE NOCASE,
+    fInterest TEXT COLLATE NOCASE, fClassTeacherRemarks TEXT COLLATE NOCASE,
+    fHeadTeacherRemarks TEXT COLLATE NOCASE, fPromoted TEXT COLLATE NOCASE
+);
+CREATE TABLE tbTermObsResults (
+    fStudentNo TEXT COLLATE NOCASE, fStudentEnrolledNo TEXT COLLATE NOCASE,
+    fTermCode TEXT COLLATE NOCASE, fSubjectCode TEXT COLLATE NOCASE,
+    fSubjectName TEXT COLLATE NOCASE, fSubjectObsItem TEXT COLLATE NOCASE,
+    fGrade TEXT COLLATE NOCASE, fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME,
+    fCreatedTime DATETIME
+);
+-- tbTermSubjectObs: read by position 2..4
+CREATE TABLE tbTermSubjectObs (
+    fNo TEXT COLLATE NOCASE, fTermCode TEXT COLLATE NOCASE, fSubjectCode TEXT COLLATE NOCASE,
+    fSubjectName TEXT COLLATE NOCASE, fObservation TEXT COLLATE NOCASE
+);
+CREATE TABLE tbDailyRegister (
+    fTermCode TEXT COLLATE NOCASE, fStudentID TEXT COLLATE NOCASE, fStudentName TEXT COLLATE NOCASE,
+    fGender TEXT COLLATE NOCASE, fStatus TEXT COLLATE NOCASE, fReason TEXT COLLATE NOCASE,
+    fDateReg DATETIME, fStatusCount INTEGER, fDayName TEXT COLLATE NOCASE,
+    fWeekNo TEXT COLLATE NOCASE, fSession TEXT COLLATE NOCASE, fMonth TEXT COLLATE NOCASE
+);
+CREATE TABLE tbDailyRegisterSummary (
+    fID TEXT COLLATE NOCASE, fTermCode TEXT COLLATE NOCASE, fDateReg DATETIME,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME,
+    fSummary TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE, fMales INTEGER, fFemales INTEGER,
+    fUnspecified INTEGER
+);
+-- tbClassTermTimeTable: read by position 2..9
+CREATE TABLE tbClassTermTimeTable (
+    fNo TEXT COLLATE NOCASE, fTermCode TEXT COLLATE NOCASE, fDay TEXT COLLATE NOCASE, fOrder INTEGER,
+    fTimePeriod TEXT COLLATE NOCASE, fSubjID TEXT COLLATE NOCASE, fSubjName TEXT COLLATE NOCASE,
+    fTeacherType TEXT COLLATE NOCASE, fTeacherName TEXT COLLATE NOCASE,
+    fTeacherID TEXT COLLATE NOCASE
+);
+-- tbDutyRoster: read by position 1..10
+CREATE TABLE tbDutyRoster (
+    fID INTEGER PRIMARY KEY AUTOINCREMENT, fTermID TEXT COLLATE NOCASE,
+    fWeekNumber TEXT COLLATE NOCASE, fLevel TEXT COLLATE NOCASE, fSession TEXT COLLATE NOCASE,
+    fStart DATETIME, fEnd DATETIME, fTeachersOnDuty TEXT COLLATE NOCASE, fUserID TEXT COLLATE NOCASE,
+    fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+
+-- ==== Employees, salaries, accounts
+CREATE TABLE tbEmployee (
+    fEmpID TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fLoginID TEXT COLLATE NOCASE,
+    fLocked TEXT COLLATE NOCASE, fBasicSalary REAL, fTotalDeductions REAL, fTotalAllowances REAL,
+    fNetSalary REAL, fSSNIT TEXT COLLATE NOCASE, fGender TEXT COLLATE NOCASE,
+    fSuburb TEXT COLLATE NOCASE, fHouseNo TEXT COLLATE NOCASE, fMaritalStatus TEXT COLLATE NOCASE,
+    fDOB DATETIME, fContact TEXT COLLATE NOCASE, fEmail TEXT COLLATE NOCASE,
+    fReligion TEXT COLLATE NOCASE, fDateEmployed DATETIME, fDateLeft DATETIME,
+    fEduLevel TEXT COLLATE NOCASE, fQualificationSch TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fSubjectArea TEXT COLLATE NOCASE, fHealthStatus TEXT COLLATE NOCASE,
+    fBloodGroup TEXT COLLATE NOCASE, fSickler TEXT COLLATE NOCASE, fAllergies TEXT COLLATE NOCASE,
+    fSpecialDiet TEXT COLLATE NOCASE, fResidentialAddress TEXT COLLATE NOCASE,
+    fPermanentAddress TEXT COLLATE NOCASE, fRemarks TEXT COLLATE NOCASE, fMother TEXT COLLATE NOCASE,
+    fNationality TEXT COLLATE NOCASE, fRegion TEXT COLLATE NOCASE, fDistrict TEXT COLLATE NOCASE,
+    fFather TEXT COLLATE NOCASE, fCityTown TEXT COLLATE NOCASE, fEmpType TEXT COLLATE NOCASE,
+    fPicture BLOB, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbEmployeeSchoolTime (
+    fNo INTEGER PRIMARY KEY AUTOINCREMENT, fLoginID TEXT COLLATE NOCASE,
+    fEmpName TEXT COLLATE NOCASE, fDate DATETIME, fCheckIn TEXT COLLATE NOCASE,
+    fCheckInTime DATETIME, fCheckOut TEXT COLLATE NOCASE, fCheckOutTime DATETIME, fDurationHour REAL,
+    fStatus TEXT COLLATE NOCASE
+);
+CREATE TABLE tbSalaryItem (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fEffect TEXT COLLATE NOCASE, fValue REAL,
+    fType TEXT COLLATE NOCASE, fPrincipalDet TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbSalaryStructure (
+    fNo TEXT COLLATE NOCASE, fEmpID TEXT COLLATE NOCASE, fEmpName TEXT COLLATE NOCASE,
+    fName TEXT COLLATE NOCASE, fType TEXT COLLATE NOCASE, fAmount REAL, fBasicSalary REAL,
+    fTotalDeductions REAL, fTotalAllowances REAL, fNetSalary REAL
+);
+-- tbPayroll: read by position 0..13
+CREATE TABLE tbPayroll (
+    fNo TEXT COLLATE NOCASE, fMonth TEXT COLLATE NOCASE, fYear INTEGER, fEmpID TEXT COLLATE NOCASE,
+    fEmpName TEXT COLLATE NOCASE, fBasicSalary REAL, fTotalDeductions REAL, fTotalAllowances REAL,
+    fNetSalary REAL, fSSNIT TEXT COLLATE NOCASE, fEmpType TEXT COLLATE NOCASE,
+    fDateEmployed DATETIME, fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME
+);
+CREATE TABLE tbBaseAccount (
+    fBaseAccountID INTEGER, fBaseAccountName TEXT COLLATE NOCASE,
+    fBaseAccountNote TEXT COLLATE NOCASE
+);
+CREATE TABLE tbAccount (
+    fAccountID INTEGER, fBaseAccountID INTEGER, fAccountName TEXT COLLATE NOCASE,
+    fAccountWeightID INTEGER, fManage TEXT COLLATE NOCASE, fInvolvesStudents TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+-- tbTransaction: read by position 0..10
+CREATE TABLE tbTransaction (
+    fTxnID TEXT COLLATE NOCASE, fAmount REAL, fPaidBy TEXT COLLATE NOCASE,
+    fDescription TEXT COLLATE NOCASE, fAccountID INTEGER, fWeightSide INTEGER,
+    fTransactionType TEXT COLLATE NOCASE, fBaseAccount TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbStudentFees (
+    f_ID INTEGER PRIMARY KEY AUTOINCREMENT, f_StudentName TEXT COLLATE NOCASE,
+    f_TermCode TEXT COLLATE NOCASE, f_TxnID TEXT COLLATE NOCASE, f_FeeName TEXT COLLATE NOCASE,
+    f_RevExp TEXT COLLATE NOCASE, f_Amount REAL, fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME
+);
+CREATE TABLE tbSavedEmails (
+    fNo INTEGER PRIMARY KEY AUTOINCREMENT, fStatus TEXT COLLATE NOCASE, fTo TEXT COLLATE NOCASE,
+    fSubject TEXT COLLATE NOCASE, fMessage TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+
+-- ==== Option lists (frmOptions, me_LOV, me_Info); read by position from 1
+CREATE TABLE tbSubject (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fAggregate TEXT COLLATE NOCASE, fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME,
+    fCreatedTime DATETIME
+);
+CREATE TABLE tbGradeScheme (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE, fMin REAL,
+    fMax REAL, fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbAggregateScheme (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE, fMin REAL,
+    fMax REAL, fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbMarksExchange (
+    fAcademicYear TEXT COLLATE NOCASE, fClassScoreLabel TEXT COLLATE NOCASE, fClassScoreRate REAL,
+    fExamScoreLabel TEXT COLLATE NOCASE, fExamScoreRate REAL, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME,
+    fType TEXT COLLATE NOCASE, fSBA_Label_1 TEXT COLLATE NOCASE, fSBA_Label_2 TEXT COLLATE NOCASE,
+    fSBA_Label_3 TEXT COLLATE NOCASE, fSBA_Label_4 TEXT COLLATE NOCASE, fSBA_Limit_1 REAL,
+    fSBA_Limit_2 REAL, fSBA_Limit_3 REAL, fSBA_Limit_4 REAL, fRaw_ExamsLabel TEXT COLLATE NOCASE
+);
+CREATE TABLE tbApplicantNotice (
+    fID TEXT COLLATE NOCASE, fHeading TEXT COLLATE NOCASE, fBody TEXT COLLATE NOCASE,
+    fNote TEXT COLLATE NOCASE, fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME,
+    fCreatedTime DATETIME
+);
+CREATE TABLE tbNotice (
+    fID TEXT COLLATE NOCASE, fHeading TEXT COLLATE NOCASE, fBody TEXT COLLATE NOCASE,
+    fNote TEXT COLLATE NOCASE, fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME,
+    fCreatedTime DATETIME
+);
+CREATE TABLE tbAcademicStatus (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbAchievementKey (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbAllergies (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbBank (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbBloodGroup (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbBoardType (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbBusiness (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbCityTown (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbClassAlias (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbClassName (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbDistrict (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbEmailMessage (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbEmailSubject (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbEmployeeType (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbExamType (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbFeeName (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbFloorType (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbGradingSystemKey (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbMaritalStatus (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbMarkerType (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbNationality (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbObsBehavior (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbObsLocation (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbObsObserved (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbObsPrediction (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbObsSetting (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbPersonality (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbPhysicalStatus (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbProfession (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbReligion (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbRemarks (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbSchoolType (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbSpecialDiet (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbStudentAttendanceStatus (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbStudentAttitude (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbStudentConduct (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbSubjectInterest (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbSuburb (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbTimeTablePeriod (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE tbWallColour (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+
+-- ==== Report staging tables (the same schema serves the database that My.Settings._tempDB names)
+CREATE TABLE rptStudent (
+    fStudentNo TEXT COLLATE NOCASE, fFullName TEXT COLLATE NOCASE, fNationality TEXT COLLATE NOCASE,
+    fAcademicYearAdmitted TEXT COLLATE NOCASE, fAdmissionDate DATETIME, fSuburb TEXT COLLATE NOCASE
+);
+CREATE TABLE rptTermResults (
+    fS1_Total REAL, fS1_Part1 REAL, fS1_Part2 REAL, fS1_Grade TEXT COLLATE NOCASE,
+    fS1_Position TEXT COLLATE NOCASE, fS1_Remark TEXT COLLATE NOCASE, fS2_Total REAL, fS2_Part1 REAL,
+    fS2_Part2 REAL, fS2_Grade TEXT COLLATE NOCASE, fS2_Position TEXT COLLATE NOCASE,
+    fS2_Remark TEXT COLLATE NOCASE, fS3_Total REAL, fS3_Part1 REAL, fS3_Part2 REAL,
+    fS3_Grade TEXT COLLATE NOCASE, fS3_Position TEXT COLLATE NOCASE, fS3_Remark TEXT COLLATE NOCASE,
+    fS4_Total REAL, fS4_Part1 REAL, fS4_Part2 REAL, fS4_Grade TEXT COLLATE NOCASE,
+    fS4_Position TEXT COLLATE NOCASE, fS4_Remark TEXT COLLATE NOCASE, fS5_Total REAL, fS5_Part1 REAL,
+    fS5_Part2 REAL, fS5_Grade TEXT COLLATE NOCASE, fS5_Position TEXT COLLATE NOCASE,
+    fS5_Remark TEXT COLLATE NOCASE, fS6_Total REAL, fS6_Part1 REAL, fS6_Part2 REAL,
+    fS6_Grade TEXT COLLATE NOCASE, fS6_Position TEXT COLLATE NOCASE, fS6_Remark TEXT COLLATE NOCASE,
+    fS7_Total REAL, fS7_Part1 REAL, fS7_Part2 REAL, fS7_Grade TEXT COLLATE NOCASE,
+    fS7_Position TEXT COLLATE NOCASE, fS7_Remark TEXT COLLATE NOCASE, fS8_Total REAL, fS8_Part1 REAL,
+    fS8_Part2 REAL, fS8_Grade TEXT COLLATE NOCASE, fS8_Position TEXT COLLATE NOCASE,
+    fS8_Remark TEXT COLLATE NOCASE, fS9_Total REAL, fS9_Part1 REAL, fS9_Part2 REAL,
+    fS9_Grade TEXT COLLATE NOCASE, fS9_Position TEXT COLLATE NOCASE, fS9_Remark TEXT COLLATE NOCASE,
+    fS10_Total REAL, fS10_Part1 REAL, fS10_Part2 REAL, fS10_Grade TEXT COLLATE NOCASE,
+    fS10_Position TEXT COLLATE NOCASE, fS10_Remark TEXT COLLATE NOCASE, fS11_Total REAL,
+    fS11_Part1 REAL, fS11_Part2 REAL, fS11_Grade TEXT COLLATE NOCASE,
+    fS11_Position TEXT COLLATE NOCASE, fS11_Remark TEXT COLLATE NOCASE, fS12_Total REAL,
+    fS12_Part1 REAL, fS12_Part2 REAL, fS12_Grade TEXT COLLATE NOCASE,
+    fS12_Position TEXT COLLATE NOCASE, fS12_Remark TEXT COLLATE NOCASE, fSumMarkTotal REAL,
+    fExpectedSumMarkTotal REAL, fPosition TEXT COLLATE NOCASE, fAggregate INTEGER,
+    fStudentName TEXT COLLATE NOCASE, fStudentNo TEXT COLLATE NOCASE, fNextClass TEXT COLLATE NOCASE,
+    fTermCode TEXT COLLATE NOCASE, fAttendance INTEGER, fExpectedAttendance INTEGER,
+    fConduct TEXT COLLATE NOCASE, fAttitude TEXT COLLATE NOCASE, fInterest TEXT COLLATE NOCASE,
+    fClassTeacherRemarks TEXT COLLATE NOCASE, fHeadTeacherRemarks TEXT COLLATE NOCASE,
+    fPromoted TEXT COLLATE NOCASE, fNextTermStartDate DATETIME, fAverage REAL,
+    fGrade TEXT COLLATE NOCASE, fRemark TEXT COLLATE NOCASE, fPhoto BLOB
+);
+CREATE TABLE rptTermSummary (
+    fS1_Total REAL, fS1_Part1 REAL, fS1_Part2 REAL, fS1_Grade TEXT COLLATE NOCASE,
+    fS1_Position TEXT COLLATE NOCASE, fS1_Remark TEXT COLLATE NOCASE, fS2_Total REAL, fS2_Part1 REAL,
+    fS2_Part2 REAL, fS2_Grade TEXT COLLATE NOCASE, fS2_Position TEXT COLLATE NOCASE,
+    fS2_Remark TEXT COLLATE NOCASE, fS3_Total REAL, fS3_Part1 REAL, fS3_Part2 REAL,
+    fS3_Grade TEXT COLLATE NOCASE, fS3_Position TEXT COLLATE NOCASE, fS3_Remark TEXT COLLATE NOCASE,
+    fS4_Total REAL, fS4_Part1 REAL, fS4_Part2 REAL, fS4_Grade TEXT COLLATE NOCASE,
+    fS4_Position TEXT COLLATE NOCASE, fS4_Remark TEXT COLLATE NOCASE, fS5_Total REAL, fS5_Part1 REAL,
+    fS5_Part2 REAL, fS5_Grade TEXT COLLATE NOCASE, fS5_Position TEXT COLLATE NOCASE,
+    fS5_Remark TEXT COLLATE NOCASE, fS6_Total REAL, fS6_Part1 REAL, fS6_Part2 REAL,
+    fS6_Grade TEXT COLLATE NOCASE, fS6_Position TEXT COLLATE NOCASE, fS6_Remark TEXT COLLATE NOCASE,
+    fS7_Total REAL, fS7_Part1 REAL, fS7_Part2 REAL, fS7_Grade TEXT COLLATE NOCASE,
+    fS7_Position TEXT COLLATE NOCASE, fS7_Remark TEXT COLLATE NOCASE, fS8_Total REAL, fS8_Part1 REAL,
+    fS8_Part2 REAL, fS8_Grade TEXT COLLATE NOCASE, fS8_Position TEXT COLLATE NOCASE,
+    fS8_Remark TEXT COLLATE NOCASE, fS9_Total REAL, fS9_Part1 REAL, fS9_Part2 REAL,
+    fS9_Grade TEXT COLLATE NOCASE, fS9_Position TEXT COLLATE NOCASE, fS9_Remark TEXT COLLATE NOCASE,
+    fS10_Total REAL, fS10_Part1 REAL, fS10_Part2 REAL, fS10_Grade TEXT COLLATE NOCASE,
+    fS10_Position TEXT COLLATE NOCASE, fS10_Remark TEXT COLLATE NOCASE, fS11_Total REAL,
+    fS11_Part1 REAL, fS11_Part2 REAL, fS11_Grade TEXT COLLATE NOCASE,
+    fS11_Position TEXT COLLATE NOCASE, fS11_Remark TEXT COLLATE NOCASE, fS12_Total REAL,
+    fS12_Part1 REAL, fS12_Part2 REAL, fS12_Grade TEXT COLLATE NOCASE,
+    fS12_Position TEXT COLLATE NOCASE, fS12_Remark TEXT COLLATE NOCASE, fSumMarkTotal REAL,
+    fExpectedSumMarkTotal REAL, fPosition TEXT COLLATE NOCASE, fAggregate INTEGER,
+    fStudentName TEXT COLLATE NOCASE, fAverage REAL, fGrade TEXT COLLATE NOCASE,
+    fRemark TEXT COLLATE NOCASE
+);
+CREATE TABLE rptMarksLabels (
+    fClassScoreLabel TEXT COLLATE NOCASE, fExamScoreLabel TEXT COLLATE NOCASE,
+    fNoOnRoll TEXT COLLATE NOCASE, fGradeScheme TEXT COLLATE NOCASE,
+    fAggregateScheme TEXT COLLATE NOCASE
+);
+CREATE TABLE rptTermDetails (
+    fAcademicYear TEXT COLLATE NOCASE, fClass TEXT COLLATE NOCASE, fTerm TEXT COLLATE NOCASE,
+    fStartDate DATETIME, fTeacher TEXT COLLATE NOCASE
+);
+CREATE TABLE rptStudentNames (
+    fStudentName TEXT COLLATE NOCASE
+);
+CREATE TABLE rptTermSubjects (
+    fSubject_1_Name TEXT COLLATE NOCASE, fSubject_2_Name TEXT COLLATE NOCASE,
+    fSubject_3_Name TEXT COLLATE NOCASE, fSubject_4_Name TEXT COLLATE NOCASE,
+    fSubject_5_Name TEXT COLLATE NOCASE, fSubject_6_Name TEXT COLLATE NOCASE,
+    fSubject_7_Name TEXT COLLATE NOCASE, fSubject_8_Name TEXT COLLATE NOCASE,
+    fSubject_9_Name TEXT COLLATE NOCASE, fSubject_10_Name TEXT COLLATE NOCASE,
+    fSubject_11_Name TEXT COLLATE NOCASE, fSubject_12_Name TEXT COLLATE NOCASE
+);
+CREATE TABLE rptAnswerSheet (
+    fExaminationType TEXT COLLATE NOCASE, fDate DATETIME, fPaperNumber TEXT COLLATE NOCASE,
+    fPaperCode TEXT COLLATE NOCASE, fPaperName TEXT COLLATE NOCASE, fDuration TEXT COLLATE NOCASE,
+    fClass TEXT COLLATE NOCASE, fTerm TEXT COLLATE NOCASE, fAY TEXT COLLATE NOCASE, fTotalMarks REAL
+);
+CREATE TABLE rptSponsor (
+    fNo TEXT COLLATE NOCASE, fName TEXT COLLATE NOCASE, fNote TEXT COLLATE NOCASE,
+    fGender TEXT COLLATE NOCASE, fMaritalStatus TEXT COLLATE NOCASE, fProfession TEXT COLLATE NOCASE,
+    fPlaceOfWork TEXT COLLATE NOCASE, fBusiness TEXT COLLATE NOCASE,
+    fPlaceOfBusiness TEXT COLLATE NOCASE, fContact TEXT COLLATE NOCASE,
+    fResidentialAddress TEXT COLLATE NOCASE, fPostalAddress TEXT COLLATE NOCASE,
+    fEmail TEXT COLLATE NOCASE, fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME,
+    fCreatedTime DATETIME
+);
+CREATE TABLE rptEnrolledStudent (
+    fStudentEnrolledNo TEXT COLLATE NOCASE, fStudentNo TEXT COLLATE NOCASE,
+    fStudentName TEXT COLLATE NOCASE, fTermCode TEXT COLLATE NOCASE, fUserID TEXT COLLATE NOCASE,
+    fCreatedDate DATETIME, fCreatedTime DATETIME, fAcademicYear TEXT COLLATE NOCASE,
+    fTerm TEXT COLLATE NOCASE, fClass TEXT COLLATE NOCASE
+);
+CREATE TABLE rptTransactions (
+    fTxnID TEXT COLLATE NOCASE, fAmount REAL, fPaidBy TEXT COLLATE NOCASE,
+    fDescription TEXT COLLATE NOCASE, fAccountID INTEGER, fAccountName TEXT COLLATE NOCASE,
+    fWeightSide INTEGER, fTransactionType TEXT COLLATE NOCASE, fBaseAccount TEXT COLLATE NOCASE,
+    fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
+);
+CREATE TABLE rptSalaryStructure (
+    fNo TEXT COLLATE NOCASE, fEmpID TEXT COLLATE NOCASE, fEmpName TEXT COLLATE NOCASE,
+    fName TEXT COLLATE NOCASE, fType TEXT COLLATE NOCASE, fAmount REAL, fBasicSalary REAL,
+    fTotalDeductions REAL, fTotalAllowances REAL, fNetSalary REAL
+);
+CREATE TABLE rptPayroll (
+    fNo TEXT COLLATE NOCASE, fMonth TEXT COLLATE NOCASE, fYear INTEGER, fEmpID TEXT COLLATE NOCASE,
+    fEmpName TEXT COLLATE NOCASE, fBasicSalary REAL, fTotalDeductible REAL, fTotalAllowance REAL,
+    fNetSalary REAL, fSSNIT TEXT COLLATE NOCASE, fEmpType TEXT COLLATE NOCASE,
+    fDateEmployed DATETIME, fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME
+);
+
+-- ==== Seed
+INSERT INTO tbOFFICE (f_current_AY, f_current_Term, floggingstatus) VALUES ('2026-2027', 'One', 'Yes');
+INSERT INTO tbClientSchool (fSchoolNumber, fSchoolName) VALUES ('SC1', 'My School');
+INSERT INTO tbSBA (fEnableSBA) VALUES ('No');
+INSERT INTO tbTimeCheckIn (fHour, fMinute) VALUES (8, 0);
+INSERT INTO tbStudentAttendanceSettings (fEnableAutoAttendance, fAttendanceStatus) VALUES ('No', '');
+INSERT INTO tbApplicationUserGroups (fusergroup, fdesc,
+    f_view_stud_info, f_manage_stud_info, f_view_stud_hist, f_view_enroll, f_enroll, f_disenroll,
+    f_view_assess, f_manage_assess, f_cipher_assess, f_report, f_manage_school, f_select_school,
+    f_manage_class, f_manage_term, f_gen_option, f_aggregate, f_grading, f_subject, f_users,
+    f_user_groups, f_acct_view, f_acct_manage, f_acct_transactions)
+VALUES ('Administrators', 'Every right',
+    'Yes', 'Yes', 'Yes', 'Yes', 'Yes', 'Yes', 'Yes', 'Yes', 'Yes', 'Yes', 'Yes', 'Yes',
+    'Yes', 'Yes', 'Yes', 'Yes', 'Yes', 'Yes', 'Yes', 'Yes', 'Yes', 'Yes', 'Yes');
+INSERT INTO tbApplicationUsers (fappuserid, fappusername, fappuserpass, fappusergroup)
+VALUES ('Admin', 'Administrator', '4wbhn0eSPygIdLEDtYQS7w==', 'Administrators');
