@@ -33,7 +33,8 @@ Public Module TestDatabase
                     If Not open.Modal OrElse handled.Contains(open) Then Continue For
                     handled.Add(open)
                     If open.GetType().FullName.Contains("MessageBox") Then
-                        Messages.Add(String.Join(" ", open.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & " " & open.Text)
+                        ' Mono's message box draws its text itself and keeps it in a field of its own.
+                        Messages.Add(String.Join(" ", open.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) CStr(f.GetValue(open)))) & " " & open.Text)
                         open.Close()
                     ElseIf onDialog IsNot Nothing Then
                         onDialog(open)
