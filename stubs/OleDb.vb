@@ -247,11 +247,15 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Overrides Function ExecuteNonQuery() As Integer
-            Return Prepared().ExecuteNonQuery()
+            Using command As SqliteCommand = Prepared()
+                Return command.ExecuteNonQuery()
+            End Using
         End Function
 
         Public Overrides Function ExecuteScalar() As Object
-            Return Prepared().ExecuteScalar()
+            Using command As SqliteCommand = Prepared()
+                Return command.ExecuteScalar()
+            End Using
         End Function
 
         Public Shadows Function ExecuteReader() As OleDbDataReader
@@ -260,7 +264,8 @@ Namespace Global.System.Data.OleDb
 
         Protected Overrides Function ExecuteDbDataReader(ByVal behavior As CommandBehavior) As DbDataReader
             Dim closing As OleDbConnection = If((behavior And CommandBehavior.CloseConnection) <> 0, _connection, Nothing)
-            Return New OleDbDataReader(Prepared().ExecuteReader(behavior And Not CommandBehavior.CloseConnection), closing)
+            Dim command As SqliteCommand = Prepared()
+            Return New OleDbDataReader(command, command.ExecuteReader(behavior And Not CommandBehavior.CloseConnection), closing)
         End Function
 
         Public Overrides Sub Cancel()
@@ -409,10 +414,12 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbDataReader
         Inherits DbDataReader
 
+        Private ReadOnly command As SqliteCommand
         Private ReadOnly rows As SqliteDataReader
         Private ReadOnly closing As OleDbConnection
 
-        Friend Sub New(ByVal rows As SqliteDataReader, ByVal closing As OleDbConnection)
+        Friend Sub New(ByVal command As SqliteCommand, ByVal rows As SqliteDataReader, ByVal closing As OleDbConnection)
+            Me.command = command
             Me.rows = rows
             Me.closing = closing
         End Sub
@@ -455,6 +462,7 @@ Namespace Global.System.Data.OleDb
 
         Public Overrides Sub Close()
             rows.Close()
+            command.Dispose()
             If closing IsNot Nothing Then closing.Close()
         End Sub
 
