@@ -1,17 +1,21 @@
-Imports System.Data.OleDb
 Imports System.Windows.Forms
 
 Public Class EnrollTests
 
+    ''' <summary>The program's OLE DB stand-in, reached through its assembly as OleDbTests does.</summary>
+    Private Shared Function Make(ByVal name As String, ParamArray args() As Object) As Object
+        Return Activator.CreateInstance(GetType(frmLoading).Assembly.GetType("System.Data.OleDb." & name), args)
+    End Function
+
     Private Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
-        Using conn As New OleDbConnection(FenririoSchooTime.appServer)
-            Dim command As New OleDbCommand(sql, conn)
-            For Each value As Object In values
-                command.Parameters.AddWithValue("?", value)
-            Next
-            conn.Open()
-            command.ExecuteNonQuery()
-        End Using
+        Dim conn As Object = Make("OleDbConnection", FenririoSchooTime.appServer)
+        Dim command As Object = Make("OleDbCommand", sql, conn)
+        For Each value As Object In values
+            command.Parameters.AddWithValue("?", value)
+        Next
+        conn.Open()
+        command.ExecuteNonQuery()
+        conn.Close()
     End Sub
 
     ''' <summary>A term T1 of class "Class One (1)" in the current year, and two registered students.</summary>
@@ -51,13 +55,11 @@ Public Class EnrollTests
         EnrollAllListed(OpenTerm())
 
         Assert.Equal({"S1", "S2"}, Enrolled(OpenTerm()))
-        Using conn As New OleDbConnection(FenririoSchooTime.appServer)
-            Dim rows As New DataTable
-            Dim adapter As New OleDbDataAdapter("SELECT fStudentName, fAcademicYear, fTerm, fClass, fUserID FROM tbEnrolledStudent WHERE fStudentNo = ?", conn)
-            adapter.SelectCommand.Parameters.AddWithValue("?", "S2")
-            adapter.Fill(rows)
-            Assert.Equal({"Kofi Boateng", "2019-2020", "One", "Class One (1)", "Admin"}, rows.Rows(0).ItemArray.Select(Function(v) Convert.ToString(v)))
-        End Using
+        Dim rows As New DataTable
+        Dim adapter As Object = Make("OleDbDataAdapter", "SELECT fStudentName, fAcademicYear, fTerm, fClass, fUserID FROM tbEnrolledStudent WHERE fStudentNo = ?", Make("OleDbConnection", FenririoSchooTime.appServer))
+        adapter.SelectCommand.Parameters.AddWithValue("?", "S2")
+        adapter.Fill(rows)
+        Assert.Equal({"Kofi Boateng", "2019-2020", "One", "Class One (1)", "Admin"}, rows.Rows(0).ItemArray.Select(Function(v) Convert.ToString(v)))
     End Sub
 
     <Fact>
