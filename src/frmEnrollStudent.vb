@@ -192,8 +192,10 @@ Partial Public Class frmEnrollStudent
             lov_Table = "tbTerm"
             Dim lov_Look As New me_LOV
             lov_Look.ShowDialog()
-            If cmbTermCodeImport.Items.Contains(lov_ID) = False Then cmbTermCodeImport.Items.Add(lov_ID)
-            cmbTermCodeImport.Text = lov_ID
+            If lov_Look.DialogResult = DialogResult.OK Then
+                If cmbTermCodeImport.Items.Contains(lov_ID) = False Then cmbTermCodeImport.Items.Add(lov_ID)
+                cmbTermCodeImport.Text = lov_ID
+            End If
         End If
     End Sub
 
@@ -206,7 +208,7 @@ Partial Public Class frmEnrollStudent
         lov_type = "Term"
         lov_Table = "tbTerm"
         Dim mLov As New me_LOV
-        mLov.ShowDialog()
+        If mLov.ShowDialog() <> DialogResult.OK Then Exit Sub
         If cmbTermCode.Items.Contains(lov_ID) = False Then cmbTermCode.Items.Add(lov_ID)
         cmbTermCode.Text = lov_ID
     End Sub
@@ -255,8 +257,7 @@ Partial Public Class frmEnrollStudent
         lov_Table = "tbStudent"
         lov_add = False
         Dim lov_Look As New me_LOV
-        lov_Look.ShowDialog()
-        If list.Items.Contains(lov_ID) Then
+        If lov_Look.ShowDialog() = DialogResult.OK AndAlso list.Items.Contains(lov_ID) Then
             list.SelectedItem = lov_ID
         Else
             MsgBox("Student not found or request has been cancelled", MsgBoxStyle.Exclamation, "Not found")
