@@ -66,7 +66,7 @@ Public Class me_LOV
     Private Sub LoadRows()
         Try
             Using conn As New OleDb.OleDbConnection(appServer)
-                Dim adapter As New OleDb.OleDbDataAdapter(New OleDb.OleDbCommand("", conn))
+                Dim adapter As New OleDb.OleDbDataAdapter("", conn)
                 adapter.SelectCommand.CommandText = LovQuery(adapter.SelectCommand)
                 lovRows = New DataTable
                 adapter.Fill(lovRows)

@@ -6,19 +6,21 @@ Public Class LovTests
     Private Sub Execute(ByVal sql As String, ParamArray values() As Object)
         Dim program As Reflection.Assembly = GetType(frmLoading).Assembly
         Dim conn As Object = Activator.CreateInstance(program.GetType("System.Data.OleDb.OleDbConnection"), FenririoSchooTime.appServer)
+        conn.Open()
         Dim command As Object = Activator.CreateInstance(program.GetType("System.Data.OleDb.OleDbCommand"), sql, conn)
         For Each value As Object In values
             command.Parameters.AddWithValue("?", value)
         Next
-        conn.Open()
         command.ExecuteNonQuery()
+        command.Dispose()
         conn.Close()
     End Sub
 
-    ''' <summary>A new database with three terms, and the signature screen that looks them up.</summary>
+    ''' <summary>A new database with three terms of this year, and the signature screen that looks them up.</summary>
     Private Function SignatureScreen() As frmSignature
         TestDatabase.UseNewDatabase()
-        For Each term As String() In {New String() {"TMC1", "TMC1_One_Basic 1"}, New String() {"TMC2", "TMC2_Two_Basic 1"}, New String() {"TMC3", "TMC3_One_Basic 2"}}
+        Execute("UPDATE tbOFFICE SET f_current_AY = ?, f_current_Term = ?", "2019-2020", "One")
+        For Each term As String() In {New String() {"TMC1", "Basic 1A 2019-2020"}, New String() {"TMC2", "Basic 1B 2019-2020"}, New String() {"TMC3", "Basic 2A 2019-2020"}}
             Execute("INSERT INTO tbTerm(fTermCode, fTermName, fTerm) VALUES(?, ?, ?)", term(0), term(1), "One")
         Next
         FenririoSchooTime.f_cipher_assess = "Yes"
@@ -41,7 +43,7 @@ Public Class LovTests
         Dim form As frmSignature = SignatureScreen()
         Raise(form, "cmdLookupTerm_Click", Answer("TMC2", "cmdOk"))
         Assert.Equal("TMC2", Field(Of ComboBox)(form, "cmbTermCode").Text)
-        Assert.Equal("TMC2_Two_Basic 1", FenririoSchooTime.lov_Name)
+        Assert.Equal("Basic 1B 2019-2020", FenririoSchooTime.lov_Name)
 
         Raise(form, "cmdLookupTerm_Click", Answer("TMC3", "cmdCancel"))
         Assert.Equal("TMC2", Field(Of ComboBox)(form, "cmbTermCode").Text)
