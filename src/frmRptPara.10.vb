@@ -71,12 +71,12 @@ Partial Public Class frmRptPara
             MyConnection.Close()
 
         Catch ex As Exception
-            picEmployee.Image = My.Resources.ContactsBIS
+            pic_emp.Image = My.Resources.ContactsBIS
         End Try
 
     End Sub
 
-    Private Sub cmdSalaryItem_Click(sender As Object, e As EventArgs)
+    Private Sub cmdSalaryItem_Click(sender As Object, e As EventArgs) Handles cmdSalaryItem.Click
         lov_add = False
         lov_type = "Salary Item"
         lov_Table = "tbSalaryItem"

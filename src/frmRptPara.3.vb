@@ -7,9 +7,9 @@ Partial Public Class frmRptPara
             Dim gendr As String
             ' Only the exact texts "Male" and "Female" filter by gender. Any other choice, blank
             ' included, falls back to like '%', which keeps every row whose fGender is not Null.
-            If cmbSt_Gender.Text = "Male" Then
+            If cmbsp_Gender.Text = "Male" Then
                 gendr = "='Male' "
-            ElseIf cmbSt_Gender.Text = "Female" Then
+            ElseIf cmbsp_Gender.Text = "Female" Then
                 gendr = "='Female' "
             Else
                 gendr = " like '%' "

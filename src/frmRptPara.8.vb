@@ -510,7 +510,7 @@ Partial Public Class frmRptPara
     ''' ShowDialog, and lov_ID and lov_Name are read only after the modal dialog closes. Every
     ''' picker on this screen sets lov_add to False.
     ''' </summary>
-    Private Sub cmdSt_No_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdSt_No_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSt_No.Click
 
         lov_type = "Student"
         lov_Table = "tbStudent"
@@ -527,7 +527,7 @@ Partial Public Class frmRptPara
 
     End Sub
 
-    Private Sub cmdSt_Health_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdSt_Health_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSt_Health.Click
 
         lov_type = "Physical Status"
         lov_Table = "tbPhysicalStatus"
@@ -540,7 +540,7 @@ Partial Public Class frmRptPara
 
     End Sub
 
-    Private Sub cmdSt_Allergies_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdSt_Allergies_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSt_Allergies.Click
 
         lov_type = "Allergies"
         lov_Table = "tbAllergies"
@@ -554,7 +554,7 @@ Partial Public Class frmRptPara
 
     End Sub
 
-    Private Sub cmdSt_BloodGroup_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdSt_BloodGroup_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSt_BloodGroup.Click
 
         lov_type = "Blood Group"
         lov_Table = "tbBloodGroup"
@@ -567,7 +567,7 @@ Partial Public Class frmRptPara
 
     End Sub
 
-    Private Sub cmdSt_SpDiet_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdSt_SpDiet_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSt_SpDiet.Click
 
         lov_type = "Special Diet"
         lov_Table = "tbSpecialDiet"
@@ -580,7 +580,7 @@ Partial Public Class frmRptPara
 
     End Sub
 
-    Private Sub cmdSt_Maternal_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdSt_Maternal_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSt_Maternal.Click
 
         lov_type = "Maternal"
         lov_Table = "tbMother"
@@ -593,7 +593,7 @@ Partial Public Class frmRptPara
 
     End Sub
 
-    Private Sub cmdSt_Paternal_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdSt_Paternal_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSt_Paternal.Click
 
         lov_type = "Paternal"
         lov_Table = "tbFather"
@@ -606,7 +606,7 @@ Partial Public Class frmRptPara
 
     End Sub
 
-    Private Sub cmdSt_Guardian_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdSt_Guardian_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSt_Guardian.Click
 
         lov_type = "Guardian"
         lov_Table = "tbGuardian"
@@ -619,7 +619,7 @@ Partial Public Class frmRptPara
 
     End Sub
 
-    Private Sub cmdSt_PrSch_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdSt_PrSch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSt_PrSch.Click
 
         lov_type = "School"
         lov_Table = "tbSchool"
@@ -632,7 +632,7 @@ Partial Public Class frmRptPara
 
     End Sub
 
-    Private Sub cmdSt_Religion_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdSt_Religion_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSt_Religion.Click
 
         lov_type = "Religion"
         lov_Table = "tbReligion"
@@ -645,7 +645,7 @@ Partial Public Class frmRptPara
 
     End Sub
 
-    Private Sub cmdSt_Person_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdSt_Person_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSt_Person.Click
 
         lov_type = "Personality"
         lov_Table = "tbPersonality"
@@ -658,7 +658,7 @@ Partial Public Class frmRptPara
 
     End Sub
 
-    Private Sub cmdSt_Country_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdSt_Country_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSt_Country.Click
 
         lov_type = "Nationality"
         lov_Table = "tbNationality"
@@ -671,7 +671,7 @@ Partial Public Class frmRptPara
 
     End Sub
 
-    Private Sub cmdSt_District_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdSt_District_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSt_District.Click
 
         lov_type = "District"
         lov_Table = "tbDistrict"
@@ -684,7 +684,7 @@ Partial Public Class frmRptPara
 
     End Sub
 
-    Private Sub cmdSt_City_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdSt_City_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSt_City.Click
 
         lov_type = "City or Town"
         lov_Table = "tbCityTown"
@@ -697,7 +697,7 @@ Partial Public Class frmRptPara
 
     End Sub
 
-    Private Sub cmdSt_Suburb_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdSt_Suburb_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSt_Suburb.Click
 
         lov_type = "Suburb"
         lov_Table = "tbSuburb"

@@ -13,6 +13,136 @@ Partial Public Class frmRptPara
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' The tb* tables are read through appServer; the staging tables that myConnection empties and
+    ''' fills are in the database My.Settings._tempDB names.
+    ''' </summary>
+    Private Sub frmRptPara_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        v11Connection.ConnectionString = appServer
+        myConnection.ConnectionString = My.Settings._tempDB
+    End Sub
+
+    Private Sub cmdOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOk.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Runs the report chosen in cmbSelectReport: empties the staging tables its procedures only
+    ''' append to, gathers its rows from my_table into my_rpt_table and shows its .rpt in frmReport.
+    ''' </summary>
+    Private Sub cmdRun_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRun.Click
+        Dim report As String = cmbSelectReport.Text.Replace("\___", "").Trim
+
+        If rdResults.Checked And txtre_termcode.Text = "" Then
+            MsgBox("Select the term code to run " & report & ".", MsgBoxStyle.Information, "Term Code")
+            cmdre_termcode.Focus()
+            Exit Sub
+        End If
+
+        Select Case cmbSelectReport.Text
+            Case ""
+                Exit Sub
+            Case "List of Students"
+                my_table = "tbStudent"
+                my_rpt_table = "rptStudent"
+                GetStudentList()
+            Case "Maternal", "Paternal", "Guardian"
+                my_table = If(report = "Maternal", "tbMother", If(report = "Paternal", "tbFather", "tbGuardian"))
+                my_rpt_table = "rptSponsor"
+                EmptyReportTables(my_rpt_table)
+                GetSponsor()
+            Case "Enrollment"
+                my_table = "tbEnrolledStudent"
+                my_rpt_table = "rptEnrolledStudent"
+                EmptyReportTables(my_rpt_table)
+                GetEnrolledStudent()
+            Case "Terminal Report"
+                my_table = "tbTermResults"
+                my_rpt_table = "rptTermResults"
+                EmptyReportTables("rptMarksLabels", "rptTermDetails")
+                GetTerminalReport()
+                GetMarksLabels(noOnRoll)
+                GetTermDetails()
+            Case "Term Summary"
+                my_table = "tbTermResults"
+                my_rpt_table = "rptTermSummary"
+                EmptyReportTables(my_rpt_table, "rptTermSubjects", "rptTermDetails")
+                GetTermSummary()
+                GetTermSubjects()
+                GetTermDetails()
+            Case "Score Sheet"
+                my_table = "tbEnrolledStudent"
+                my_rpt_table = "rptStudentNames"
+                EmptyReportTables(my_rpt_table, "rptTermSubjects", "rptTermDetails")
+                GetStudentNames()
+                GetTermSubjects()
+                GetTermDetails()
+            Case "Accounts Transactions"
+                my_table = "tbTransaction"
+                my_rpt_table = "rptTransactions"
+                EmptyReportTables(my_rpt_table)
+                GetBaseAccounts()
+            Case "  \___ Salary Structure"
+                my_table = "tbSalaryStructure"
+                my_rpt_table = "rptSalaryStructure"
+                EmptyReportTables(my_rpt_table)
+                GetEmployeeSalStr()
+            Case "  \___ Payroll List"
+                my_table = "tbPayroll"
+                my_rpt_table = "rptPayroll"
+                EmptyReportTables(my_rpt_table)
+                GetPayRollList()
+            Case Else
+                MsgBox("There is no data to prepare for the " & report & " report.", MsgBoxStyle.Information, "School Report")
+                Exit Sub
+        End Select
+
+        run_rpt_string = report & ".rpt"
+        Dim frmObj As New frmReport
+        frmObj.ShowDialog()
+    End Sub
+
+    ''' <summary>Deletes the rows of staging tables written through v11Connection.</summary>
+    Private Sub EmptyReportTables(ByVal ParamArray tables() As String)
+        Try
+            For Each rptTable As String In tables
+                v11DataAdapter.DeleteCommand.Parameters.Clear()
+                v11DataAdapter.DeleteCommand.CommandText = "DELETE * FROM " & rptTable
+                v11Connection.Open()
+                v11DataAdapter.DeleteCommand.ExecuteNonQuery()
+                v11Connection.Close()
+            Next
+        Catch ex As Exception
+            If v11Connection.State = ConnectionState.Open Then v11Connection.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Empty Report Tables")
+        End Try
+    End Sub
+
+    ''' <summary>The grade (tbGradeScheme.fNo) of the band from fMin to fMax that holds the score, or "".</summary>
+    Private Function GetGrade(ByVal score As Double) As String
+        Return GetGradeBand("fNo", score)
+    End Function
+
+    ''' <summary>The name of the grade band (tbGradeScheme.fName) that holds the score, or "".</summary>
+    Private Function GetRemark(ByVal score As Double) As String
+        Return GetGradeBand("fName", score)
+    End Function
+
+    Private Function GetGradeBand(ByVal column As String, ByVal score As Double) As String
+        Using conn As New OleDbConnection(appServer)
+            Dim command As New OleDbCommand("SELECT " & column & " FROM tbGradeScheme WHERE fMin <= ? AND fMax >= ?", conn)
+            command.Parameters.AddWithValue("@fMin", score)
+            command.Parameters.AddWithValue("@fMax", score)
+            conn.Open()
+            Return Convert.ToString(command.ExecuteScalar())
+        End Using
+    End Function
+
+    ''' <summary>The month's short name, 1 giving "Jan", as ClearStudentParameters builds its date text.</summary>
+    Private Function GetMonth(ByVal n As Integer) As String
+        Return New Date(2000, n, 1).ToString("MMM", Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    ''' <summary>
     ''' Resets every student filter, both the code fields and their display names, as well as the
     ''' combo filters and both date ranges.
     ''' </summary>
@@ -58,15 +188,15 @@ Partial Public Class frmRptPara
 
         ' The range covers the whole current day by the server clock, from 12:00 AM to 11:59 PM.
         ' It is built as day-month-year, with GetMonth supplying the month part.
-        dateFrom.Text = GetCurrentServerDateTime().Day & "-" & GetMonth(GetCurrentServerDateTime().Month) & "-" & GetCurrentServerDateTime().Year & " " & "12:00 AM"
-        dateTo.Text = GetCurrentServerDateTime().Day & "-" & GetMonth(GetCurrentServerDateTime().Month) & "-" & GetCurrentServerDateTime().Year & " " & "11:59 PM"
+        dateFrom.Value = GetCurrentServerDateTime().Value.Day & "-" & GetMonth(GetCurrentServerDateTime().Value.Month) & "-" & GetCurrentServerDateTime().Value.Year & " " & "12:00 AM"
+        dateTo.Value = GetCurrentServerDateTime().Value.Day & "-" & GetMonth(GetCurrentServerDateTime().Value.Month) & "-" & GetCurrentServerDateTime().Value.Year & " " & "11:59 PM"
 
         ' The registration date range defaults to the same whole server day as the general range.
-        dateSt_RegDateFrom.Text = GetCurrentServerDateTime().Day & "-" & GetMonth(GetCurrentServerDateTime().Month) & "-" & GetCurrentServerDateTime().Year & " " & "12:00 AM"
-        dateSt_RegDateTo.Text = GetCurrentServerDateTime().Day & "-" & GetMonth(GetCurrentServerDateTime().Month) & "-" & GetCurrentServerDateTime().Year & " " & "11:59 PM"
+        dateSt_RegDateFrom.Value = GetCurrentServerDateTime().Value.Day & "-" & GetMonth(GetCurrentServerDateTime().Value.Month) & "-" & GetCurrentServerDateTime().Value.Year & " " & "12:00 AM"
+        dateSt_RegDateTo.Value = GetCurrentServerDateTime().Value.Day & "-" & GetMonth(GetCurrentServerDateTime().Value.Month) & "-" & GetCurrentServerDateTime().Value.Year & " " & "11:59 PM"
     End Sub
 
-    Private Sub cmdsp_No_Click(sender As Object, e As EventArgs)
+    Private Sub cmdsp_No_Click(sender As Object, e As EventArgs) Handles cmdsp_No.Click
 
         ' Only the three sponsor reports have a lookup table. Any other selection leaves without
         ' opening the dialog and keeps the current sponsor fields.
@@ -93,9 +223,9 @@ Partial Public Class frmRptPara
         txtsp_Name.Text = lov_Name
     End Sub
 
-    Private Sub cmdsp_MaritalStatus_Click(sender As Object, e As EventArgs)
-        lov_type = "Guardian"
-        lov_Table = "tbGuardian"
+    Private Sub cmdsp_MaritalStatus_Click(sender As Object, e As EventArgs) Handles cmdsp_MaritalStatus.Click
+        lov_type = "Marital Status"
+        lov_Table = "tbMaritalStatus"
 
         lov_add = False
         Dim frmObj As New me_LOV
@@ -104,7 +234,7 @@ Partial Public Class frmRptPara
         txtsp_MaritalStatus_Name.Text = lov_Name
     End Sub
 
-    Private Sub cmdsp_Profession_Click(sender As Object, e As EventArgs)
+    Private Sub cmdsp_Profession_Click(sender As Object, e As EventArgs) Handles cmdsp_Profession.Click
         lov_type = "Profession"
         lov_Table = "tbProfession"
 
@@ -115,7 +245,7 @@ Partial Public Class frmRptPara
         txtsp_ProfessionID_Name.Text = lov_Name
     End Sub
 
-    Private Sub cmdsp_Business_Click(sender As Object, e As EventArgs)
+    Private Sub cmdsp_Business_Click(sender As Object, e As EventArgs) Handles cmdsp_Business.Click
         lov_type = "Business"
         lov_Table = "tbBusiness"
 
@@ -126,7 +256,7 @@ Partial Public Class frmRptPara
         txtsp_BusinessID_Name.Text = lov_Name
     End Sub
 
-    Private Sub cmden_studNo_Click(sender As Object, e As EventArgs)
+    Private Sub cmden_studNo_Click(sender As Object, e As EventArgs) Handles cmden_studNo.Click
         lov_type = "Student"
         lov_Table = "tbStudent"
 
@@ -158,7 +288,7 @@ Partial Public Class frmRptPara
             " WHERE fstudentno=?", OleDbconn)
             ' OLE DB binds "?" placeholders by position, so the parameter name is not used for
             ' matching; only the order of the added parameters counts.
-            OleDbDatad.SelectCommand.Parameters.AddWithValue("@fstudentno", Trim(lov_ID))
+            OleDbDatad.SelectCommand.Parameters.AddWithValue("@fstudentno", Strings.Trim(lov_ID))
             Dim datTable As New DataTable
             OleDbDatad.Fill(datTable) 'Fill the picture data into the datatable
             If datTable.Rows.Count > 0 Then
@@ -294,7 +424,7 @@ Partial Public Class frmRptPara
         txtre_headteacherremark.Text = remarkMessage
     End Sub
 
-    Private Sub cmdHelp_Click(sender As Object, e As EventArgs)
+    Private Sub cmdHelp_Click(sender As Object, e As EventArgs) Handles cmdHelp.Click
         ' Term Summary and Score Sheet accept only a term code. The Terminal Report uses the full
         ' parameter panel.
         If cmbSelectReport.Text = "" Then
@@ -308,7 +438,7 @@ Partial Public Class frmRptPara
         End If
     End Sub
 
-    Private Sub cmbSelectReport_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmbSelectReport_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbSelectReport.SelectedIndexChanged
 
         ' Selecting a new report resets locks and lock, the same way choosing an account does.
         locks = 0
@@ -347,7 +477,7 @@ Partial Public Class frmRptPara
         End If
 
     End Sub
-    Private Sub rdStudent_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub rdStudent_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdStudent.CheckedChanged
         If rdStudent.Checked Then
             selected_Report = "Student"
             ' The list is cleared before the area's reports are added, so entries from the area
@@ -374,7 +504,7 @@ Partial Public Class frmRptPara
 
     End Sub
 
-    Private Sub rdSponsor_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub rdSponsor_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdSponsor.CheckedChanged
         If rdSponsor.Checked Then
             selected_Report = "Sponsor"
             cmbSelectReport.Items.Clear()
@@ -393,7 +523,7 @@ Partial Public Class frmRptPara
         lblStudentNom.Text = ""
     End Sub
 
-    Private Sub rdEnrollment_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub rdEnrollment_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdEnrollment.CheckedChanged
         If rdEnrollment.Checked Then
             selected_Report = "Enrollment"
             cmbSelectReport.Items.Clear()
@@ -410,7 +540,7 @@ Partial Public Class frmRptPara
         lblStudentNom.Text = ""
     End Sub
 
-    Private Sub rdResults_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub rdResults_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdResults.CheckedChanged
         If rdResults.Checked Then
             selected_Report = "Results"
             cmbSelectReport.Items.Clear()
@@ -648,7 +778,7 @@ Partial Public Class frmRptPara
         End If
         cmbInterest.Text = lov_Name
     End Sub
-    Private Sub cmdLookupNationality_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdLookupNationality_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLookupNationality.Click
 
         lov_type = "Nationality"
         lov_add = True

@@ -2,6 +2,9 @@ Imports System.IO
 Imports System.Reflection
 Imports System.Windows.Forms
 
+' The tests share the program's globals (appServer, the signed-in user), so they run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Points the program at a new database file of the test's own, made from the shipped schema, and
 ''' calls a form's own handlers the way its controls would, answering the dialogs they open.
