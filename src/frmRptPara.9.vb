@@ -92,7 +92,7 @@ Partial Public Class frmRptPara
                 EmptyReportTables(my_rpt_table)
                 GetPayRollList()
             Case Else
-                MsgBox("There is no data to prepare for the " & report & " report.", MsgBoxStyle.Information, "School Report")
+                MsgBox("There is no data to prepare for " & report & ".", MsgBoxStyle.Information, "School Report")
                 Exit Sub
         End Select
 

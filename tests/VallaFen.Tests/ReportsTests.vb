@@ -26,8 +26,7 @@ Public Class ReportsTests
     ''' </summary>
     Private Function ReportDialog() As frmRptPara
         TestDatabase.UseNewDatabase()
-        Dim settings As Object = GetType(frmLoading).Assembly.GetType("VallaFen.My.MySettings").GetProperty("Default").GetValue(Nothing)
-        settings._tempDB = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Path.Combine(Path.GetTempPath(), "vallafen-test-" & Guid.NewGuid().ToString("N") & ".accdb")
+        Settings._tempDB = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Path.Combine(Path.GetTempPath(), "vallafen-test-" & Guid.NewGuid().ToString("N") & ".accdb")
         FenririoSchooTime.fappuserid = "Admin"
         FenririoSchooTime.parent_No = ""
         Dim form As New frmRptPara
@@ -43,9 +42,16 @@ Public Class ReportsTests
                                     End Sub)
     End Sub
 
+    ''' <summary>My.Settings, which the program keeps to itself.</summary>
+    Private ReadOnly Property Settings As Object
+        Get
+            Return GetType(frmLoading).Assembly.GetType("VallaFen.My.MySettings").GetProperty("Default").GetValue(Nothing)
+        End Get
+    End Property
+
     Private ReadOnly Property TempDB As String
         Get
-            Return GetType(frmLoading).Assembly.GetType("VallaFen.My.MySettings").GetProperty("Default").GetValue(Nothing)._tempDB
+            Return Settings._tempDB
         End Get
     End Property
 
@@ -112,7 +118,7 @@ Public Class ReportsTests
         Field(Of RadioButton)(form, "rdEmployees").Checked = True
         Run(form)
         Assert.Null(shownReport)
-        Assert.Contains(TestDatabase.Messages, Function(m) m.Contains("no data to prepare for the List of Employee report"))
+        Assert.Contains(TestDatabase.Messages, Function(m) m.Contains("no data to prepare for List of Employee"))
     End Sub
 
 End Class
