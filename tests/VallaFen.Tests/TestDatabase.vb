@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Reflection
 Imports System.Windows.Forms
 
-' The tests share the program's globals (appServer, the signed-in user), so they run one at a time.
+' The program keeps its database and user in globals, so tests run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
