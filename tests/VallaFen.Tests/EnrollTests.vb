@@ -74,12 +74,25 @@ Public Class EnrollTests
     End Sub
 
     <Fact>
-    Public Sub ImportingAsksFirstForTheTermToEnrolInto()
+    Public Sub AStudentOfAPreviousTermIsEnrolledByImportingIt()
         UseSchoolWithTwoStudents()
+        Execute("INSERT INTO tbTerm(fTermCode, fTermName, fTerm) VALUES(?, ?, ?)", "T0", "T0_Three_C0_Kindergarten Two (KG 2)_2018-2019", "Three")
+        Execute("INSERT INTO tbEnrolledStudent(fStudentNo, fStudentName, fTermCode) VALUES(?, ?, ?)", "S3", "Yaw Asante", "T0")
+        Dim chooseT0 As Action(Of Form) = Sub(lookup)
+                                                 Field(Of TextBox)(lookup, "txtSearch").Text = "T0"
+                                                 Field(Of Button)(lookup, "cmdOk").PerformClick()
+                                             End Sub
         Dim form As New frmEnrollStudent
         Raise(form, "frmEnrollStudent_Load")
-        Raise(form, "cmdLookupTermCodeImport_Click")
+        Raise(form, "cmdLookupTermCodeImport_Click", chooseT0)
         Assert.Contains("Please select the term you want to enrol students in.", Messages.Single())
+
+        Field(Of ComboBox)(form, "cmbTermCode").Text = "T1"
+        Raise(form, "cmdLookupTermCodeImport_Click", chooseT0)
+        Assert.Equal({"S3"}, Field(Of ListBox)(form, "listboxID").Items.Cast(Of String)())
+        EnrollAllListed(form)
+
+        Assert.Equal({"S3"}, Enrolled(OpenTerm()))
     End Sub
 
 End Class
