@@ -13,7 +13,7 @@ Partial Public Class frmAdministration
     ''' <summary>
     ''' This procedure handles the initial loading of this form.
     ''' </summary>
-    Private Sub frmAdministration_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmAdministration_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The monitor update below opens v11Connection, so the server string must be set before
         ' LogUserFormInMonitor runs.
         v11Connection.ConnectionString = appServer
@@ -39,6 +39,39 @@ Partial Public Class frmAdministration
         LoadSubject()
         LogUserFormInMonitor()
         txtSchoolName.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' The record type in use follows the tab shown, so create and update work on its table.
+    ''' </summary>
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
+        If TabControl1.SelectedTab Is tabClass Then
+            adminType = "Class"
+            tabTable = "tbClass"
+            tabID = "fClassCode"
+            tabName = "fClassName"
+            tabIDTextBox = txtClassCode
+            tabNameTextBox = txtClassName
+        ElseIf TabControl1.SelectedTab Is tabTerm Then
+            adminType = "Term"
+            tabTable = "tbTerm"
+            tabID = "fTermCode"
+            tabName = "fTermName"
+            tabIDTextBox = txtTermCode
+            tabNameTextBox = txtTermName
+            GET_CLASSCODE()
+        Else
+            adminType = "School"
+            tabTable = "tbSchool"
+            tabID = "fSchoolNumber"
+            tabName = "fSchoolName"
+            tabIDTextBox = txtSchoolCode
+            tabNameTextBox = txtSchoolName
+        End If
+        Text = "Administration [ " & adminType & " ]"
+        ' Back and Next page through the terms of the last term lookup.
+        cmdBack.Visible = False
+        cmdNext.Visible = False
     End Sub
 #End Region
 
@@ -184,6 +217,76 @@ Partial Public Class frmAdministration
         Catch myerror As Exception
             ' Any failure, such as a missing table, is shown and not rethrown. The caller carries
             ' on with whatever items were already added.
+            MsgBox(myerror.Message)
+        End Try
+    End Sub
+
+    Private Sub GET_SCHOOLTYPE()
+        LoadOption_Table = "tbSchoolType"
+        LoadOption_Field = cmbSchoolType
+        LoadOptions()
+    End Sub
+
+    Private Sub GET_BOARDTYPE()
+        LoadOption_Table = "tbBoardType"
+        LoadOption_Field = cmbBoardType
+        LoadOptions()
+    End Sub
+
+    Private Sub GET_FLOORTYPE()
+        LoadOption_Table = "tbFloorType"
+        LoadOption_Field = cmbFloorType
+        LoadOptions()
+    End Sub
+
+    Private Sub GET_MARKERTYPE()
+        LoadOption_Table = "tbMarkerType"
+        LoadOption_Field = cmbMarkerType
+        LoadOptions()
+    End Sub
+
+    Private Sub GET_WALLCOLOUR()
+        LoadOption_Table = "tbWallColour"
+        LoadOption_Field = cmbWallColour
+        LoadOptions()
+    End Sub
+
+    ''' <summary>Fills cmbClass, and through LoadOptions the promotion and demotion lists.</summary>
+    Private Sub GET_CLASSNAME()
+        LoadOption_Table = "tbClassName"
+        LoadOption_Field = cmbClass
+        LoadOptions()
+    End Sub
+
+    ''' <summary>Fills the term's class list with the codes of tbClass.</summary>
+    Private Sub GET_CLASSCODE()
+        Try
+            v11DataSet.Reset()
+            v11DataAdapter.SelectCommand.CommandText = "SELECT fClassCode FROM tbClass"
+            v11DataAdapter.Fill(v11DataSet)
+            cmbClassCode.Items.Clear()
+            For Each row As DataRow In v11DataSet.Tables(0).Rows
+                cmbClassCode.Items.Add(Convert.ToString(row.Item(0)))
+            Next
+        Catch myerror As Exception
+            MsgBox(myerror.Message)
+        End Try
+    End Sub
+
+    ''' <summary>Fills the twelve subject lists with the subject codes of tbSubject.</summary>
+    Private Sub LoadSubject()
+        Try
+            v11DataSet.Reset()
+            v11DataAdapter.SelectCommand.CommandText = "SELECT fNo FROM tbSubject"
+            v11DataAdapter.Fill(v11DataSet)
+            For Each subject As ComboBox In New ComboBox() {cmbS1, cmbS2, cmbS3, cmbS4, cmbS5, cmbS6, cmbS7, cmbS8, cmbS9, cmbS10, cmbS11, cmbS12}
+                subject.Items.Clear()
+                subject.Items.Add("")
+                For Each row As DataRow In v11DataSet.Tables(0).Rows
+                    subject.Items.Add(Convert.ToString(row.Item(0)))
+                Next
+            Next
+        Catch myerror As Exception
             MsgBox(myerror.Message)
         End Try
     End Sub

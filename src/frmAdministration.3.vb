@@ -2,7 +2,7 @@ Imports CrystalDecisions.CrystalReports.Engine
 Partial Public Class frmAdministration
     Inherits System.Windows.Forms.Form
 
-    Private Sub cmdUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUpdate.Click
 
         Call GetUserPriv()
         locks = 0
@@ -241,4 +241,99 @@ Partial Public Class frmAdministration
         v11Connection.Close()
 
     End Sub
+
+    Private Sub cmdLpTermDays_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLpTermDays.Click
+        Call GetNoTermDays()
+    End Sub
+
+    ''' <summary>Fills the term's dates from a term-dates record (tbTermDates).</summary>
+    Private Sub cmdSelectTermDates_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSelectTermDates.Click
+        lov_add = False
+        lov_type = "Term Dates"
+        lov_Table = "tbTermDates"
+        Dim lovForm As New me_LOV
+        If lovForm.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Try
+            v11DataSet.Reset()
+            v11DataAdapter.SelectCommand.CommandText = "SELECT * FROM tbTermDates WHERE fNo = ?"
+            v11DataAdapter.SelectCommand.Parameters.Clear()
+            v11DataAdapter.SelectCommand.Parameters.AddWithValue("@fNo", Val(lov_ID))
+            v11DataAdapter.Fill(v11DataSet)
+            v11DataAdapter.SelectCommand.Parameters.Clear()
+            Dim dt As DataTable = v11DataSet.Tables(0)
+            If dt.Rows.Count = 1 Then
+                Dim row As DataRow = dt.Rows(0)
+                ShowItem(cmbTerm, row("fTerm"))
+                dateTermStart.Value = Convert.ToDateTime(row("fTermStart"))
+                dateTermEnd.Value = Convert.ToDateTime(row("fTermEnd"))
+                ShowItem(cmbTermDays, row("fTermDays"))
+                dateMidTermStart.Value = Convert.ToDateTime(row("fMidTermStart"))
+                ShowItem(cmbMidTermDays, row("fMidTermDays"))
+                ShowItem(cmbHolidays, row("fHolidays"))
+                ShowItem(cmbNoWeeks, row("fNumberOfWeeks"))
+                dateNextTerm.Value = Convert.ToDateTime(row("fNextTermBegins"))
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Term Dates")
+        End Try
+    End Sub
+
+    ''' <summary>Shows a stored value in a list, adding it when the list does not hold it.</summary>
+    Private Sub ShowItem(ByVal list As ComboBox, ByVal value As Object)
+        Dim text As String = Convert.ToString(value)
+        If list.Items.Contains(text) = False Then list.Items.Add(text)
+        list.Text = text
+    End Sub
+
+    Private Sub cmdSavePicture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSavePicture.Click
+        GetPicture(picSchoolCrest, "Select the school crest")
+    End Sub
+
+    Private Sub cmdGetClassPicture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGetClassPicture.Click
+        GetPicture(picClass, "Select the class picture")
+    End Sub
+
+    ''' <summary>Shows a picked image; Create or Update stores it.</summary>
+    Private Sub GetPicture(ByVal picture As PictureBox, ByVal title As String)
+        OpenPictureDialog.FileName = ""
+        OpenPictureDialog.Title = title
+        OpenPictureDialog.Filter = "Image file (*.jpg, *.bmp, *.png) | *.jpg; *.bmp; *.png| All files (*.*) | *.*"
+        If OpenPictureDialog.ShowDialog() <> DialogResult.Cancel Then
+            picture.Image = System.Drawing.Image.FromFile(OpenPictureDialog.FileName)
+        End If
+    End Sub
+
+    ''' <summary>Stores the crest shown as image bytes in tbSchool.fSchoolCrestImagePath.</summary>
+    Private Sub SaveSchoolCrest()
+        SavePicture(picSchoolCrest, "UPDATE tbSchool SET fSchoolCrestImagePath = ? WHERE fSchoolNumber = ?", Trim(txtSchoolCode.Text))
+    End Sub
+
+    ''' <summary>Stores the class picture shown as image bytes in tbClass.fClassPicture.</summary>
+    Private Sub SaveClassPicture()
+        SavePicture(picClass, "UPDATE tbClass SET fClassPicture = ? WHERE fClassCode = ?", Trim(txtClassCode.Text))
+    End Sub
+
+    Private Sub SavePicture(ByVal picture As PictureBox, ByVal sql As String, ByVal id As String)
+        If picture.Image Is Nothing Then Exit Sub
+        Try
+            Dim ms As New System.IO.MemoryStream
+            picture.Image.Save(ms, picture.Image.RawFormat)
+            Dim cmdx As New OleDb.OleDbCommand(sql, v11Connection)
+            cmdx.Parameters.Add("?", OleDb.OleDbType.Binary).Value = ms.ToArray()
+            cmdx.Parameters.AddWithValue("?", id)
+            v11Connection.Open()
+            cmdx.ExecuteNonQuery()
+            v11Connection.Close()
+        Catch ex As Exception
+            If v11Connection.State = ConnectionState.Open Then v11Connection.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Save Picture")
+        End Try
+    End Sub
+
+    ''' <summary>Reads stored image bytes, or Nothing.</summary>
+    Private Function StoredPicture(ByVal value As Object) As Image
+        If IsDBNull(value) Then Return Nothing
+        Return Image.FromStream(New System.IO.MemoryStream(CType(value, Byte())))
+    End Function
+
 End Class

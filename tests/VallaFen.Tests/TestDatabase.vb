@@ -2,6 +2,9 @@ Imports System.IO
 Imports System.Reflection
 Imports System.Windows.Forms
 
+' The program keeps its database and user in globals, so tests run one at a time.
+<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Points the program at a new database file of the test's own, made from the shipped schema, and
 ''' calls a form's own handlers the way its controls would, answering the dialogs they open.
