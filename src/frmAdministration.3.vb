@@ -254,13 +254,12 @@ Partial Public Class frmAdministration
         Dim lovForm As New me_LOV
         If lovForm.ShowDialog() <> DialogResult.OK Then Exit Sub
         Try
-            v11DataSet.Reset()
+            Dim dt As New DataTable
             v11DataAdapter.SelectCommand.CommandText = "SELECT * FROM tbTermDates WHERE fNo = ?"
             v11DataAdapter.SelectCommand.Parameters.Clear()
             v11DataAdapter.SelectCommand.Parameters.AddWithValue("@fNo", Val(lov_ID))
-            v11DataAdapter.Fill(v11DataSet)
+            v11DataAdapter.Fill(dt)
             v11DataAdapter.SelectCommand.Parameters.Clear()
-            Dim dt As DataTable = v11DataSet.Tables(0)
             If dt.Rows.Count = 1 Then
                 Dim row As DataRow = dt.Rows(0)
                 ShowItem(cmbTerm, row("fTerm"))

@@ -235,10 +235,6 @@ Partial Public Class frmAdministration
         LookupOption(cmbWallColour, "Wall Colour", "tbWallColour")
     End Sub
 
-    Private Sub cmdLookupClassName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLookupClassName.Click
-        LookupOption(cmbClass, "Class Name", "tbClassName")
-    End Sub
-
     ''' <summary>Puts the name chosen (or added) in an option table into its list.</summary>
     Private Sub LookupOption(ByVal list As ComboBox, ByVal type As String, ByVal table As String)
         lov_add = True
@@ -286,7 +282,7 @@ Partial Public Class frmAdministration
         Next
     End Sub
 
-    Private Sub cmdLookupClassCode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLookupClassCode.Click
+    Private Sub cmdLookupClassCode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLookupClassCode.Click, cmdLookupClassName.Click
         If LookupClass() Then FindClass(lov_ID)
     End Sub
 
@@ -339,13 +335,12 @@ Partial Public Class frmAdministration
 
     Private Sub FindClass(ByVal code As String)
         Try
-            v11DataSet.Reset()
+            Dim dt As New DataTable
             v11DataAdapter.SelectCommand.CommandText = "SELECT * FROM tbClass WHERE fClassCode = ?"
             v11DataAdapter.SelectCommand.Parameters.Clear()
             v11DataAdapter.SelectCommand.Parameters.AddWithValue("@fClassCode", code)
-            v11DataAdapter.Fill(v11DataSet)
+            v11DataAdapter.Fill(dt)
             v11DataAdapter.SelectCommand.Parameters.Clear()
-            Dim dt As DataTable = v11DataSet.Tables(0)
             If dt.Rows.Count <> 1 Then
                 MsgBox("There is no Class with ID: " & code & ".", MsgBoxStyle.Exclamation, "Class")
                 Exit Sub
@@ -384,16 +379,8 @@ Partial Public Class frmAdministration
         End Try
     End Sub
 
-    Private Sub cmdLookupTermCode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLookupTermCode.Click
-        LookupTerm()
-    End Sub
-
-    Private Sub cmdLookupTermName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLookupTermName.Click
-        LookupTerm()
-    End Sub
-
     ''' <summary>Shows a chosen term; Back and Next then page through the terms that matched.</summary>
-    Private Sub LookupTerm()
+    Private Sub cmdLookupTermCode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLookupTermCode.Click, cmdLookupTermName.Click
         cmdBack.Visible = False
         cmdNext.Visible = False
         _recNo = 0
@@ -424,13 +411,12 @@ Partial Public Class frmAdministration
 
     Private Sub FindTerm(ByVal code As String)
         Try
-            v11DataSet.Reset()
+            Dim dt As New DataTable
             v11DataAdapter.SelectCommand.CommandText = "SELECT * FROM tbTerm WHERE fTermCode = ?"
             v11DataAdapter.SelectCommand.Parameters.Clear()
             v11DataAdapter.SelectCommand.Parameters.AddWithValue("@fTermCode", code)
-            v11DataAdapter.Fill(v11DataSet)
+            v11DataAdapter.Fill(dt)
             v11DataAdapter.SelectCommand.Parameters.Clear()
-            Dim dt As DataTable = v11DataSet.Tables(0)
             If dt.Rows.Count <> 1 Then
                 MsgBox("There is no Term with ID: " & code & ".", MsgBoxStyle.Exclamation, "Term")
                 Exit Sub
