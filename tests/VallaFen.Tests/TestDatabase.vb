@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 
 ' The program keeps its database and user in globals, so tests run one at a time.
-<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
 ''' Points the program at a new database file of the test's own, made from the shipped schema, and
