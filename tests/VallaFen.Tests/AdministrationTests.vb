@@ -55,6 +55,22 @@ Public Class AdministrationTests
     End Sub
 
     <Fact>
+    Public Sub TheCrestShownIsStoredAsImageBytes()
+        TestDatabase.UseNewDatabase()
+        Dim file As String = IO.Path.GetTempFileName() & ".png"
+        Using crest As New Drawing.Bitmap(8, 8)
+            crest.Save(file, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Dim form As frmAdministration = OpenForm("Admin", 0)
+        Field(Of TextBox)(form, "txtSchoolName").Text = "Hill School"
+        Field(Of PictureBox)(form, "picSchoolCrest").Image = Drawing.Image.FromFile(file)
+        Raise(form, "cmdSave_Click")
+        Dim stored As Byte() = CType(Scalar("SELECT fSchoolCrestImagePath FROM tbSchool WHERE fSchoolNumber = ?", "SC1"), Byte())
+        Assert.Equal(8, Drawing.Image.FromStream(New IO.MemoryStream(stored)).Width)
+        form.Close()
+    End Sub
+
+    <Fact>
     Public Sub AUserWithoutTheRightCannotCreateAClass()
         TestDatabase.UseNewDatabase()
         Scalar("INSERT INTO tbApplicationUserGroups (fusergroup, f_manage_school, f_manage_class, f_manage_term) VALUES (?, ?, ?, ?)", "Clerks", "Yes", "No", "Yes")
