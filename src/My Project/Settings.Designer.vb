@@ -37,6 +37,39 @@ Namespace My
                 Me("_tempDB") = value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("localhost")> _
+        Public Property _smtpHost() As String
+            Get
+                Return CType(Me("_smtpHost"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("_smtpHost") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("25")> _
+        Public Property _smtpPort() As Integer
+            Get
+                Return CType(Me("_smtpPort"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("_smtpPort") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("vallafen@localhost")> _
+        Public Property _smtpSender() As String
+            Get
+                Return CType(Me("_smtpSender"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("_smtpSender") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
