@@ -16,7 +16,7 @@ Partial Public Class frmEmployee
         Next
     End Sub
 
-    Private Sub cmdUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUpdate.Click
         ' Privileges are reloaded from the database before f_users is checked, so group changes
         ' take effect without logging in again. The activity is logged even when the check below
         ' refuses the update.
@@ -268,7 +268,7 @@ Partial Public Class frmEmployee
         End If
     End Sub
 
-    Private Sub cmdLogin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdLogin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLogin.Click
         GetUserPriv()
         LogUserActivityInMonitor("Querying application users on employee form")
         lov_add = False
@@ -284,7 +284,7 @@ Partial Public Class frmEmployee
         txtEmpName.Text = lov_Name
     End Sub
 
-    Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
         Try
             ' Browsing checks f_acct_manage as last loaded by GetUserPriv. It is not reloaded
             ' here.
@@ -309,7 +309,7 @@ Partial Public Class frmEmployee
         End Try
     End Sub
 
-    Private Sub cmdBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBack.Click
         Try
             If f_acct_manage <> "Yes" Then
                 MsgBox("You have no privilege to do this task. Contact the administrator for help.", MsgBoxStyle.Exclamation, "Not allowed")
@@ -340,7 +340,7 @@ Partial Public Class frmEmployee
         cmb_Principal.Text = ""
     End Sub
 
-    Private Sub cmdEmpID_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdEmpID_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEmpID.Click
         ClearSalItem()
 
         myBasicSalary = 0
@@ -374,6 +374,87 @@ Partial Public Class frmEmployee
             cmdBack.Visible = False
             txtEmpID.Text = lov_ID
         End If
+    End Sub
+
+    Private Sub frmEmployee_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        v11Connection.ConnectionString = appServer
+        myConnection.ConnectionString = appServer
+        _Connection.ConnectionString = appServer
+        lblCur.Text = ""
+        lblByUser.Text = ""
+    End Sub
+
+    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the tbemployee row with this employee ID, photo included. With no such row the
+    ''' fields keep what they show.
+    ''' </summary>
+    Private Sub FIND_EMPLOYEE(ByVal empID As String)
+        Try
+            v11DataSet.Reset()
+            v11DataAdapter.SelectCommand.CommandText = "SELECT * FROM tbemployee WHERE fEmpID =?"
+            SetCommandParameters(v11DataAdapter.SelectCommand, Trim(empID))
+            v11DataAdapter.Fill(v11DataSet)
+            Dim v11DataTable As DataTable = v11DataSet.Tables(0)
+            If v11DataTable.Rows.Count = 0 Then Exit Sub
+            Dim row As DataRow = v11DataTable.Rows(0)
+
+            txtEmpID.Text = Convert.ToString(row("fEmpID"))
+            txtEmpName.Text = Convert.ToString(row("fName"))
+            txtLogin.Text = Convert.ToString(row("fLoginID"))
+            chkLocked.Checked = (Convert.ToString(row("fLocked")) = "Yes")
+            txtBasicSalary.Text = Convert.ToString(row("fBasicSalary"))
+            txtTotalDeductions.Text = Convert.ToString(row("fTotalDeductions"))
+            txtTotalAllowances.Text = Convert.ToString(row("fTotalAllowances"))
+            txtNetSalary.Text = Convert.ToString(row("fNetSalary"))
+            txtSsnitNo.Text = Convert.ToString(row("fSSNIT"))
+            txtHouseNo.Text = Convert.ToString(row("fHouseNo"))
+            txtContact.Text = Convert.ToString(row("fContact"))
+            txtEmail.Text = Convert.ToString(row("fEmail"))
+            txtResidentialAddress.Text = Convert.ToString(row("fResidentialAddress"))
+            txtPermanentAddress.Text = Convert.ToString(row("fPermanentAddress"))
+            txtRemarks.Text = Convert.ToString(row("fRemarks"))
+            txtMotherID.Text = Convert.ToString(row("fMother"))
+            txtFatherID.Text = Convert.ToString(row("fFather"))
+            lblByUser.Text = Convert.ToString(row("fUserID"))
+            ShowOption(cmbGender, row("fGender"))
+            ShowOption(cmbSuburb, row("fSuburb"))
+            ShowOption(cmbMaritalStatus, row("fMaritalStatus"))
+            ShowOption(cmbReligion, row("fReligion"))
+            ShowOption(cmbEduLevel, row("fEduLevel"))
+            ShowOption(cmbQInstitution, row("fQualificationSch"))
+            ShowOption(cmbInterest, row("fSubjectArea"))
+            ShowOption(cmbHealthStatus, row("fHealthStatus"))
+            ShowOption(cmbBloodGroup, row("fBloodGroup"))
+            ShowOption(cmbSickler, row("fSickler"))
+            ShowOption(cmbAllergies, row("fAllergies"))
+            ShowOption(cmbSpecialDiet, row("fSpecialDiet"))
+            ShowOption(cmbNationality, row("fNationality"))
+            ShowOption(cmbRegion, row("fRegion"))
+            ShowOption(cmbDistrict, row("fDistrict"))
+            ShowOption(cmbCityTown, row("fCityTown"))
+            ShowOption(cmbEmpType, row("fEmpType"))
+            If Not IsDBNull(row("fDOB")) Then dateDOB.Value = CDate(row("fDOB"))
+            If Not IsDBNull(row("fDateEmployed")) Then dateEmp.Value = CDate(row("fDateEmployed"))
+            If Not IsDBNull(row("fDateLeft")) Then dateLeave.Value = CDate(row("fDateLeft"))
+
+            ' No photo clears the box, so an update never saves the last employee's photo here.
+            picEmployee.Image = Nothing
+            If Not IsDBNull(row("fPicture")) Then
+                picEmployee.Image = Image.FromStream(New MemoryStream(CType(row("fPicture"), Byte())))
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Find Employee")
+        End Try
+    End Sub
+
+    ''' <summary>A drop-down list shows only its items, so a stored value missing from it is added first.</summary>
+    Private Sub ShowOption(ByVal cmb As ComboBox, ByVal value As Object)
+        If Not cmb.Items.Contains(Convert.ToString(value)) Then cmb.Items.Add(Convert.ToString(value))
+        cmb.Text = Convert.ToString(value)
     End Sub
 
 End Class

@@ -157,4 +157,19 @@ Partial Public Class frmTransaction
         ' controls.
         MyBase.Dispose(disposing)
     End Sub
+
+    Private Sub frmTransaction_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        v11Connection.ConnectionString = appServer
+        myConnection.ConnectionString = appServer
+        _Connection.ConnectionString = appServer
+        txtUserID.Text = fappuserid
+        dateCreated.Value = GetCurrentServerDateTime().Value
+        timeCreated.Value = GetCurrentServerDateTime().Value
+        cmbBaseAccount.SelectedIndex = 0
+        cmbAccountWeight.SelectedIndex = 0
+    End Sub
+
+    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
+        Me.Close()
+    End Sub
 End Class
