@@ -437,9 +437,10 @@ Partial Public Class frmEmployee
             ShowOption(cmbDistrict, row("fDistrict"))
             ShowOption(cmbCityTown, row("fCityTown"))
             ShowOption(cmbEmpType, row("fEmpType"))
-            If Not IsDBNull(row("fDOB")) Then dateDOB.Value = CDate(row("fDOB"))
-            If Not IsDBNull(row("fDateEmployed")) Then dateEmp.Value = CDate(row("fDateEmployed"))
-            If Not IsDBNull(row("fDateLeft")) Then dateLeave.Value = CDate(row("fDateLeft"))
+            ' A date not given shows today, as the form starts, not the last employee's date.
+            dateDOB.Value = If(IsDBNull(row("fDOB")), Now, CDate(row("fDOB")))
+            dateEmp.Value = If(IsDBNull(row("fDateEmployed")), Now, CDate(row("fDateEmployed")))
+            dateLeave.Value = If(IsDBNull(row("fDateLeft")), Now, CDate(row("fDateLeft")))
 
             ' No photo clears the box, so an update never saves the last employee's photo here.
             picEmployee.Image = Nothing
