@@ -12,7 +12,7 @@ Partial Public Class frmOptions
     ''' record by its key and fills the matching panel. Any failure is shown in a message box rather
     ''' than raised.
     ''' </summary>
-    Private Sub cmdFind_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cmdFind_Click(sender As System.Object, e As System.EventArgs) Handles cmdFind.Click
         'initialize
         locks = 0 : lock = False
 
@@ -41,7 +41,7 @@ Partial Public Class frmOptions
                     MsgBox("You have no privilege to do this task. Contact the administrator for help.", MsgBoxStyle.Exclamation, "Not allowed")
                     Exit Sub
                 End If
-            ElseIf cmbSelectOption.Text = "Grading Scheme" Then
+            ElseIf cmbSelectOption.Text = "Grade Scheme" Then
                 If f_Grading <> "Yes" Then
                     MsgBox("You have no privilege to do this task. Contact the administrator for help.", MsgBoxStyle.Exclamation, "Not allowed")
                     Exit Sub
@@ -63,7 +63,7 @@ Partial Public Class frmOptions
                     MsgBox("You have no privilege to do this task. Contact the administrator for help.", MsgBoxStyle.Exclamation, "Not allowed")
                     Exit Sub
                 End If
-            ElseIf cmbSelectOption.Text = "Grading Scheme" Then
+            ElseIf cmbSelectOption.Text = "Grade Scheme" Then
                 If f_Grading <> "Yes" Then
                     MsgBox("You have no privilege to do this task. Contact the administrator for help.", MsgBoxStyle.Exclamation, "Not allowed")
                     Exit Sub

@@ -26,14 +26,14 @@ Partial Public Class frmOptions
         Dim v11Table As DataTable
 
         Try
-            ' Only Aggregate Scheme, Grading Scheme and Subject have their own flags. Every other
+            ' Only Aggregate Scheme, Grade Scheme and Subject have their own flags. Every other
             ' option, including an empty selection, needs f_gen_option.
             If cmbSelectOption.Text = "Aggregate Scheme" Then
                 If f_aggregate <> "Yes" Then
                     MsgBox("You have no privilege to do this task. Contact the administrator for help.", MsgBoxStyle.Exclamation, "Not allowed")
                     Exit Sub
                 End If
-            ElseIf cmbSelectOption.Text = "Grading Scheme" Then
+            ElseIf cmbSelectOption.Text = "Grade Scheme" Then
                 If f_grading <> "Yes" Then
                     MsgBox("You have no privilege to do this task. Contact the administrator for help.", MsgBoxStyle.Exclamation, "Not allowed")
                     Exit Sub
@@ -439,8 +439,8 @@ Partial Public Class frmOptions
                 v11DataAdapter.InsertCommand.Parameters.AddWithValue("factivity", message)
                 ' ftime and fdate come from separate server calls. ftime is the short time text
                 ' and fdate is the date part only, as text.
-                v11DataAdapter.InsertCommand.Parameters.AddWithValue("ftime", GetCurrentServerDateTime.ToShortTimeString)
-                v11DataAdapter.InsertCommand.Parameters.AddWithValue("fdate", CStr(GetCurrentServerDateTime.Date))
+                v11DataAdapter.InsertCommand.Parameters.AddWithValue("ftime", GetCurrentServerDateTime.Value.ToShortTimeString)
+                v11DataAdapter.InsertCommand.Parameters.AddWithValue("fdate", CStr(GetCurrentServerDateTime.Value.Date))
                 v11Connection.Open()
                 v11DataAdapter.InsertCommand.ExecuteNonQuery()
                 v11Connection.Close()

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmOptions
     Inherits System.Windows.Forms.Form
 
@@ -1885,4 +1886,154 @@ Partial Class frmOptions
         Me.ResumeLayout(False)
 
     End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents v11DataAdapter As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents v11Command As System.Data.OleDb.OleDbCommand
+    Friend WithEvents v11Connection As System.Data.OleDb.OleDbConnection
+    Friend WithEvents v11DataSet As System.Data.DataSet
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents groupMore As System.Windows.Forms.GroupBox
+    Friend WithEvents pixMore As System.Windows.Forms.Panel
+    Friend WithEvents grpTermDates As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents dateNextTerm As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents dateMidTermStart As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents cmbNoWeeks As System.Windows.Forms.ComboBox
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents cmbHolidays As System.Windows.Forms.ComboBox
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents cmbMidTermDays As System.Windows.Forms.ComboBox
+    Friend WithEvents dateTermEnd As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dateTermStart As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents cmdLpVerify As System.Windows.Forms.Button
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents cmbTermDays As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents cmbAcademicYear As System.Windows.Forms.ComboBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents cmbTerm As System.Windows.Forms.ComboBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents txtTermDatesID As System.Windows.Forms.TextBox
+    Friend WithEvents cmdLp As System.Windows.Forms.Button
+    Friend WithEvents GroupBoxN As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdChooseFromList As System.Windows.Forms.Button
+    Friend WithEvents chkCustomNotice As System.Windows.Forms.CheckBox
+    Friend WithEvents cmdHelp As System.Windows.Forms.Button
+    Friend WithEvents lblBodyC As System.Windows.Forms.Label
+    Friend WithEvents lblHeadingC As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents txtAN_Note As System.Windows.Forms.TextBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents txtAN_ID As System.Windows.Forms.TextBox
+    Friend WithEvents lblBody As System.Windows.Forms.Label
+    Friend WithEvents lblHeading As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents cmdLU As System.Windows.Forms.Button
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txtAN_Body As System.Windows.Forms.TextBox
+    Friend WithEvents txtAN_Heading As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBoxU As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents TimeC As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dateC As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txtU As System.Windows.Forms.TextBox
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents lbID As System.Windows.Forms.ListBox
+    Friend WithEvents lbMembers As System.Windows.Forms.ListBox
+    Friend WithEvents cmdMembers As System.Windows.Forms.Button
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents txtEmail As System.Windows.Forms.TextBox
+    Friend WithEvents txtPostal As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents cmdLookupMaritalStatus As System.Windows.Forms.Button
+    Friend WithEvents txtResidential As System.Windows.Forms.TextBox
+    Friend WithEvents cmdLookupBusiness As System.Windows.Forms.Button
+    Friend WithEvents cmdLookupProfession As System.Windows.Forms.Button
+    Friend WithEvents cmbBusiness As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbProfession As System.Windows.Forms.ComboBox
+    Friend WithEvents txtContact As System.Windows.Forms.TextBox
+    Friend WithEvents txtPlaceBusiness As System.Windows.Forms.TextBox
+    Friend WithEvents txtPlaceWork As System.Windows.Forms.TextBox
+    Friend WithEvents cmbMaritalStatus As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbGender As System.Windows.Forms.ComboBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents cmdParent As System.Windows.Forms.Button
+    Friend WithEvents OptionDetails As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdOptionLookup As System.Windows.Forms.Button
+    Friend WithEvents txtLabelB As System.Windows.Forms.TextBox
+    Friend WithEvents cmdOpenBig As System.Windows.Forms.Button
+    Friend WithEvents cmbAY As System.Windows.Forms.ComboBox
+    Friend WithEvents lblEx1 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents txtLabelA As System.Windows.Forms.TextBox
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents lblEx2 As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents lblEx3 As System.Windows.Forms.Label
+    Friend WithEvents TimeCreated As System.Windows.Forms.DateTimePicker
+    Friend WithEvents numRateB As System.Windows.Forms.NumericUpDown
+    Friend WithEvents dateCreated As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lblEx4 As System.Windows.Forms.Label
+    Friend WithEvents txtUserID As System.Windows.Forms.TextBox
+    Friend WithEvents lblEx5 As System.Windows.Forms.Label
+    Friend WithEvents cmdOptionInfo As System.Windows.Forms.Button
+    Friend WithEvents numRateA As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lblAggregateScore As System.Windows.Forms.Label
+    Friend WithEvents lbl2 As System.Windows.Forms.Label
+    Friend WithEvents cmbAggregate As System.Windows.Forms.ComboBox
+    Friend WithEvents txtMax As System.Windows.Forms.TextBox
+    Friend WithEvents txtMin As System.Windows.Forms.TextBox
+    Friend WithEvents lblMax As System.Windows.Forms.Label
+    Friend WithEvents lblMin As System.Windows.Forms.Label
+    Friend WithEvents txtNote As System.Windows.Forms.TextBox
+    Friend WithEvents txtName As System.Windows.Forms.TextBox
+    Friend WithEvents txtIDNo As System.Windows.Forms.TextBox
+    Friend WithEvents lblName As System.Windows.Forms.Label
+    Friend WithEvents lbl1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents cmdSelectOption As System.Windows.Forms.Button
+    Friend WithEvents cmdNew As System.Windows.Forms.Button
+    Friend WithEvents cmbSelectOption As System.Windows.Forms.ComboBox
+    Friend WithEvents cmdSave As System.Windows.Forms.Button
+    Friend WithEvents cmdUpdate As System.Windows.Forms.Button
+    Friend WithEvents cmdFind As System.Windows.Forms.Button
+    Friend WithEvents cmdDelete As System.Windows.Forms.Button
+    Friend WithEvents cmdClose As System.Windows.Forms.Button
+    Friend WithEvents cmdRefreshInfo As System.Windows.Forms.Button
+    Friend WithEvents mytooltip As System.Windows.Forms.ToolTip
 End Class

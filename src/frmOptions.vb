@@ -9,7 +9,7 @@ Partial Public Class frmOptions
     ''' fLoggingStatus is "Yes", writes a tbLog entry. Every failed check shows a message, focuses
     ''' the field and leaves without saving.
     ''' </summary>
-    Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
 
         ' Runs before the checks below that compare the f_ privilege values with "Yes".
         GetUserPriv()
@@ -27,7 +27,7 @@ Partial Public Class frmOptions
                 If f_aggregate <> "Yes" Then
                     MsgBox("You have no privilege to do this task. Contact the administrator for help.", MsgBoxStyle.Exclamation, "Not allowed") : Exit Sub
                 End If
-            ElseIf cmbSelectOption.Text = "Grading Scheme" Then
+            ElseIf cmbSelectOption.Text = "Grade Scheme" Then
                 If f_grading <> "Yes" Then
                     MsgBox("You have no privilege to do this task. Contact the administrator for help.", MsgBoxStyle.Exclamation, "Not allowed") : Exit Sub
                 End If
@@ -469,8 +469,8 @@ jump_section:
                     ' the general log write and the focus on txtName below are not reached for it.
                     SetCommandValues(v11DataAdapter.InsertCommand, fappuserid, Trim(cmbAY.Text), _
                                      aa, _
-                                     GetCurrentServerDateTime.ToShortTimeString, _
-                                     CStr(GetCurrentServerDateTime.Date))
+                                     GetCurrentServerDateTime.Value.ToShortTimeString, _
+                                     CStr(GetCurrentServerDateTime.Value.Date))
                     v11Connection.Open()
                     v11DataAdapter.InsertCommand.ExecuteNonQuery()
                     v11Connection.Close()
@@ -494,8 +494,8 @@ jump_section:
                                                            "VALUES(? , ? , ? , ? , ?)"
                 SetCommandValues(v11DataAdapter.InsertCommand, fappuserid, Trim(txtIDNo.Text), _
                                  datarecord, _
-                                 GetCurrentServerDateTime.ToShortTimeString, _
-                                 CStr(GetCurrentServerDateTime.Date))
+                                 GetCurrentServerDateTime.Value.ToShortTimeString, _
+                                 CStr(GetCurrentServerDateTime.Value.Date))
                 v11Connection.Open()
                 v11DataAdapter.InsertCommand.ExecuteNonQuery()
                 v11Connection.Close()
@@ -528,6 +528,112 @@ jump_section:
             ' the same order as the ? marks in the command text. A Nothing value is sent as an
             ' empty string.
             cmd.Parameters.AddWithValue("?", If(value, ""))
+        Next
+    End Sub
+
+#End Region
+
+#Region " OPTION SELECTION AND HELPERS"
+
+    ''' <summary>The table of the option chosen in cmbSelectOption, read by Create, Find and Update.</summary>
+    Public table_Option As String = ""
+
+    Private Sub frmOptions_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        v11Connection.ConnectionString = appServer
+    End Sub
+
+    ''' <summary>
+    ''' Sets table_Option for the chosen option (tb and its name without spaces, as the lookups
+    ''' name them) and shows the fields that option uses.
+    ''' </summary>
+    Private Sub cmbSelectOption_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSelectOption.SelectedIndexChanged
+        Dim opt As String = cmbSelectOption.Text
+        If opt = "Maternal" Then
+            table_Option = "tbMother"
+        ElseIf opt = "Paternal" Then
+            table_Option = "tbFather"
+        ElseIf opt = "City or Town" Then
+            table_Option = "tbCityTown"
+        Else : table_Option = "tb" & Replace(opt, " ", "")
+        End If
+
+        Dim marks As Boolean = (opt = "Marks Exchange")
+        Dim scheme As Boolean = (opt = "Grade Scheme" OrElse opt = "Aggregate Scheme")
+        lbl1.Visible = Not marks : txtIDNo.Visible = Not marks : lblName.Visible = Not marks : txtName.Visible = Not marks
+        lblEx1.Visible = marks : lblEx2.Visible = marks : lblEx3.Visible = marks : lblEx4.Visible = marks : lblEx5.Visible = marks
+        cmbAY.Visible = marks : txtLabelA.Visible = marks : numRateA.Visible = marks : txtLabelB.Visible = marks : numRateB.Visible = marks
+        lblMin.Visible = scheme : txtMin.Visible = scheme : lblMax.Visible = scheme : txtMax.Visible = scheme
+        lblAggregateScore.Visible = (opt = "Subject") : cmbAggregate.Visible = (opt = "Subject")
+        pixMore.Visible = Not (opt = "Paternal" OrElse opt = "Maternal" OrElse opt = "Guardian")
+        grpTermDates.Visible = (opt = "Term Dates")
+        GroupBoxN.Visible = (opt = "Applicant Notice")
+        GroupBoxU.Visible = (opt = "Term Dates" OrElse opt = "Applicant Notice")
+
+        txtIDNo.Clear()
+        ClearAllFields()
+    End Sub
+
+    'CLEARS THE FIELDS THAT FIND FILLS, KEEPING THE KEY THAT WAS SEARCHED
+    Private Sub ClearAllFields()
+        txtName.Clear() : txtNote.Clear() : txtMin.Clear() : txtMax.Clear() : cmbAggregate.Text = ""
+        txtLabelA.Clear() : txtLabelB.Clear() : numRateA.Value = 0 : numRateB.Value = 0
+        cmbGender.Text = "" : cmbMaritalStatus.Text = "" : cmbProfession.Text = "" : txtPlaceWork.Clear()
+        cmbBusiness.Text = "" : txtPlaceBusiness.Clear() : txtContact.Clear() : txtResidential.Clear()
+        txtPostal.Clear() : txtEmail.Clear() : txtUserID.Clear()
+        lbID.Items.Clear() : lbMembers.Items.Clear()
+    End Sub
+
+    Private Sub GetNoTermDays()
+        Dim noc As Integer = 0
+        noc = DateDiff(DateInterval.Day, Me.dateTermStart.Value, Me.dateTermEnd.Value) - Val(Me.cmbMidTermDays.Text) - Val(cmbHolidays.Text) - (2 * Val(cmbNoWeeks.Text) - 1) + 2
+        If Me.cmbTermDays.Items.Contains(noc) = True Then
+        Else
+            Me.cmbTermDays.Items.Add(noc)
+        End If
+        Me.cmbTermDays.Text = noc
+    End Sub
+
+    'PUTS THE FIRST UNUSED NUMBER OF THE OPTION'S TABLE INTO txtIDNo
+    Private Sub GenerateOptionID()
+        txtIDNo.Text = NextFreeID(table_Option, "fNo")
+    End Sub
+
+    'PUTS THE FIRST UNUSED NUMBER OF THE NOTICE TABLE INTO txtAN_ID
+    Private Sub GenerateApplicationNoticeID()
+        If chkCustomNotice.Checked = True Then
+            txtAN_ID.Text = NextFreeID("tbNotice", "fID")
+        Else : txtAN_ID.Text = NextFreeID("tbApplicantNotice", "fID")
+        End If
+    End Sub
+
+    Private Function NextFreeID(ByVal table As String, ByVal key As String) As String
+        Dim dt As DataTable
+        For i As Integer = 1 To 1000
+            v11DataSet.Reset()
+            v11DataAdapter.SelectCommand.CommandText = "SELECT " & key & " FROM " & table & " WHERE " & key & " = ?"
+            SetCommandValues(v11DataAdapter.SelectCommand, CStr(i))
+            v11DataAdapter.Fill(v11DataSet)
+            v11DataAdapter.SelectCommand.Parameters.Clear()
+            dt = v11DataSet.Tables(0)
+            If dt.Rows.Count = 0 Then Return CStr(i)
+        Next
+        Return ""
+    End Function
+
+    'LISTS THE STUDENTS WHOSE MOTHER, FATHER OR GUARDIAN IS THE SPONSOR IN txtIDNo
+    Private Sub SearchForSponsorStudents()
+        lbID.Items.Clear() : lbMembers.Items.Clear()
+        Dim sponsorField As String = "fGuardian"
+        If cmbSelectOption.Text = "Maternal" Then sponsorField = "fMaternal"
+        If cmbSelectOption.Text = "Paternal" Then sponsorField = "fPaternal"
+        Dim students As New DataSet
+        v11DataAdapter.SelectCommand.CommandText = "SELECT fStudentNo, fFullName FROM tbStudent WHERE " & sponsorField & " = ? ORDER BY fFullName"
+        SetCommandValues(v11DataAdapter.SelectCommand, Trim(txtIDNo.Text))
+        v11DataAdapter.Fill(students)
+        v11DataAdapter.SelectCommand.Parameters.Clear()
+        For Each row As DataRow In students.Tables(0).Rows
+            lbID.Items.Add(Convert.ToString(row(0)))
+            lbMembers.Items.Add(Convert.ToString(row(1)))
         Next
     End Sub
 

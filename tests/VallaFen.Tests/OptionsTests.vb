@@ -1,0 +1,59 @@
+Imports System.Windows.Forms
+
+Public Class OptionsTests
+
+    Private Function OpenOptions(ByVal optionName As String) As frmOptions
+        TestDatabase.UseNewDatabase()
+        FenririoSchooTime.fappuserid = "Admin"
+        Dim form As New frmOptions
+        Raise(form, "frmOptions_Load")
+        Field(Of ComboBox)(form, "cmbSelectOption").SelectedItem = optionName
+        Return form
+    End Function
+
+    <Fact>
+    Public Sub AReligionIsCreatedFoundAndUpdated()
+        Dim form As frmOptions = OpenOptions("Religion")
+        Field(Of TextBox)(form, "txtName").Text = "Quaker"
+        Raise(form, "cmdSave_Click")
+        Assert.Contains("Religion successfully created.", Messages(0))
+        Dim id As String = Field(Of TextBox)(form, "txtIDNo").Text
+
+        Field(Of TextBox)(form, "txtName").Text = "Friends"
+        Raise(form, "cmdUpdate_Click")
+        Assert.Contains("Religion successfully updated.", Messages(0))
+
+        Field(Of TextBox)(form, "txtName").Clear()
+        Field(Of TextBox)(form, "txtIDNo").Text = id
+        Raise(form, "cmdFind_Click")
+        Assert.Equal("Friends", Field(Of TextBox)(form, "txtName").Text)
+        Assert.Equal("Admin", Field(Of TextBox)(form, "txtUserID").Text)
+    End Sub
+
+    <Fact>
+    Public Sub ADuplicateNameIsRefused()
+        Dim form As frmOptions = OpenOptions("Religion")
+        Field(Of TextBox)(form, "txtName").Text = "Quaker"
+        Raise(form, "cmdSave_Click")
+        Raise(form, "cmdSave_Click")
+        Assert.Contains("This Religion has been created already.", Messages(0))
+    End Sub
+
+    <Fact>
+    Public Sub AGradeSchemeEntryKeepsItsMinAndMax()
+        Dim form As frmOptions = OpenOptions("Grade Scheme")
+        Field(Of TextBox)(form, "txtIDNo").Text = "A"
+        Field(Of TextBox)(form, "txtName").Text = "Excellent"
+        Field(Of TextBox)(form, "txtMin").Text = "80"
+        Field(Of TextBox)(form, "txtMax").Text = "100"
+        Raise(form, "cmdSave_Click")
+        Assert.Contains("Grade Scheme successfully created.", Messages(0))
+
+        Field(Of TextBox)(form, "txtMin").Clear()
+        Field(Of TextBox)(form, "txtMax").Clear()
+        Raise(form, "cmdFind_Click")
+        Assert.Equal("80", Field(Of TextBox)(form, "txtMin").Text)
+        Assert.Equal("100", Field(Of TextBox)(form, "txtMax").Text)
+    End Sub
+
+End Class
