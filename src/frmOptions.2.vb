@@ -108,10 +108,10 @@ Partial Public Class frmOptions
                     cmbNoWeeks.Text = ""
                     ' Assigning Now resets each picker to the current date and time rather than
                     ' leaving it blank.
-                    dateTermEnd.Text = Now
-                    dateTermStart.Text = Now
-                    dateMidTermStart.Text = Now
-                    dateNextTerm.Text = Now
+                    dateTermEnd.Value = Now
+                    dateTermStart.Value = Now
+                    dateMidTermStart.Value = Now
+                    dateNextTerm.Value = Now
                     Exit Sub
                 End If
             ElseIf txtIDNo.Text = "" Then
@@ -173,8 +173,8 @@ Partial Public Class frmOptions
                     txtPostal.Text = Convert.ToString(tb1.Rows(0)(11))
                     txtEmail.Text = Convert.ToString(tb1.Rows(0)(12))
                     txtUserID.Text = Convert.ToString(tb1.Rows(0)(13))
-                    dateCreated.Text = Convert.ToDateTime(tb1.Rows(0)(14))
-                    TimeCreated.Text = Convert.ToDateTime(tb1.Rows(0)(15))
+                    dateCreated.Value = Convert.ToDateTime(tb1.Rows(0)(14))
+                    TimeCreated.Value = Convert.ToDateTime(tb1.Rows(0)(15))
                 ElseIf cmbSelectOption.Text = "Maternal" Then
                     txtName.Text = Convert.ToString(tb1.Rows(0)(1))
                     txtNote.Text = Convert.ToString(tb1.Rows(0)(2))
@@ -189,8 +189,8 @@ Partial Public Class frmOptions
                     txtPostal.Text = Convert.ToString(tb1.Rows(0)(11))
                     txtEmail.Text = Convert.ToString(tb1.Rows(0)(12))
                     txtUserID.Text = Convert.ToString(tb1.Rows(0)(13))
-                    dateCreated.Text = Convert.ToDateTime(tb1.Rows(0)(14))
-                    TimeCreated.Text = Convert.ToDateTime(tb1.Rows(0)(15))
+                    dateCreated.Value = Convert.ToDateTime(tb1.Rows(0)(14))
+                    TimeCreated.Value = Convert.ToDateTime(tb1.Rows(0)(15))
                 ElseIf cmbSelectOption.Text = "Guardian" Then
                     txtName.Text = Convert.ToString(tb1.Rows(0)(1))
                     txtNote.Text = Convert.ToString(tb1.Rows(0)(2))
@@ -205,39 +205,39 @@ Partial Public Class frmOptions
                     txtPostal.Text = Convert.ToString(tb1.Rows(0)(11))
                     txtEmail.Text = Convert.ToString(tb1.Rows(0)(12))
                     txtUserID.Text = Convert.ToString(tb1.Rows(0)(13))
-                    dateCreated.Text = Convert.ToDateTime(tb1.Rows(0)(14))
-                    TimeCreated.Text = Convert.ToDateTime(tb1.Rows(0)(15))
+                    dateCreated.Value = Convert.ToDateTime(tb1.Rows(0)(14))
+                    TimeCreated.Value = Convert.ToDateTime(tb1.Rows(0)(15))
                 ElseIf cmbSelectOption.Text = "Term Dates" Then
                     cmbAcademicYear.Text = Convert.ToString(tb1.Rows(0)(1))
                     cmbTerm.Text = Convert.ToString(tb1.Rows(0)(2))
-                    dateTermStart.Text = Convert.ToDateTime(tb1.Rows(0)(3))
-                    dateTermEnd.Text = Convert.ToDateTime(tb1.Rows(0)(4))
+                    dateTermStart.Value = Convert.ToDateTime(tb1.Rows(0)(3))
+                    dateTermEnd.Value = Convert.ToDateTime(tb1.Rows(0)(4))
                     ' Convert.ToInt16 throws above 32767 or below -32768. The exception ends the
                     ' fill midway and is reported by the Catch.
                     cmbTermDays.Text = Convert.ToInt16(tb1.Rows(0)(5))
-                    dateMidTermStart.Text = Convert.ToDateTime(tb1.Rows(0)(6))
+                    dateMidTermStart.Value = Convert.ToDateTime(tb1.Rows(0)(6))
                     cmbMidTermDays.Text = Convert.ToInt16(tb1.Rows(0)(7))
                     cmbHolidays.Text = Convert.ToInt16(tb1.Rows(0)(8))
                     cmbNoWeeks.Text = Convert.ToInt16(tb1.Rows(0)(9))
-                    dateNextTerm.Text = Convert.ToDateTime(tb1.Rows(0)(10))
+                    dateNextTerm.Value = Convert.ToDateTime(tb1.Rows(0)(10))
                     txtU.Text = Convert.ToString(tb1.Rows(0)(11))
-                    dateC.Text = Convert.ToDateTime(tb1.Rows(0)(12))
-                    TimeC.Text = Convert.ToDateTime(tb1.Rows(0)(13))
+                    dateC.Value = Convert.ToDateTime(tb1.Rows(0)(12))
+                    TimeC.Value = Convert.ToDateTime(tb1.Rows(0)(13))
                 ElseIf cmbSelectOption.Text = "Grade Scheme" Then
                     txtName.Text = Convert.ToString(tb1.Rows(0)(1))
                     txtNote.Text = Convert.ToString(tb1.Rows(0)(2))
                     txtMin.Text = Convert.ToString(tb1.Rows(0)(3))
                     txtMax.Text = Convert.ToString(tb1.Rows(0)(4))
                     txtUserID.Text = Convert.ToString(tb1.Rows(0)(5))
-                    dateCreated.Text = Convert.ToDateTime(tb1.Rows(0)(6))
-                    TimeCreated.Text = Convert.ToDateTime(tb1.Rows(0)(7))
+                    dateCreated.Value = Convert.ToDateTime(tb1.Rows(0)(6))
+                    TimeCreated.Value = Convert.ToDateTime(tb1.Rows(0)(7))
                 ElseIf cmbSelectOption.Text = "Applicant Notice" Then
                     txtAN_Heading.Text = Convert.ToString(tb1.Rows(0)(1))
                     txtAN_Body.Text = Convert.ToString(tb1.Rows(0)(2))
                     txtAN_Note.Text = Convert.ToString(tb1.Rows(0)(3))
                     txtU.Text = Convert.ToString(tb1.Rows(0)(4))
-                    dateC.Text = Convert.ToDateTime(tb1.Rows(0)(5))
-                    TimeC.Text = Convert.ToDateTime(tb1.Rows(0)(6))
+                    dateC.Value = Convert.ToDateTime(tb1.Rows(0)(5))
+                    TimeC.Value = Convert.ToDateTime(tb1.Rows(0)(6))
                 ElseIf cmbSelectOption.Text = "Marks Exchange" Then
                     txtLabelA.Text = Convert.ToString(tb1.Rows(0)(1))
                     ' NumericUpDown.Value takes a Decimal and throws when the rate lies outside
@@ -248,31 +248,31 @@ Partial Public Class frmOptions
                     numRateB.Value = Convert.ToDouble(tb1.Rows(0)(4))
                     txtNote.Text = Convert.ToString(tb1.Rows(0)(5))
                     txtUserID.Text = Convert.ToString(tb1.Rows(0)(6))
-                    dateCreated.Text = Convert.ToDateTime(tb1.Rows(0)(7))
-                    TimeCreated.Text = Convert.ToDateTime(tb1.Rows(0)(8))
+                    dateCreated.Value = Convert.ToDateTime(tb1.Rows(0)(7))
+                    TimeCreated.Value = Convert.ToDateTime(tb1.Rows(0)(8))
                 ElseIf cmbSelectOption.Text = "Aggregate Scheme" Then
                     txtName.Text = Convert.ToString(tb1.Rows(0)(1))
                     txtNote.Text = Convert.ToString(tb1.Rows(0)(2))
                     txtMin.Text = Convert.ToString(tb1.Rows(0)(3))
                     txtMax.Text = Convert.ToString(tb1.Rows(0)(4))
                     txtUserID.Text = Convert.ToString(tb1.Rows(0)(5))
-                    dateCreated.Text = Convert.ToDateTime(tb1.Rows(0)(6))
-                    TimeCreated.Text = Convert.ToDateTime(tb1.Rows(0)(7))
+                    dateCreated.Value = Convert.ToDateTime(tb1.Rows(0)(6))
+                    TimeCreated.Value = Convert.ToDateTime(tb1.Rows(0)(7))
                 ElseIf cmbSelectOption.Text = "Subject" Then
                     txtName.Text = Convert.ToString(tb1.Rows(0)(1))
                     txtNote.Text = Convert.ToString(tb1.Rows(0)(2))
                     cmbAggregate.Text = Convert.ToString(tb1.Rows(0)(3))
                     txtUserID.Text = Convert.ToString(tb1.Rows(0)(4))
-                    dateCreated.Text = Convert.ToDateTime(tb1.Rows(0)(5))
-                    TimeCreated.Text = Convert.ToDateTime(tb1.Rows(0)(6))
+                    dateCreated.Value = Convert.ToDateTime(tb1.Rows(0)(5))
+                    TimeCreated.Value = Convert.ToDateTime(tb1.Rows(0)(6))
                 Else
                     ' Any option without its own layout is read as name, note, user, date and time
                     ' in columns 1 to 5.
                     txtName.Text = Convert.ToString(tb1.Rows(0)(1))
                     txtNote.Text = Convert.ToString(tb1.Rows(0)(2))
                     txtUserID.Text = Convert.ToString(tb1.Rows(0)(3))
-                    dateCreated.Text = Convert.ToDateTime(tb1.Rows(0)(4))
-                    TimeCreated.Text = Convert.ToDateTime(tb1.Rows(0)(5))
+                    dateCreated.Value = Convert.ToDateTime(tb1.Rows(0)(4))
+                    TimeCreated.Value = Convert.ToDateTime(tb1.Rows(0)(5))
                 End If
             Else
                 ClearAllFields()
