@@ -16,12 +16,12 @@ Public Class OptionsTests
         Dim form As frmOptions = OpenOptions("Religion")
         Field(Of TextBox)(form, "txtName").Text = "Quaker"
         Raise(form, "cmdSave_Click")
-        Assert.Equal("OK Saved", Messages(0))
+        Assert.Contains(Messages, Function(m) m.Contains("Religion successfully created."))
         Dim id As String = Field(Of TextBox)(form, "txtIDNo").Text
 
         Field(Of TextBox)(form, "txtName").Text = "Friends"
         Raise(form, "cmdUpdate_Click")
-        Assert.Equal("OK Update", Messages(0))
+        Assert.Contains(Messages, Function(m) m.Contains("Religion successfully updated."))
 
         Field(Of TextBox)(form, "txtName").Clear()
         Field(Of TextBox)(form, "txtIDNo").Text = id
@@ -36,7 +36,7 @@ Public Class OptionsTests
         Field(Of TextBox)(form, "txtName").Text = "Quaker"
         Raise(form, "cmdSave_Click")
         Raise(form, "cmdSave_Click")
-        Assert.Equal("OK Religion Exists", Messages(0))
+        Assert.Contains(Messages, Function(m) m.Contains("This Religion has been created already."))
     End Sub
 
     <Fact>
@@ -47,7 +47,7 @@ Public Class OptionsTests
         Field(Of TextBox)(form, "txtMin").Text = "80"
         Field(Of TextBox)(form, "txtMax").Text = "100"
         Raise(form, "cmdSave_Click")
-        Assert.Equal("OK Saved", Messages(0))
+        Assert.Contains(Messages, Function(m) m.Contains("Grade Scheme successfully created."))
 
         Field(Of TextBox)(form, "txtMin").Clear()
         Field(Of TextBox)(form, "txtMax").Clear()

@@ -2,6 +2,10 @@ Imports System.IO
 Imports System.Reflection
 Imports System.Windows.Forms
 
+' The program's globals (appServer, the signed-in user) and Messages are shared, so the test
+' classes run one after another.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Points the program at a new database file of the test's own, made from the shipped schema, and
 ''' calls a form's own handlers the way its controls would, answering the dialogs they open.
