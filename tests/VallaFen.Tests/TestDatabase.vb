@@ -2,8 +2,7 @@ Imports System.IO
 Imports System.Reflection
 Imports System.Windows.Forms
 
-' The program's globals (appServer, the signed-in user) and Messages are shared, so the test
-' classes run one after another.
+' The program keeps its database and user in globals, so tests run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
