@@ -121,6 +121,7 @@ Partial Class frmAccountManager
         Me.txtBaseAccountID.ReadOnly = True
         Me.txtBaseAccountID.Size = New System.Drawing.Size(90, 23)
         Me.txtBaseAccountID.TabIndex = 2
+        Me.txtBaseAccountID.TabStop = False
         '
         'Label3
         '
@@ -255,6 +256,7 @@ Partial Class frmAccountManager
         Me.txtAccountID.ReadOnly = True
         Me.txtAccountID.Size = New System.Drawing.Size(90, 23)
         Me.txtAccountID.TabIndex = 12
+        Me.txtAccountID.TabStop = False
         '
         'Label6
         '

@@ -215,6 +215,11 @@ Partial Public Class frmMain
         End Try
         lblUserLoggedIn.Text = "Logged in: " & fappusername & " [" & fappuserid & "]"
         chkLoggingStatus.Checked = (floggingstatus = "Yes")
+        If ProfessionalViewToolStripMenuItem.Checked Then
+            Dim q As New frmProfessionalLook
+            q.MdiParent = Me
+            q.Show()
+        End If
     End Sub
 
 End Class
