@@ -37,6 +37,9 @@ Public Class frmServerDetails
                 conn.Open()
             End Using
             My.Settings._dbcon = connection
+            ' Save writes a setting that was never set as empty under Mono, so the staging
+            ' database setting is set to itself to keep it.
+            My.Settings._tempDB = My.Settings._tempDB
             My.Settings.Save()
             appServer = connection
             lblConnection.Text = appServer
