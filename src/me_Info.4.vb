@@ -123,6 +123,9 @@ Partial Public Class me_Info
     Private Sub me_Info_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         v11Connection.ConnectionString = appServer
         LovConnection.ConnectionString = appServer
+        ' Mono's DataGrid throws when it loses the focus with no data source, so it starts bound to
+        ' the empty data set.
+        dgviewer.SetDataBinding(v11DataSet, "")
         ' The date ranges start wide open, up to the end of today, so that a first search lists
         ' every record; the user narrows them from there.
         dateFrom.Value = dateFrom.MinDate
@@ -131,7 +134,10 @@ Partial Public Class me_Info
         dateATo.Value = dateTo.Value
     End Sub
 
-    ''' <summary>Sets lov_type and lov_Table, which Find reads, to the chosen node's category.</summary>
+    ''' <summary>
+    ''' Sets lov_type and lov_Table, which Find reads, to the chosen node's category; the lookups
+    ''' call it after their dialog, which borrows them.
+    ''' </summary>
     Private Sub SetCategory()
         If myTreeView.SelectedNode Is Nothing Then Exit Sub
         lov_type = myTreeView.SelectedNode.Text
@@ -232,7 +238,7 @@ Partial Public Class me_Info
             Next
             mWorkSheets.Columns.AutoFit()
 
-            Dim FileName As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & lov_type & "-" & Now.Hour.ToString() & Now.Minute.ToString() & ".xls"
+            Dim FileName As String = System.IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, lov_type & "-" & Now.Hour.ToString() & Now.Minute.ToString() & ".xls")
             If System.IO.File.Exists(FileName) Then System.IO.File.Delete(FileName)
             mWorkBooks.SaveAs(FileName)
             excelX.Workbooks.Open(FileName)
