@@ -43,6 +43,8 @@ Public Class me_LOV
                 Return "SELECT fAccountID, fAccountName FROM tbAccount ORDER BY fAccountName"
             Case "Salary Item"
                 Return "SELECT fName AS fItem, fName, fEffect, fValue FROM tbSalaryItem ORDER BY fName"
+            Case "Class"
+                Return "SELECT fClassCode, fClassName, fClass, fAcademicYear FROM tbClass ORDER BY fClassCode"
             Case "Term Dates"
                 Return "SELECT fNo, fAcademicYear, fTerm, fTermStart, fTermEnd FROM tbTermDates ORDER BY fNo"
             Case "Duty Roster"
