@@ -307,7 +307,7 @@ Partial Public Class frmAttendance
 
     ' move to the next record
 
-    Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
         Try
             ' check for access rights
             If f_acct_manage <> "Yes" Then
@@ -335,7 +335,7 @@ Partial Public Class frmAttendance
     End Sub
 
     ' move to the previous record
-    Private Sub cmdBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBack.Click
         Try
             ' check for access rights
             If f_acct_manage <> "Yes" Then
@@ -423,7 +423,7 @@ Partial Public Class frmAttendance
 
     End Sub
 
-    Private Sub listboxCount_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub listboxCount_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles listboxCount.MouseClick
         ' Clicking a count selects the same row in every parallel list, so all lists must hold the
         ' same students in the same order.
         listIndex = listboxCount.SelectedIndex
@@ -441,7 +441,7 @@ Partial Public Class frmAttendance
         FindStudentPicture(listboxES_ID.SelectedItem)
     End Sub
 
-    Private Sub cmdSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSettings.Click
 
         isStudentEmployeeSBA = 0
 

@@ -552,4 +552,100 @@ Partial Public Class frmAttendance
                 Return "Jan"
         End Select
     End Function
+    Private curAY As String
+    Private curTerm As String
+    Private es_ID() As String
+    ' The chosen day as a range, 12:00 AM to 11:59 PM, for the register queries.
+    Private dateFrom As New DateTimePicker
+    Private dateTo As New DateTimePicker
+
+    Private Sub frmAttendance_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        v11Connection.ConnectionString = appServer
+        LovConnection.ConnectionString = appServer
+        ' Sets curAY and curTerm, which LOAD_TERMCODE filters on.
+        GetCurrentAYnTerm()
+        LOAD_TERMCODE()
+        GET_ATTENDANCE_STATUS()
+    End Sub
+
+    ''' <summary>
+    ''' Fills cmbAll with the statuses of tbStudentAttendanceStatus after its placeholder entry, and
+    ''' aStatus with the same statuses for the summary.
+    ''' </summary>
+    Private Sub GET_ATTENDANCE_STATUS()
+        Try
+            v11DataSet.Reset()
+            v11DataAdapter.SelectCommand.CommandText = "SELECT fName FROM tbStudentAttendanceStatus"
+            v11DataAdapter.Fill(v11DataSet)
+            Dim dt As DataTable = v11DataSet.Tables(0)
+            noStatus = dt.Rows.Count
+            ReDim aStatus(noStatus - 1)
+            ReDim aStatus_count(noStatus - 1)
+            cmbAll.Items.Clear()
+            cmbAll.Items.Add("Attendance Status")
+            For i As Integer = 0 To noStatus - 1
+                aStatus(i) = System.Convert.ToString(dt.Rows(i)(0))
+                cmbAll.Items.Add(aStatus(i))
+            Next
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub DISPLAY_FATHER(ByVal f_id As String)
+        DisplayParent("tbFather", f_id, txtNameF, cmbProfessionF, txtPlaceWorkF, txtContactF, txtEmailF, txtPostalF, txtResidentialF)
+    End Sub
+
+    Private Sub DISPLAY_MOTHER(ByVal m_id As String)
+        DisplayParent("tbMother", m_id, txtNameM, cmbProfessionM, txtPlaceWorkM, txtContactM, txtEmailM, txtPostalM, txtResidentialM)
+    End Sub
+
+    Private Sub DISPLAY_GUARDIAN(ByVal g_id As String)
+        DisplayParent("tbGuardian", g_id, txtNameG, cmbProfessionG, txtPlaceWorkG, txtContactG, txtEmailG, txtPostalG, txtResidentialG)
+    End Sub
+
+    ''' <summary>
+    ''' Fills one parent tab from the row of the table whose fNo is p_id, in the order of the SELECT
+    ''' list; with no such row the tab is cleared.
+    ''' </summary>
+    Private Sub DisplayParent(ByVal table As String, ByVal p_id As String, ByVal ParamArray fields() As Control)
+        Try
+            v11DataSet.Reset()
+            v11DataAdapter.SelectCommand.CommandText = "SELECT fName,fProfession,fPlaceOfWork,fContact,fEmail,fPostalAddress,fResidentialAddress " _
+                & "FROM " & table & " WHERE fNo= ?"
+            FillWithParameters(v11DataAdapter, v11DataSet, p_id)
+            Dim parent_table As DataTable = v11DataSet.Tables(0)
+            For i As Integer = 0 To fields.Length - 1
+                Dim value As String = ""
+                If parent_table.Rows.Count = 1 Then value = System.Convert.ToString(parent_table.Rows(0)(i))
+                ' The profession lists are drop-down lists, which show only a text among their items.
+                If TypeOf fields(i) Is ComboBox Then
+                    CType(fields(i), ComboBox).Items.Clear()
+                    CType(fields(i), ComboBox).Items.Add(value)
+                End If
+                fields(i).Text = value
+            Next
+        Catch ex As Exception
+            If v11Connection.State = ConnectionState.Open Then v11Connection.Close()
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Shows the week of the term that dateCR falls in, counted in whole weeks from the term's
+    ''' start, or "Invalid Date Given" when the date is outside the term.
+    ''' </summary>
+    Private Sub GetCurrentWeek()
+        Dim days As Integer = (dateCR.Value.Date - dateStartTerm.Value.Date).Days
+        If days < 0 Or dateCR.Value.Date > dateTermEnd.Value.Date Or days \ 7 + 1 >= cmbWeekNo.Items.Count - 1 Then
+            cmbWeekNo.Text = "Invalid Date Given"
+        Else
+            cmbWeekNo.SelectedIndex = days \ 7 + 1
+        End If
+    End Sub
+
+    ''' <summary>Shows the number of weeks from the term's start to its end, a part week counting as one.</summary>
+    Private Sub GetTotalWeeks()
+        cmbTotalTermWeeks.Text = CStr((dateTermEnd.Value.Date - dateStartTerm.Value.Date).Days \ 7 + 1)
+    End Sub
 End Class

@@ -6,7 +6,7 @@ Public Class frmEmployeeSchoolTime
     Private Function Decode_Password(ByVal myPass_cipher As String) As String
         Dim strResult As String
         strResult = myPass_cipher ' Input
-        Dim DES As New Simple3DES("<passphrase>")
+        Dim DES As New Simple3DES("PLACEHOLDER_KEY")
         Try
             Dim result As String = DES.DecryptData(strResult)
             Return (result)

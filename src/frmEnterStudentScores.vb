@@ -29,7 +29,7 @@ Public Class frmEnterStudentScores
     Private Function Decode_Password(ByVal myPass_cipher As String) As String
 
         Dim myPass As String = myPass_cipher
-        Dim tripleDES As New Simple3DES("YOUR_ENCRYPTION_KEY")
+        Dim tripleDES As New Simple3DES("PLACEHOLDER_KEY")
         Try
             Dim str__Returned As String = tripleDES.DecryptData(myPass)
             Return str__Returned
