@@ -420,14 +420,14 @@ Partial Public Class frmAssesssmentSBA
                 refreshed_term_days = Me.txtExpectedAttendance.Text
                 Me.txtPromotionClass.Text = Convert.ToString(termFields_dt.Rows(0).Item(2))
                 Me.txtDemotionClass.Text = Convert.ToString(termFields_dt.Rows(0).Item(3))
-                Me.dateNextTerm.Text = Convert.ToDateTime(termFields_dt.Rows(0).Item(4))
+                Me.dateNextTerm.Value = Convert.ToDateTime(termFields_dt.Rows(0).Item(4))
                 Me.txtTerm.Text = Convert.ToString(termFields_dt.Rows(0).Item(5))
             Else
                 Me.cmbClassCode.Text = ""
                 Me.txtExpectedAttendance.Text = ""
                 Me.txtPromotionClass.Text = ""
                 Me.txtDemotionClass.Text = ""
-                Me.dateNextTerm.Text = Now
+                Me.dateNextTerm.Value = Now
                 txtClass.Clear()
                 txtTerm.Clear()
                 Exit Sub

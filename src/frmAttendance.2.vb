@@ -440,8 +440,8 @@ Partial Public Class frmAttendance
 
             ' The range runs from 12:00 AM to 11:59 PM of the chosen day, so it matches fDateReg
             ' at any time on that day. The same range picks the matching summary row below.
-            dateFrom.Text = dateCR.Value.Day & "-" & GetMonth(dateCR.Value.Month) & "-" & dateCR.Value.Year & " 12:00 AM"
-            dateTo.Text = dateCR.Value.Day & "-" & GetMonth(dateCR.Value.Month) & "-" & dateCR.Value.Year & " 11:59 PM"
+            dateFrom.Value = dateCR.Value.Day & "-" & GetMonth(dateCR.Value.Month) & "-" & dateCR.Value.Year & " 12:00 AM"
+            dateTo.Value = dateCR.Value.Day & "-" & GetMonth(dateCR.Value.Month) & "-" & dateCR.Value.Year & " 11:59 PM"
 
             ' Each pupil's row is updated on its own. If an update throws, the rows already
             ' written stay written, and the Catch closes the connection.

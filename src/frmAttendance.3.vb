@@ -206,8 +206,8 @@ Partial Public Class frmAttendance
         myProgressBar.Minimum = 0
         myProgressBar.Step = 1
         ' set date time picker values
-        dateFrom.Text = dateCR.Value.Day & "-" & GetMonth(dateCR.Value.Month) & "-" & dateCR.Value.Year & " 12:00 AM"
-        dateTo.Text = dateCR.Value.Day & "-" & GetMonth(dateCR.Value.Month) & "-" & dateCR.Value.Year & " 11:59 PM"
+        dateFrom.Value = dateCR.Value.Day & "-" & GetMonth(dateCR.Value.Month) & "-" & dateCR.Value.Year & " 12:00 AM"
+        dateTo.Value = dateCR.Value.Day & "-" & GetMonth(dateCR.Value.Month) & "-" & dateCR.Value.Year & " 11:59 PM"
         ' initialise
         Dim sorting_query As String
         Dim sortingreader As OleDb.OleDbDataReader
@@ -288,7 +288,7 @@ Partial Public Class frmAttendance
     ' command button to go back one day - date register
     Private Sub cmdBackDate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBackDate.Click
         ' goto previous date
-        dateCR.Text = dateCR.Value.Date.AddDays(-1)
+        dateCR.Value = dateCR.Value.Date.AddDays(-1)
 
 
         ' reuse code for finding the class register
@@ -299,7 +299,7 @@ Partial Public Class frmAttendance
     ' command button to go forward one day - date register
     Private Sub cmdForwardDate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdForwardDate.Click
         ' goto next date
-        dateCR.Text = dateCR.Value.Date.AddDays(1)
+        dateCR.Value = dateCR.Value.Date.AddDays(1)
 
         ' reuse code for finding the class register
         cmdFindCR_Click(sender, e)

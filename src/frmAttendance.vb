@@ -20,17 +20,17 @@ Partial Public Class frmAttendance
             If rows = 1 Then
                 cmbGender.Text = System.Convert.ToString(stud_table.Rows(0)(0))
                 Dim dbirthdate As Date = System.Convert.ToDateTime(stud_table.Rows(0)(1))
-                dateDOB.Text = dbirthdate
+                dateDOB.Value = dbirthdate
                 cmbAdmissionYear.Text = System.Convert.ToString(stud_table.Rows(0)(2))
                 cmbAdmissionTerm.Text = System.Convert.ToString(stud_table.Rows(0)(3))
-                dateAdmisstionDate.Text = System.Convert.ToDateTime(stud_table.Rows(0)(4))
+                dateAdmisstionDate.Value = System.Convert.ToDateTime(stud_table.Rows(0)(4))
                 cmbQuitSchool.Text = System.Convert.ToString(stud_table.Rows(0)(5))
                 ' The exit date is read only when the status is exactly "Quit School". For other
                 ' statuses fExitDate is never converted.
                 If cmbQuitSchool.Text = "Quit School" Then
                     lblStatus.Visible = True
                     dateExit.Visible = True
-                    dateExit.Text = System.Convert.ToDateTime(stud_table.Rows(0)(6))
+                    dateExit.Value = System.Convert.ToDateTime(stud_table.Rows(0)(6))
                 Else
                     lblStatus.Visible = False
                     dateExit.Visible = False
@@ -57,12 +57,12 @@ Partial Public Class frmAttendance
                 End If
             Else
                 cmbGender.Text = ""
-                dateDOB.Text = GetCurrentServerDateTime().Value
+                dateDOB.Value = GetCurrentServerDateTime().Value
                 cmbAcademicYear.Text = ""
                 cmbAdmissionTerm.Text = ""
-                dateAdmisstionDate.Text = GetCurrentServerDateTime().Value
+                dateAdmisstionDate.Value = GetCurrentServerDateTime().Value
                 cmbQuitSchool.Text = ""
-                dateExit.Text = GetCurrentServerDateTime().Value
+                dateExit.Value = GetCurrentServerDateTime().Value
                 cmbNationality.Text = ""
                 txtFullName.Text = ""
             End If
@@ -139,13 +139,13 @@ Partial Public Class frmAttendance
                 myProgressBar.Visible = False
                 ' Creator and creation date and time are taken from the first enrolled row only.
                 txtUserID.Text = System.Convert.ToString(std_Table.Rows(0)(3))
-                dateCreated.Text = System.Convert.ToDateTime(std_Table.Rows(0)(4))
-                timeCreated.Text = System.Convert.ToDateTime(std_Table.Rows(0)(5))
+                dateCreated.Value = System.Convert.ToDateTime(std_Table.Rows(0)(4))
+                timeCreated.Value = System.Convert.ToDateTime(std_Table.Rows(0)(5))
 
             Else
                 txtUserID.Text = ""
-                dateCreated.Text = Now()
-                timeCreated.Text = Now()
+                dateCreated.Value = Now()
+                timeCreated.Value = Now()
             End If
             cmdEStudents.Text = "Enrolled Students  [ " & noEStudents & " ]"
         Catch ex As Exception
@@ -431,8 +431,8 @@ Partial Public Class frmAttendance
         Try
             ' The pickers turn the chosen day into a range from its start to 11:59 PM. For
             ' example, day 5 of month 3 gives "5-Mar-<year> 12:00 AM" to "5-Mar-<year> 11:59 PM".
-            dateFrom.Text = datereg.Value.Day & "-" & GetMonth(datereg.Value.Month) & "-" & datereg.Value.Year & " 12:00 AM"
-            dateTo.Text = datereg.Value.Day & "-" & GetMonth(datereg.Value.Month) & "-" & datereg.Value.Year & " 11:59 PM"
+            dateFrom.Value = datereg.Value.Day & "-" & GetMonth(datereg.Value.Month) & "-" & datereg.Value.Year & " 12:00 AM"
+            dateTo.Value = datereg.Value.Day & "-" & GetMonth(datereg.Value.Month) & "-" & datereg.Value.Year & " 11:59 PM"
             Dim strSQL As String = "SELECT * FROM tbDailyRegisterSummary WHERE " _
                                 & "fTermCode = @fTermCode " _
                                 & " and fDateReg >= @FromDate and fDateReg <= @ToDate "
@@ -490,12 +490,12 @@ Partial Public Class frmAttendance
         Dim rows = table.Rows.Count
         If rows = 1 Then
             class_code = System.Convert.ToString(table.Rows(0)(0))
-            dateStartTerm.Text = System.Convert.ToDateTime(table.Rows(0)(1))
+            dateStartTerm.Value = System.Convert.ToDateTime(table.Rows(0)(1))
             cmbTerm.Text = System.Convert.ToString(table.Rows(0)(2))
-            dateTermEnd.Text = System.Convert.ToDateTime(table.Rows(0)(3))
+            dateTermEnd.Value = System.Convert.ToDateTime(table.Rows(0)(3))
         Else
-            dateStartTerm.Text = Now()
-            dateTermEnd.Text = Now()
+            dateStartTerm.Value = Now()
+            dateTermEnd.Value = Now()
             cmbTerm.Text = ""
         End If
 

@@ -213,14 +213,14 @@ Public Class frmDutyRoster
             If dt.Rows.Count > 0 Then
                 cmbAcademicYear.Text = Convert.ToString(dt.Rows(0)(1))
                 cmbTerm.Text = Convert.ToString(dt.Rows(0)(2))
-                dateTermStart.Text = Convert.ToDateTime(dt.Rows(0)(3))  'value
-                dateTermEnd.Text = Convert.ToDateTime(dt.Rows(0)(4))  'value
+                dateTermStart.Value = Convert.ToDateTime(dt.Rows(0)(3))  'value
+                dateTermEnd.Value = Convert.ToDateTime(dt.Rows(0)(4))  'value
                 cmbTermDays.Text = Convert.ToInt16(dt.Rows(0)(5))   'cmb
-                dateMidTermStart.Text = Convert.ToDateTime(dt.Rows(0)(6))    'value
+                dateMidTermStart.Value = Convert.ToDateTime(dt.Rows(0)(6))    'value
                 cmbMidTermDays.Text = Convert.ToInt16(dt.Rows(0)(7))  'cmb
                 cmbHolidays.Text = Convert.ToInt16(dt.Rows(0)(8)) 'cmb
                 cmbNoWeeks.Text = Convert.ToInt16(dt.Rows(0)(9))  'cmb
-                dateNextTerm.Text = Convert.ToDateTime(dt.Rows(0)(10))  'value
+                dateNextTerm.Value = Convert.ToDateTime(dt.Rows(0)(10))  'value
 
             Else
                 cmbAcademicYear.Text = ""
@@ -569,8 +569,8 @@ Public Class frmDutyRoster
         If v11Reader.HasRows Then
             ' If several rows match, the last one read wins.
             While v11Reader.Read()
-                dateWeekStart.Text = v11Reader.GetDateTime(0)
-                dateWeekEnd.Text = v11Reader.GetDateTime(1)
+                dateWeekStart.Value = v11Reader.GetDateTime(0)
+                dateWeekEnd.Value = v11Reader.GetDateTime(1)
                 txtTeachersOnDuty.Text = v11Reader.GetString(2)
                 txtU.Text = v11Reader.GetString(3)
                 dateC.Value = v11Reader.GetDateTime(4)
@@ -768,17 +768,17 @@ Public Class frmDutyRoster
         ' Week 1 is tested first. It starts on the term start day even mid-week, and a one-week
         ' term still ends on its Friday rather than on the term end.
         If wk = 1 Then
-            dateWeekStart.Text = Me.dateTermStart.Value
-            dateWeekEnd.Text = DateX.AddDays(firstDay)
+            dateWeekStart.Value = Me.dateTermStart.Value
+            dateWeekEnd.Value = DateX.AddDays(firstDay)
 
         ElseIf wk = Val(cmbNoWeeks.Text) Then
             ' This is the last week by the Term Weeks count, so it ends on the term end date
             ' instead of its Friday.
-            dateWeekStart.Text = DateX.AddDays((lastDay) * -1)
-            dateWeekEnd.Text = Me.dateTermEnd.Value
+            dateWeekStart.Value = DateX.AddDays((lastDay) * -1)
+            dateWeekEnd.Value = Me.dateTermEnd.Value
         Else
-            dateWeekStart.Text = DateX.AddDays((lastDay) * -1)
-            dateWeekEnd.Text = DateX.AddDays(firstDay)
+            dateWeekStart.Value = DateX.AddDays((lastDay) * -1)
+            dateWeekEnd.Value = DateX.AddDays(firstDay)
         End If
 
     End Sub
@@ -928,8 +928,8 @@ Public Class frmDutyRoster
                 cmbWeekNo.Text = v11Reader.GetString(2)
                 cmbLevel.Text = v11Reader.GetString(3)
                 cmbSession.Text = v11Reader.GetString(4)
-                dateWeekStart.Text = v11Reader.GetDateTime(5)
-                dateWeekEnd.Text = v11Reader.GetDateTime(6)
+                dateWeekStart.Value = v11Reader.GetDateTime(5)
+                dateWeekEnd.Value = v11Reader.GetDateTime(6)
                 txtTeachersOnDuty.Text = v11Reader.GetString(7)
                 txtU.Text = v11Reader.GetString(8)
                 dateC.Value = v11Reader.GetDateTime(9)

@@ -51,11 +51,11 @@ Public Class frmEmployeeSchoolTime
         ResizeForm()
         Me.Dock = DockStyle.Fill
 
-        dateFrom.Text = GetCurrentServerDateTime.Value.Day & "-" & GetMonth(GetCurrentServerDateTime.Value.Month) & "-" & GetCurrentServerDateTime.Value.Year & " 12:00 AM"
-        dateTo.Text = GetCurrentServerDateTime.Value.Day & "-" & GetMonth(GetCurrentServerDateTime.Value.Month) & "-" & GetCurrentServerDateTime.Value.Year & " 11:59 PM"
+        dateFrom.Value = GetCurrentServerDateTime.Value.Day & "-" & GetMonth(GetCurrentServerDateTime.Value.Month) & "-" & GetCurrentServerDateTime.Value.Year & " 12:00 AM"
+        dateTo.Value = GetCurrentServerDateTime.Value.Day & "-" & GetMonth(GetCurrentServerDateTime.Value.Month) & "-" & GetCurrentServerDateTime.Value.Year & " 11:59 PM"
 
-        dateTimeIn.Text = Now
-        dateTimeOut.Text = Now
+        dateTimeIn.Value = Now
+        dateTimeOut.Value = Now
 
         v11Connection.ConnectionString = appServer
         myConnection.ConnectionString = appServer
@@ -75,7 +75,7 @@ Public Class frmEmployeeSchoolTime
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         ' This code will save the teachers time table record. 
         ' close the form
-        dateTo.Text = dateFrom.Value.Day & "-" & GetMonth(dateFrom.Value.Month) & "-" & dateFrom.Value.Year & " 11:59 PM"
+        dateTo.Value = dateFrom.Value.Day & "-" & GetMonth(dateFrom.Value.Month) & "-" & dateFrom.Value.Year & " 11:59 PM"
 
         If cmbEntryStatus.Text = "Good" Then
             MsgBox("You are not allowed to select Good. No changes were made.", MsgBoxStyle.Exclamation, "Entry status")
@@ -83,8 +83,8 @@ Public Class frmEmployeeSchoolTime
         End If
         Try
 
-            dateFrom.Text = dateFrom.Value.Day & "-" & GetMonth(dateFrom.Value.Month) & "-" & dateFrom.Value.Year & " 12:00 AM"
-            dateTo.Text = dateFrom.Value.Day & "-" & GetMonth(dateFrom.Value.Month) & "-" & dateFrom.Value.Year & " 11:59 PM"
+            dateFrom.Value = dateFrom.Value.Day & "-" & GetMonth(dateFrom.Value.Month) & "-" & dateFrom.Value.Year & " 12:00 AM"
+            dateTo.Value = dateFrom.Value.Day & "-" & GetMonth(dateFrom.Value.Month) & "-" & dateFrom.Value.Year & " 11:59 PM"
 
             Dim SQLQuery As String = "SELECT fNo FROM tbEmployeeSchoolTime WHERE fLoginID = @UserID  and fDate>= @FromDate and fDate <= @ToDate "
             v11Command = New OleDbCommand(SQLQuery, v11Connection)
@@ -394,7 +394,7 @@ Public Class frmEmployeeSchoolTime
     Private Sub cmdCheck_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCheck.Click
         Try
 
-            dateTo.Text = dateFrom.Value.Day & "-" & GetMonth(dateFrom.Value.Month) & "-" & dateFrom.Value.Year & " 11:59 PM"
+            dateTo.Value = dateFrom.Value.Day & "-" & GetMonth(dateFrom.Value.Month) & "-" & dateFrom.Value.Year & " 11:59 PM"
             ' Check cmdCheck.Text
             If txtPassword.Text = "" Then
                 MsgBox("Verify yourself before proceeding to check in or out.", MsgBoxStyle.Exclamation, "Verification")
@@ -501,8 +501,8 @@ Public Class frmEmployeeSchoolTime
         Try
             Dim strCheckIn As String = "No"
             Dim strCheckOut As String = "No"
-            dateFrom.Text = dateFrom.Value.Day & "-" & GetMonth(dateFrom.Value.Month) & "-" & dateFrom.Value.Year & " 12:00 AM"
-            dateTo.Text = dateFrom.Value.Day & "-" & GetMonth(dateFrom.Value.Month) & "-" & dateFrom.Value.Year & " 11:59 PM"
+            dateFrom.Value = dateFrom.Value.Day & "-" & GetMonth(dateFrom.Value.Month) & "-" & dateFrom.Value.Year & " 12:00 AM"
+            dateTo.Value = dateFrom.Value.Day & "-" & GetMonth(dateFrom.Value.Month) & "-" & dateFrom.Value.Year & " 11:59 PM"
 
             Dim SQLQuery As String = "SELECT fDate,fCheckIn,fCheckInTime,fCheckOut,fCheckOutTime,fDurationHour,fStatus FROM tbEmployeeSchoolTime WHERE fLoginID = @UserID  and fDate>= @FromDate and fDate <= @ToDate "
             v11Command = New OleDbCommand(SQLQuery, v11Connection)
@@ -533,8 +533,8 @@ Public Class frmEmployeeSchoolTime
                 cmbCheckedOut.Text = "No"
                 txtHoursWorked.Text = ""
                 cmbEntryStatus.Text = ""
-                dateTimeIn.Text = Now
-                dateTimeOut.Text = Now
+                dateTimeIn.Value = Now
+                dateTimeOut.Value = Now
             End If
             myReader.Close()
             v11Connection.Close()
@@ -607,14 +607,14 @@ Public Class frmEmployeeSchoolTime
 
     Private Sub cmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
         Try
-            dateTo.Text = dateFrom.Value.Day & "-" & GetMonth(dateFrom.Value.Month) & "-" & dateFrom.Value.Year & " 11:59 PM"
+            dateTo.Value = dateFrom.Value.Day & "-" & GetMonth(dateFrom.Value.Month) & "-" & dateFrom.Value.Year & " 11:59 PM"
             Dim response As MsgBoxResult
             response = MsgBox("Do you really want to delete this entry?", MsgBoxStyle.YesNo, "Delete time entry")
             If response = MsgBoxResult.Yes Then
                 Dim SQLQuery As String = "Delete from tbEmployeeSchoolTime where fLoginID = @UserID  and fDate>= @FromDate and fDate <= @ToDate "
                 v11Command = New OleDbCommand(SQLQuery, v11Connection)
-                dateFrom.Text = dateFrom.Value.Day & "-" & GetMonth(dateFrom.Value.Month) & "-" & dateFrom.Value.Year & " 12:00 AM"
-                dateTo.Text = dateFrom.Value.Day & "-" & GetMonth(dateFrom.Value.Month) & "-" & dateFrom.Value.Year & " 11:59 PM"
+                dateFrom.Value = dateFrom.Value.Day & "-" & GetMonth(dateFrom.Value.Month) & "-" & dateFrom.Value.Year & " 12:00 AM"
+                dateTo.Value = dateFrom.Value.Day & "-" & GetMonth(dateFrom.Value.Month) & "-" & dateFrom.Value.Year & " 11:59 PM"
                 v11Command.Parameters.AddWithValue("@UserID", checkin_id)
                 v11Command.Parameters.AddWithValue("@FromDate", dateFrom.Value)
                 v11Command.Parameters.AddWithValue("@ToDate", dateTo.Value)

@@ -189,11 +189,11 @@ Public Class frmImportScores
         Dim NoOfRows As Integer = dtc.Rows.Count
         If NoOfRows = 1 Then
             xClass = Convert.ToString(dtc.Rows(0).Item(0))
-            dateStartTerm.Text = Convert.ToDateTime(dtc.Rows(0).Item(1))
+            dateStartTerm.Value = Convert.ToDateTime(dtc.Rows(0).Item(1))
             cmbTerm.Text = Convert.ToString(dtc.Rows(0).Item(2))
 
         Else
-            dateStartTerm.Text = GetCurrentServerDateTime()
+            dateStartTerm.Value = GetCurrentServerDateTime()
             cmbTerm.Text = ""
         End If
         v11DataSet.Reset()

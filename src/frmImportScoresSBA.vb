@@ -216,10 +216,10 @@ Public Class frmImportScoresSBA
             ' When no single term row matches, rclass stays empty and the class lookup below runs
             ' with an empty code.
             rclass = Convert.ToString(rssw.Rows(0).Item(0))
-            dateStartTerm.Text = Convert.ToDateTime(rssw.Rows(0).Item(1))
+            dateStartTerm.Value = Convert.ToDateTime(rssw.Rows(0).Item(1))
             cmbTerm.Text = Convert.ToString(rssw.Rows(0).Item(2))
         Else
-            dateStartTerm.Text = GetCurrentServerDateTime()
+            dateStartTerm.Value = GetCurrentServerDateTime()
             cmbTerm.Text = ""
         End If
 

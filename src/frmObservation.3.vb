@@ -300,7 +300,7 @@ Partial Public Class frmObservation
 
                 txtDemotionClass.Text = Convert.ToString(dt.Rows(0).Item(3))
                 ' A null fNextTermDate throws here and ends the load through the Catch.
-                dateNextTerm.Text = Convert.ToDateTime(dt.Rows(0).Item(4))
+                dateNextTerm.Value = Convert.ToDateTime(dt.Rows(0).Item(4))
                 cmbNextClass.Enabled = False
                 txtTerm.Text = Convert.ToString(dt.Rows(0).Item(5))
             Else
@@ -309,7 +309,7 @@ Partial Public Class frmObservation
 
                 txtPromotionClass.Text = ""
                 txtDemotionClass.Text = ""
-                dateNextTerm.Text = Now
+                dateNextTerm.Value = Now
 
                 txtClass.Clear()
                 txtTerm.Clear()

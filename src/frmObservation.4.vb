@@ -460,11 +460,11 @@ Partial Public Class frmObservation
                 Me.txtUserID.Text = Convert.ToString(sTable.Rows(0).Item(8))
                 ' Convert.ToDateTime throws on a DBNull, so a record with an empty date or time
                 ' stops here and the fields after it keep the previous student's values.
-                dateCreated.Text = Convert.ToDateTime(sTable.Rows(0).Item(9))
-                timeCreated.Text = Convert.ToDateTime(sTable.Rows(0).Item(10))
+                dateCreated.Value = Convert.ToDateTime(sTable.Rows(0).Item(9))
+                timeCreated.Value = Convert.ToDateTime(sTable.Rows(0).Item(10))
                 cmbAchievement.Text = Convert.ToString(sTable.Rows(0).Item(12))
-                dateObs.Text = Convert.ToDateTime(sTable.Rows(0).Item(13))
-                timeObs.Text = Convert.ToDateTime(sTable.Rows(0).Item(14))
+                dateObs.Value = Convert.ToDateTime(sTable.Rows(0).Item(13))
+                timeObs.Value = Convert.ToDateTime(sTable.Rows(0).Item(14))
                 txtLocation.Text = Convert.ToString(sTable.Rows(0).Item(15))
                 txtClassroomSetting.Text = Convert.ToString(sTable.Rows(0).Item(16))
                 txtObservation.Text = Convert.ToString(sTable.Rows(0).Item(17))

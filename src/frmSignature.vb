@@ -450,11 +450,11 @@ Public Class frmSignature
             classCode = Convert.ToString(oDTP.Rows(0).Item(0))
             ' A null start date makes Convert.ToDateTime throw. The error reaches the message box
             ' in cmbTermCode_SelectedIndexChanged.
-            dateStartTerm.Text = Convert.ToDateTime(oDTP.Rows(0).Item(1))
+            dateStartTerm.Value = Convert.ToDateTime(oDTP.Rows(0).Item(1))
             cmbTerm.Text = Convert.ToString(oDTP.Rows(0).Item(2))
 
         Else
-            dateStartTerm.Text = Now
+            dateStartTerm.Value = Now
             cmbTerm.Text = ""
 
         End If

@@ -370,10 +370,10 @@ Public Class frmSubjTeacher
         If vRecord = 1 Then
 
             vClassCode = Convert.ToString(vDataTable.Rows(0).Item(0))
-            dateStartTerm.Text = Convert.ToDateTime(vDataTable.Rows(0).Item(1))
+            dateStartTerm.Value = Convert.ToDateTime(vDataTable.Rows(0).Item(1))
             cmbTerm.Text = Convert.ToString(vDataTable.Rows(0).Item(2))
         Else
-            dateStartTerm.Text = Now
+            dateStartTerm.Value = Now
             cmbTerm.Text = ""
         End If
 

@@ -32,10 +32,10 @@ Public Class frmTermSubjectObs
         [myClass] = v11DataSet.Tables("Term")
         If [myClass].Rows.Count = 1 Then
             mycode = Convert.ToString([myClass].Rows(0).Item(0))
-            dateStartTerm.Text = Convert.ToDateTime([myClass].Rows(0).Item(1))
+            dateStartTerm.Value = Convert.ToDateTime([myClass].Rows(0).Item(1))
             cmbTerm.Text = Convert.ToString([myClass].Rows(0).Item(2))
         Else
-            dateStartTerm.Text = GetCurrentServerDateTime().Value
+            dateStartTerm.Value = GetCurrentServerDateTime().Value
             cmbTerm.Text = ""
         End If
         v11DataSet.Reset()

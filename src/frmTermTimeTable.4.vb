@@ -155,12 +155,12 @@ Partial Public Class frmTermTimeTable
         If JDno_results = 1 Then
             JDclass_code = Convert.ToString(JDv11DataTable.Rows(0).Item(0))
             ' A null start date cannot be converted and throws here.
-            dateStartTerm.Text = Convert.ToDateTime(JDv11DataTable.Rows(0).Item(1))
+            dateStartTerm.Value = Convert.ToDateTime(JDv11DataTable.Rows(0).Item(1))
             cmbTerm.Text = Convert.ToString(JDv11DataTable.Rows(0).Item(2))
         Else
             ' With no term row, the picker shows the server's current date instead of a stored
             ' start date.
-            dateStartTerm.Text = GetCurrentServerDateTime()
+            dateStartTerm.Value = GetCurrentServerDateTime()
             cmbTerm.Text = ""
         End If
 
