@@ -237,11 +237,15 @@ CREATE TABLE tbTermResults (
 CREATE TABLE tbTotalScores (
     ftermcode TEXT COLLATE NOCASE, fsubjno INTEGER, ftotalcs DOUBLE, ftotales DOUBLE
 );
+-- tbSBAScore: the zero rows that frmAssesssmentSBA seeds leave the test, achieved and exam
+-- columns out and read them back as numbers, so these default to 0 (as Access number fields do).
 CREATE TABLE tbSBAScore (
     fTermCode TEXT COLLATE NOCASE, fStudentNo TEXT COLLATE NOCASE, fSubjNo INTEGER, fSBA_1 DOUBLE,
-    fSBA_2 DOUBLE, fSBA_3 DOUBLE, fSBA_4 DOUBLE, fTest_1 DOUBLE, fTest_2 DOUBLE, fTest_3 DOUBLE, fTest_4 DOUBLE,
-    fAchieved_1 DOUBLE, fAchieved_2 DOUBLE, fAchieved_3 DOUBLE, fAchieved_4 DOUBLE, fRawExamsScore DOUBLE,
-    fSetExamTotal DOUBLE, fFinalES DOUBLE, fSBA_Total DOUBLE, fStudentName TEXT COLLATE NOCASE,
+    fSBA_2 DOUBLE, fSBA_3 DOUBLE, fSBA_4 DOUBLE, fTest_1 DOUBLE DEFAULT 0, fTest_2 DOUBLE DEFAULT 0,
+    fTest_3 DOUBLE DEFAULT 0, fTest_4 DOUBLE DEFAULT 0, fAchieved_1 DOUBLE DEFAULT 0,
+    fAchieved_2 DOUBLE DEFAULT 0, fAchieved_3 DOUBLE DEFAULT 0, fAchieved_4 DOUBLE DEFAULT 0,
+    fRawExamsScore DOUBLE DEFAULT 0, fSetExamTotal DOUBLE DEFAULT 0, fFinalES DOUBLE DEFAULT 0,
+    fSBA_Total DOUBLE, fStudentName TEXT COLLATE NOCASE,
     fUserID TEXT COLLATE NOCASE, fCreatedDate DATETIME, fCreatedTime DATETIME
 );
 CREATE TABLE tbSubjectTeacher (

@@ -462,7 +462,7 @@ Partial Public Class frmAssesssmentSBA
             GetUserPriv()
             GetTermSubjects()
             GetNoSubjects()
-            Me.cmbStudent.Text = cmbStudent.Items.Item(1)
+            Me.cmbStudent.Text = cmbStudent.Items.Item(0)
         Catch ex As Exception
             If v11Connection.State = ConnectionState.Open Then
                 v11Connection.Close()
