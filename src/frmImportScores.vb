@@ -193,7 +193,7 @@ Public Class frmImportScores
             cmbTerm.Text = Convert.ToString(dtc.Rows(0).Item(2))
 
         Else
-            dateStartTerm.Value = GetCurrentServerDateTime()
+            dateStartTerm.Value = GetCurrentServerDateTime().Value
             cmbTerm.Text = ""
         End If
         v11DataSet.Reset()

@@ -219,7 +219,7 @@ Public Class frmImportScoresSBA
             dateStartTerm.Value = Convert.ToDateTime(rssw.Rows(0).Item(1))
             cmbTerm.Text = Convert.ToString(rssw.Rows(0).Item(2))
         Else
-            dateStartTerm.Value = GetCurrentServerDateTime()
+            dateStartTerm.Value = GetCurrentServerDateTime().Value
             cmbTerm.Text = ""
         End If
 

@@ -160,7 +160,7 @@ Partial Public Class frmTermTimeTable
         Else
             ' With no term row, the picker shows the server's current date instead of a stored
             ' start date.
-            dateStartTerm.Value = GetCurrentServerDateTime()
+            dateStartTerm.Value = GetCurrentServerDateTime().Value
             cmbTerm.Text = ""
         End If
 
