@@ -22,7 +22,7 @@ Partial Public Class frmAssessment
         lov_type = "Term"
         lov_Table = "tbTerm"
         Dim lov As New me_LOV
-        lov.ShowDialog()
+        If lov.ShowDialog() <> DialogResult.OK Then Exit Sub
         If Not cmbTermCode.Items.Contains(lov_ID) Then cmbTermCode.Items.Add(lov_ID)
         cmbTermCode.Text = lov_ID
     End Sub
@@ -75,10 +75,6 @@ Partial Public Class frmAssessment
             cmdSave.Enabled = True
             cmdDelete.Enabled = True
 
-            stu_name_cmd = ""
-            cmdStudentName.Text = "Subject Marks Details"
-            FETCH_TERM_STUDENTS()
-
             If Not cmbClassCode.Items.Contains(Convert.ToString(t("fClassCode"))) Then cmbClassCode.Items.Add(Convert.ToString(t("fClassCode")))
             cmbClassCode.Text = Convert.ToString(t("fClassCode"))
             txtExpectedAttendance.Text = Val(Convert.ToString(t("fNoDays")))
@@ -93,6 +89,10 @@ Partial Public Class frmAssessment
                 Controls.Find("txtS" & i & "_Name", True)(0).Text = If(i <= noSubj, Convert.ToString(t("fSubject_" & i & "_Name")), "")
             Next
             Prepare_SubjectFields(noSubj)
+
+            stu_name_cmd = ""
+            cmdStudentName.Text = "Subject Marks Details"
+            FETCH_TERM_STUDENTS()
 
             v11DataSet.Reset()
             v11DataAdapter.SelectCommand.CommandText = "SELECT fClass,fAcademicYear FROM tbClass WHERE fClassCode=?"
@@ -205,7 +205,7 @@ Partial Public Class frmAssessment
         lov_Table = "tbEnrolledStudent"
         lov_TermCode = cmbTermCode.Text
         Dim lov As New me_LOV
-        lov.ShowDialog()
+        If lov.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         cmdNext.Visible = _recNo > 0
         cmdBack.Visible = _recNo > 0
@@ -257,7 +257,7 @@ Partial Public Class frmAssessment
         lov_Table = "tbStudentConduct"
         lov_add = True
         Dim lov As New me_LOV
-        lov.ShowDialog()
+        If lov.ShowDialog() <> DialogResult.OK Then Exit Sub
         If Not cmbConduct.Items.Contains(lov_Name) Then cmbConduct.Items.Add(lov_Name)
         cmbConduct.Text = lov_Name
     End Sub
@@ -267,7 +267,7 @@ Partial Public Class frmAssessment
         lov_Table = "tbStudentAttitude"
         lov_add = True
         Dim lov As New me_LOV
-        lov.ShowDialog()
+        If lov.ShowDialog() <> DialogResult.OK Then Exit Sub
         If Not cmbAttitude.Items.Contains(lov_Name) Then cmbAttitude.Items.Add(lov_Name)
         cmbAttitude.Text = lov_Name
     End Sub
@@ -277,7 +277,7 @@ Partial Public Class frmAssessment
         lov_Table = "tbSubjectInterest"
         lov_add = True
         Dim lov As New me_LOV
-        lov.ShowDialog()
+        If lov.ShowDialog() <> DialogResult.OK Then Exit Sub
         If Not cmbInterest.Items.Contains(lov_Name) Then cmbInterest.Items.Add(lov_Name)
         cmbInterest.Text = lov_Name
     End Sub

@@ -143,8 +143,8 @@ Public Class frmStudents
         lov_type = "Student"
         lov_Table = "tbStudent"
         Dim lov As New me_LOV
-        lov.ShowDialog()
-        If lov_ID <> "" Then FIND_STUDENT(lov_ID)
+        If lov.ShowDialog() <> DialogResult.OK Then Exit Sub
+        FIND_STUDENT(lov_ID)
     End Sub
 
     Private Sub cmdLookupMaternal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLookupMaternal.Click
@@ -152,7 +152,7 @@ Public Class frmStudents
         lov_type = "Maternal"
         lov_Table = "tbMother"
         Dim lov As New me_LOV
-        lov.ShowDialog()
+        If lov.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtMotherID.Text = lov_ID
         txtMaternal.Text = lov_Name
     End Sub
@@ -162,7 +162,7 @@ Public Class frmStudents
         lov_type = "Paternal"
         lov_Table = "tbFather"
         Dim lov As New me_LOV
-        lov.ShowDialog()
+        If lov.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtFatherID.Text = lov_ID
         txtPaternal.Text = lov_Name
     End Sub
@@ -172,7 +172,7 @@ Public Class frmStudents
         lov_type = "Guardian"
         lov_Table = "tbGuardian"
         Dim lov As New me_LOV
-        lov.ShowDialog()
+        If lov.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtGuardianID.Text = lov_ID
         txtGuardian.Text = lov_Name
     End Sub
@@ -182,7 +182,7 @@ Public Class frmStudents
         lov_type = "Nationality"
         lov_Table = "tbNationality"
         Dim lov As New me_LOV
-        lov.ShowDialog()
+        If lov.ShowDialog() <> DialogResult.OK Then Exit Sub
         If Not cmbNationality.Items.Contains(lov_Name) Then cmbNationality.Items.Add(lov_Name)
         cmbNationality.Text = lov_Name
     End Sub
