@@ -206,8 +206,8 @@ Partial Public Class frmAttendance
         myProgressBar.Minimum = 0
         myProgressBar.Step = 1
         ' set date time picker values
-        dateFrom.Text = dateCR.Value.Day & "-" & GetMonth(dateCR.Value.Month) & "-" & dateCR.Value.Year & " 12:00 AM"
-        dateTo.Text = dateCR.Value.Day & "-" & GetMonth(dateCR.Value.Month) & "-" & dateCR.Value.Year & " 11:59 PM"
+        dateFrom.Value = dateCR.Value.Day & "-" & GetMonth(dateCR.Value.Month) & "-" & dateCR.Value.Year & " 12:00 AM"
+        dateTo.Value = dateCR.Value.Day & "-" & GetMonth(dateCR.Value.Month) & "-" & dateCR.Value.Year & " 11:59 PM"
         ' initialise
         Dim sorting_query As String
         Dim sortingreader As OleDb.OleDbDataReader
@@ -288,7 +288,7 @@ Partial Public Class frmAttendance
     ' command button to go back one day - date register
     Private Sub cmdBackDate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBackDate.Click
         ' goto previous date
-        dateCR.Text = dateCR.Value.Date.AddDays(-1)
+        dateCR.Value = dateCR.Value.Date.AddDays(-1)
 
 
         ' reuse code for finding the class register
@@ -299,7 +299,7 @@ Partial Public Class frmAttendance
     ' command button to go forward one day - date register
     Private Sub cmdForwardDate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdForwardDate.Click
         ' goto next date
-        dateCR.Text = dateCR.Value.Date.AddDays(1)
+        dateCR.Value = dateCR.Value.Date.AddDays(1)
 
         ' reuse code for finding the class register
         cmdFindCR_Click(sender, e)
@@ -307,7 +307,7 @@ Partial Public Class frmAttendance
 
     ' move to the next record
 
-    Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
         Try
             ' check for access rights
             If f_acct_manage <> "Yes" Then
@@ -335,7 +335,7 @@ Partial Public Class frmAttendance
     End Sub
 
     ' move to the previous record
-    Private Sub cmdBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBack.Click
         Try
             ' check for access rights
             If f_acct_manage <> "Yes" Then
@@ -423,7 +423,7 @@ Partial Public Class frmAttendance
 
     End Sub
 
-    Private Sub listboxCount_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub listboxCount_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles listboxCount.MouseClick
         ' Clicking a count selects the same row in every parallel list, so all lists must hold the
         ' same students in the same order.
         listIndex = listboxCount.SelectedIndex
@@ -441,7 +441,7 @@ Partial Public Class frmAttendance
         FindStudentPicture(listboxES_ID.SelectedItem)
     End Sub
 
-    Private Sub cmdSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSettings.Click
 
         isStudentEmployeeSBA = 0
 
