@@ -115,4 +115,20 @@ Public Class DashboardTests
         Assert.Contains(TestDatabase.Messages, Function(m) m.Contains("delete the accounts under this base account first"))
     End Sub
 
+    <Fact>
+    Public Sub TheMainWindowOpensTheDashboardInsideItWithTheSchoolsCrest()
+        TestDatabase.UseNewDatabase()
+        FenririoSchooTime.fappuserid = "Admin"
+        Using crest As New Drawing.Bitmap(12, 10), stream As New IO.MemoryStream
+            crest.Save(stream, Drawing.Imaging.ImageFormat.Png)
+            Scalar("INSERT INTO tbSchool (fSchoolNumber, fSchoolName, fSchoolCrestImagePath) VALUES (?, ?, ?)", "SC1", "My School", stream.ToArray())
+        End Using
+        Dim main As New frmMain
+        main.Show()
+        Dim dashboard As frmProfessionalLook = main.MdiChildren.OfType(Of frmProfessionalLook)().Single()
+        Assert.Equal(12, Field(Of PictureBox)(dashboard, "picLogoCrest").Image.Width)
+        Assert.Equal("My School", Field(Of Label)(main, "lblSchoolName").Text)
+        main.Close()
+    End Sub
+
 End Class
