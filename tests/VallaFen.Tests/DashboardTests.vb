@@ -39,6 +39,7 @@ Public Class DashboardTests
         Raise(form, "cmdRestore_Click", PickFile(backup))
         Assert.Contains(TestDatabase.Messages, Function(m) m.Contains("restored"))
         Assert.Equal("My School", Scalar("SELECT fSchoolName FROM tbClientSchool WHERE fSchoolNumber = ?", "SC1"))
+        IO.File.Delete(backup)
     End Sub
 
     ''' <summary>A tiny SMTP server on this machine: answers one client and keeps what it was sent.</summary>
