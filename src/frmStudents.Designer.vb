@@ -141,7 +141,7 @@ Partial Class frmStudents
         Me.Panel1.Controls.Add(Me.cmdPicture)
         Me.Panel1.Location = New System.Drawing.Point(8, 36)
         Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(624, 354)
+        Me.Panel1.Size = New System.Drawing.Size(624, 380)
         Me.Panel1.TabIndex = 49
         '
         'Label2
@@ -568,7 +568,7 @@ Partial Class frmStudents
         Me.cmdNew.BackColor = System.Drawing.Color.Silver
         Me.cmdNew.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.cmdNew.ForeColor = System.Drawing.Color.Teal
-        Me.cmdNew.Location = New System.Drawing.Point(320, 398)
+        Me.cmdNew.Location = New System.Drawing.Point(320, 424)
         Me.cmdNew.Name = "cmdNew"
         Me.cmdNew.Size = New System.Drawing.Size(100, 26)
         Me.cmdNew.TabIndex = 45
@@ -581,7 +581,7 @@ Partial Class frmStudents
         Me.cmdSave.BackColor = System.Drawing.Color.Silver
         Me.cmdSave.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.cmdSave.ForeColor = System.Drawing.Color.Teal
-        Me.cmdSave.Location = New System.Drawing.Point(425, 398)
+        Me.cmdSave.Location = New System.Drawing.Point(425, 424)
         Me.cmdSave.Name = "cmdSave"
         Me.cmdSave.Size = New System.Drawing.Size(100, 26)
         Me.cmdSave.TabIndex = 46
@@ -594,7 +594,7 @@ Partial Class frmStudents
         Me.cmdClose.BackColor = System.Drawing.Color.Silver
         Me.cmdClose.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.cmdClose.ForeColor = System.Drawing.Color.Teal
-        Me.cmdClose.Location = New System.Drawing.Point(530, 398)
+        Me.cmdClose.Location = New System.Drawing.Point(530, 424)
         Me.cmdClose.Name = "cmdClose"
         Me.cmdClose.Size = New System.Drawing.Size(100, 26)
         Me.cmdClose.TabIndex = 47
@@ -625,7 +625,7 @@ Partial Class frmStudents
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.Teal
-        Me.ClientSize = New System.Drawing.Size(640, 434)
+        Me.ClientSize = New System.Drawing.Size(640, 460)
         Me.ControlBox = False
         Me.Controls.Add(Me.cmdNew)
         Me.Controls.Add(Me.cmdSave)
