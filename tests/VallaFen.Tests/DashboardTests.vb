@@ -31,6 +31,9 @@ Public Class DashboardTests
         FenririoSchooTime.fappuserid = "Admin"
         Dim backup As String = IO.Path.Combine(IO.Path.GetTempPath(), "vallafen-backup-" & Guid.NewGuid().ToString("N") & ".accdb")
         Dim form As New frmDBA
+        ' Mono's file dialog would otherwise reopen the folder it showed last, and hangs when that folder is gone.
+        Field(Of SaveFileDialog)(form, "SaveFileDialog1").InitialDirectory = IO.Path.GetTempPath()
+        Field(Of OpenFileDialog)(form, "OpenFileDialog1").InitialDirectory = IO.Path.GetTempPath()
         Raise(form, "frmDBA_Load")
         Raise(form, "cmdBackup_Click", PickFile(backup))
         Assert.Contains(TestDatabase.Messages, Function(m) m.Contains("backed up"))

@@ -40,7 +40,13 @@ Public Module TestDatabase
                         Messages.Add(String.Join(" ", open.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) CStr(f.GetValue(open)))) & " " & open.Text)
                         open.Close()
                     ElseIf onDialog IsNot Nothing Then
-                        onDialog(open)
+                        Try
+                            onDialog(open)
+                        Catch ex As Exception
+                            ' A dialog the test could not answer is closed, so the test fails rather than waits.
+                            Messages.Add(ex.Message)
+                            open.Close()
+                        End Try
                     Else
                         open.Close()
                     End If
