@@ -348,7 +348,7 @@ Partial Public Class frmAssesssmentSBA
         lov_type = "Term"
         lov_Table = "tbTerm"
         Dim m_LOV As New me_LOV
-        m_LOV.ShowDialog()
+        If m_LOV.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' lov_ID comes from the lookup dialog. It is added to the list if missing so that the text
         ' set below matches an item.
         If cmbTermCode.Items.Contains(lov_ID) Then

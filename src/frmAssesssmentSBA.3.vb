@@ -85,7 +85,7 @@ Partial Public Class frmAssesssmentSBA
         lov_Table = "tbEnrolledStudent"
         lov_TermCode = cmbTermCode.Text
         Dim lookup As New me_LOV
-        lookup.ShowDialog()
+        If lookup.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         If _recNo > 0 Then
             cmdNext.Visible = True

@@ -107,7 +107,7 @@ Partial Public Class frmAttendance
             lov_add = False
 
             Dim lov_Look As New me_LOV
-            lov_Look.ShowDialog()
+            If lov_Look.ShowDialog() <> DialogResult.OK Then Exit Sub
             ' A cancelled lookup or an unknown name ends up in the Catch and shows the not-found
             ' message.
             Me.listboxES_Name.SelectedItem = lov_Name

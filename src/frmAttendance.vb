@@ -254,7 +254,7 @@ Partial Public Class frmAttendance
         _recNo = 0
         _n_checker = 0
         Dim mLov As New me_LOV
-        mLov.ShowDialog()
+        If mLov.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         ' The returned ID is added when it is missing, so that setting Text below shows it as an
         ' item.

@@ -193,7 +193,7 @@ Public Class frmDutyRoster
         lov_type = "Term Dates"
         lov_Table = "tbTermDates"
         Dim Frm_Lov As New me_LOV
-        Frm_Lov.ShowDialog()
+        If Frm_Lov.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' Setting the ID fires TextChanged, which loads the term through FindTerm.
         txtTermDatesID.Text = lov_ID
 
@@ -247,7 +247,7 @@ Public Class frmDutyRoster
         lov_type = "Active Employees"
         lov_Table = "tbEmployee"
         Dim Frm_Lov As New me_LOV
-        Frm_Lov.ShowDialog()
+        If Frm_Lov.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' Only names not yet in the list are added, so repeated lookups do not create duplicates.
         If (cmbSelectTeacher.Items.Contains(lov_Name)) Then
         Else
@@ -804,7 +804,7 @@ Public Class frmDutyRoster
         lov_type = "Duty Roster"
         lov_Table = "tbDutyRoster"
         Dim Frm_Lov As New me_LOV
-        Frm_Lov.ShowDialog()
+        If Frm_Lov.ShowDialog() <> DialogResult.OK Then Exit Sub
         cmbID.Text = lov_ID
 
         If _recNo > 0 Then

@@ -42,7 +42,7 @@ Public Class frmEmpBank
         lov_Table = "tbBank"
         lov_add = True
         Dim loads As New me_LOV
-        loads.ShowDialog()
+        If loads.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' Add the lookup's bank if missing so the next Text assignment can select it.
         If cmbBank.Items.Contains(lov_Name) Then
         Else

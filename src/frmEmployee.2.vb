@@ -275,7 +275,7 @@ Partial Public Class frmEmployee
         lov_type = "Application Users"
         lov_Table = "tbApplicationUsers"
         Dim lov_screen As New me_LOV
-        lov_screen.ShowDialog()
+        If lov_screen.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         ' lov_ID and lov_Name are read after the dialog closes.
         txtLogin.Text = lov_ID
@@ -359,7 +359,7 @@ Partial Public Class frmEmployee
         lov_type = "Employees"
         lov_Table = "tbEmployee"
         Dim lov_screen As New me_LOV
-        lov_screen.ShowDialog()
+        If lov_screen.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         txtEmpID.Text = lov_ID
         txtMaternal.Clear()

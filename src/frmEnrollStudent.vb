@@ -191,7 +191,7 @@ Partial Public Class frmEnrollStudent
             lov_type = "Term"
             lov_Table = "tbTerm"
             Dim lov_Look As New me_LOV
-            lov_Look.ShowDialog()
+            If lov_Look.ShowDialog() <> DialogResult.OK Then Exit Sub
             If lov_Look.DialogResult = DialogResult.OK Then
                 If cmbTermCodeImport.Items.Contains(lov_ID) = False Then cmbTermCodeImport.Items.Add(lov_ID)
                 cmbTermCodeImport.Text = lov_ID

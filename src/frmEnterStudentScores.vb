@@ -257,7 +257,7 @@ Public Class frmEnterStudentScores
         lov_Table = "tbEnrolledStudent"
         lov_TermCode = subjTermCode
         Dim lov As New me_LOV
-        lov.ShowDialog()
+        If lov.ShowDialog() <> DialogResult.OK Then Exit Sub
         If _recNo > 0 Then
             cmdNext.Visible = True
             cmdBack.Visible = True

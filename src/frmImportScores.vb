@@ -135,7 +135,7 @@ Public Class frmImportScores
         lov_type = "Term"
         lov_Table = "tbTerm"
         Dim l As New me_LOV
-        l.ShowDialog()
+        If l.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         If cmbTermCode.Items.Contains(lov_ID) Then
 
@@ -150,7 +150,7 @@ Public Class frmImportScores
         lov_Table = "tbSubject"
         lov_add = True
         Dim l As New me_LOV
-        l.ShowDialog()
+        If l.ShowDialog() <> DialogResult.OK Then Exit Sub
         If cmbS_1.Items.Contains(lov_ID) Then
 
         Else

@@ -154,7 +154,7 @@ Public Class frmImportScoresSBA
         lov_type = "Term"
         lov_Table = "tbTerm"
         Dim dlg As New me_LOV
-        dlg.ShowDialog()
+        If dlg.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' A drop-down list only accepts Text that matches an item, so a code chosen in the lookup
         ' is added before it is selected.
         If cmbTermCode.Items.Contains(lov_ID) Then
@@ -169,7 +169,7 @@ Public Class frmImportScoresSBA
         lov_Table = "tbSubject"
         lov_add = True
         Dim dlg As New me_LOV
-        dlg.ShowDialog()
+        If dlg.ShowDialog() <> DialogResult.OK Then Exit Sub
         If cmbS_1.Items.Contains(lov_ID) Then
         Else
             cmbS_1.Items.Add(lov_ID)

@@ -79,7 +79,7 @@ Partial Public Class frmObservation
         lov_type = "Term"
         lov_Table = "tbTerm"
         Dim lov As New me_LOV
-        lov.ShowDialog()
+        If lov.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' The looked-up value is added only once and then selected, so repeated lookups do not
         ' duplicate combo items.
         If Me.cmbTermCode.Items.Contains(lov_ID) Then
@@ -110,7 +110,7 @@ Partial Public Class frmObservation
         lov_Table = "tbEnrolledStudent"
         lov_TermCode = Me.cmbTermCode.Text
         Dim lov As New me_LOV
-        lov.ShowDialog()
+        If lov.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         If (_recNo > 0) Then
             cmdNext.Visible = True
@@ -734,7 +734,7 @@ Partial Public Class frmObservation
         lov_Table = "tbStudentConduct"
         lov_add = True
         Dim lov As New me_LOV
-        lov.ShowDialog()
+        If lov.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         ' Unlike the term and student lookups, lov_add is True here; the chosen name is added once
         ' and then selected.
@@ -752,7 +752,7 @@ Partial Public Class frmObservation
         lov_Table = "tbStudentAttitude"
         lov_add = True
         Dim lov As New me_LOV
-        lov.ShowDialog()
+        If lov.ShowDialog() <> DialogResult.OK Then Exit Sub
         If Me.cmbAttitude.Items.Contains(lov_Name) Then
 
         Else
@@ -767,7 +767,7 @@ Partial Public Class frmObservation
         lov_Table = "tbSubjectInterest"
         lov_add = True
         Dim lov As New me_LOV
-        lov.ShowDialog()
+        If lov.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         If Me.cmbInterest.Items.Contains(lov_Name) Then
 
@@ -804,7 +804,7 @@ Partial Public Class frmObservation
         lov_Table = "tbObsSetting"
         lov_add = True
         Dim lov As New me_LOV
-        lov.ShowDialog()
+        If lov.ShowDialog() <> DialogResult.OK Then Exit Sub
         Me.txtClassroomSetting.Text = lov_Name
     End Sub
 
@@ -813,7 +813,7 @@ Partial Public Class frmObservation
         lov_Table = "tbObsLocation"
         lov_add = True
         Dim lov As New me_LOV
-        lov.ShowDialog()
+        If lov.ShowDialog() <> DialogResult.OK Then Exit Sub
         Me.txtLocation.Text = lov_Name
     End Sub
 
@@ -822,7 +822,7 @@ Partial Public Class frmObservation
         lov_Table = "tbObsObserved"
         lov_add = True
         Dim lov As New me_LOV
-        lov.ShowDialog()
+        If lov.ShowDialog() <> DialogResult.OK Then Exit Sub
         Me.txtObservation.Text = lov_Name
     End Sub
 

@@ -9,7 +9,7 @@ Partial Public Class frmObservation
         Dim _lov As New me_LOV
         ' ShowDialog blocks until the list closes, so lov_Name is read only after a choice can
         ' have been made. lov_type, lov_Table and lov_add must be set before this call.
-        _lov.ShowDialog()
+        If _lov.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtSpecial.Text = lov_Name
     End Sub
 
@@ -18,7 +18,7 @@ Partial Public Class frmObservation
         lov_Table = "tbObsPrediction"
         lov_add = True
         Dim _lov As New me_LOV
-        _lov.ShowDialog()
+        If _lov.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtPrediction.Text = lov_Name
     End Sub
     Private Sub cmbPromoted_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbPromoted.SelectedIndexChanged

@@ -61,7 +61,7 @@ Partial Public Class frmObservation
         lov_Table = "tbAchievementKey"
 
         Dim lov As New me_LOV
-        lov.ShowDialog()
+        If lov.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         If cmbAchievement.Items.Contains(lov_ID) Then
         Else
@@ -183,7 +183,7 @@ Partial Public Class frmObservation
         obsSC = Me.lblSubjectCode.Text
 
         Dim lov2 As New me_LOV
-        lov2.ShowDialog()
+        If lov2.ShowDialog() <> DialogResult.OK Then Exit Sub
 
     End Sub
 
@@ -199,7 +199,7 @@ Partial Public Class frmObservation
         lov_Table = "tbGradingSystemKey"
 
         Dim lov As New me_LOV
-        lov.ShowDialog()
+        If lov.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         If cmbGrade.Items.Contains(lov_ID) Then
         Else

@@ -468,7 +468,7 @@ Partial Public Class frmOptions
         lov_Table = "tbMaritalStatus"
         lov_add = True
         Dim form As New me_LOV
-        form.ShowDialog()
+        If form.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' The Contains check stops the same entry being added to the list twice. The returned name
         ' is then selected either way.
         If cmbMaritalStatus.Items.Contains(lov_Name) Then
@@ -487,7 +487,7 @@ Partial Public Class frmOptions
         lov_Table = "tbProfession"
         lov_add = True
         Dim form As New me_LOV
-        form.ShowDialog()
+        If form.ShowDialog() <> DialogResult.OK Then Exit Sub
         If cmbProfession.Items.Contains(lov_Name) Then
 
         Else

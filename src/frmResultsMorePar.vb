@@ -197,7 +197,7 @@ Public Class frmResultsMorePar
         lov_add = True
 
         Dim x As New me_LOV
-        x.ShowDialog()
+        If x.ShowDialog() <> DialogResult.OK Then Exit Sub
 
 
         If cmbSubjID.Items.Contains(lov_ID) = False Then
@@ -276,7 +276,7 @@ Public Class frmResultsMorePar
         lov_add = True
 
         Dim x As New me_LOV
-        x.ShowDialog()
+        If x.ShowDialog() <> DialogResult.OK Then Exit Sub
 
 
         If cmbExamType.Items.Contains(lov_Name) = False Then

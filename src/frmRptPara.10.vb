@@ -81,7 +81,7 @@ Partial Public Class frmRptPara
         lov_type = "Salary Item"
         lov_Table = "tbSalaryItem"
         Dim lovEntry As New me_LOV
-        lovEntry.ShowDialog()
+        If lovEntry.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' lov_ID is read only after the modal ShowDialog call returns.
         txtSalaryItem.Text = lov_ID
     End Sub

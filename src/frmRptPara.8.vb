@@ -516,7 +516,7 @@ Partial Public Class frmRptPara
         lov_Table = "tbStudent"
         lov_add = False
         Dim myForm As New me_LOV
-        myForm.ShowDialog()
+        If myForm.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         txtSt_No.Text = lov_ID
         lblStudentNom.Text = lov_Name
@@ -533,7 +533,7 @@ Partial Public Class frmRptPara
         lov_Table = "tbPhysicalStatus"
         lov_add = False
         Dim myForm As New me_LOV
-        myForm.ShowDialog()
+        If myForm.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         txtSt_Health.Text = lov_ID
         txtSt_Health_Name.Text = lov_Name
@@ -546,7 +546,7 @@ Partial Public Class frmRptPara
         lov_Table = "tbAllergies"
         lov_add = False
         Dim myForm As New me_LOV
-        myForm.ShowDialog()
+        If myForm.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         txtSt_Allergies.Text = lov_ID
         txtSt_Allergies_Name.Text = lov_Name
@@ -560,7 +560,7 @@ Partial Public Class frmRptPara
         lov_Table = "tbBloodGroup"
         lov_add = False
         Dim myForm As New me_LOV
-        myForm.ShowDialog()
+        If myForm.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         ' This picker stores the name, not the ID, in its field, and has no separate name box.
         txtSt_BloodGroup.Text = lov_Name
@@ -573,7 +573,7 @@ Partial Public Class frmRptPara
         lov_Table = "tbSpecialDiet"
         lov_add = False
         Dim myForm As New me_LOV
-        myForm.ShowDialog()
+        If myForm.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         txtSt_SpDiet.Text = lov_ID
         txtSt_SpDiet_Name.Text = lov_Name
@@ -586,7 +586,7 @@ Partial Public Class frmRptPara
         lov_Table = "tbMother"
         lov_add = False
         Dim myForm As New me_LOV
-        myForm.ShowDialog()
+        If myForm.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         txtSt_Maternal.Text = lov_ID
         txtSt_Maternal_Name.Text = lov_Name
@@ -599,7 +599,7 @@ Partial Public Class frmRptPara
         lov_Table = "tbFather"
         lov_add = False
         Dim myForm As New me_LOV
-        myForm.ShowDialog()
+        If myForm.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         txtSt_Paternal.Text = lov_ID
         txtSt_Paternal_Name.Text = lov_Name
@@ -612,7 +612,7 @@ Partial Public Class frmRptPara
         lov_Table = "tbGuardian"
         lov_add = False
         Dim myForm As New me_LOV
-        myForm.ShowDialog()
+        If myForm.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         txtSt_Guardian.Text = lov_ID
         txtSt_Guardian_Name.Text = lov_Name
@@ -625,7 +625,7 @@ Partial Public Class frmRptPara
         lov_Table = "tbSchool"
         lov_add = False
         Dim myForm As New me_LOV
-        myForm.ShowDialog()
+        If myForm.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         txtSt_PrSch.Text = lov_ID
         txtSt_PrSch_Name.Text = lov_Name
@@ -638,7 +638,7 @@ Partial Public Class frmRptPara
         lov_Table = "tbReligion"
         lov_add = False
         Dim myForm As New me_LOV
-        myForm.ShowDialog()
+        If myForm.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         txtSt_Religion.Text = lov_ID
         txtSt_Religion_Name.Text = lov_Name
@@ -651,7 +651,7 @@ Partial Public Class frmRptPara
         lov_Table = "tbPersonality"
         lov_add = False
         Dim myForm As New me_LOV
-        myForm.ShowDialog()
+        If myForm.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         txtSt_Person.Text = lov_ID
         txtSt_Person_Name.Text = lov_Name
@@ -664,7 +664,7 @@ Partial Public Class frmRptPara
         lov_Table = "tbNationality"
         lov_add = False
         Dim myForm As New me_LOV
-        myForm.ShowDialog()
+        If myForm.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         txtSt_Country.Text = lov_ID
         txtSt_Country_Name.Text = lov_Name
@@ -677,7 +677,7 @@ Partial Public Class frmRptPara
         lov_Table = "tbDistrict"
         lov_add = False
         Dim myForm As New me_LOV
-        myForm.ShowDialog()
+        If myForm.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         txtSt_District.Text = lov_ID
         txtSt_District_Name.Text = lov_Name
@@ -690,7 +690,7 @@ Partial Public Class frmRptPara
         lov_Table = "tbCityTown"
         lov_add = False
         Dim myForm As New me_LOV
-        myForm.ShowDialog()
+        If myForm.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         txtSt_City.Text = lov_ID
         txtSt_City_Name.Text = lov_Name
@@ -703,7 +703,7 @@ Partial Public Class frmRptPara
         lov_Table = "tbSuburb"
         lov_add = False
         Dim myForm As New me_LOV
-        myForm.ShowDialog()
+        If myForm.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         txtSt_Suburb.Text = lov_ID
         txtSt_Suburb_Name.Text = lov_Name

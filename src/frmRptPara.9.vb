@@ -218,7 +218,7 @@ Partial Public Class frmRptPara
         ' first. ShowDialog blocks until the dialog closes, and only then are lov_ID and lov_Name
         ' read back.
         Dim frmObj As New me_LOV
-        frmObj.ShowDialog()
+        If frmObj.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtsp_No.Text = lov_ID
         txtsp_Name.Text = lov_Name
     End Sub
@@ -229,7 +229,7 @@ Partial Public Class frmRptPara
 
         lov_add = False
         Dim frmObj As New me_LOV
-        frmObj.ShowDialog()
+        If frmObj.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtsp_MaritalStatus.Text = lov_ID
         txtsp_MaritalStatus_Name.Text = lov_Name
     End Sub
@@ -240,7 +240,7 @@ Partial Public Class frmRptPara
 
         lov_add = False
         Dim frmObj As New me_LOV
-        frmObj.ShowDialog()
+        If frmObj.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtsp_ProfessionID.Text = lov_ID
         txtsp_ProfessionID_Name.Text = lov_Name
     End Sub
@@ -251,7 +251,7 @@ Partial Public Class frmRptPara
 
         lov_add = False
         Dim frmObj As New me_LOV
-        frmObj.ShowDialog()
+        If frmObj.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtsp_BusinessID.Text = lov_ID
         txtsp_BusinessID_Name.Text = lov_Name
     End Sub
@@ -262,7 +262,7 @@ Partial Public Class frmRptPara
 
         lov_add = False
         Dim frmObj As New me_LOV
-        frmObj.ShowDialog()
+        If frmObj.ShowDialog() <> DialogResult.OK Then Exit Sub
         txten_studNo.Text = lov_ID
         ' The student lookup also returns a term code in lov_TCM, which prefills the term field so
         ' it need not be picked separately.
@@ -330,7 +330,7 @@ Partial Public Class frmRptPara
         lov_Table = "tbEnrolledStudent"
 
         Dim frmObj As New me_LOV
-        frmObj.ShowDialog()
+        If frmObj.ShowDialog() <> DialogResult.OK Then Exit Sub
         txten_termcode.Text = lov_ID
     End Sub
 
@@ -340,7 +340,7 @@ Partial Public Class frmRptPara
 
         lov_add = False
         Dim frmObj As New me_LOV
-        frmObj.ShowDialog()
+        If frmObj.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtre_StudNo.Text = lov_ID
         lblStudentName.Text = lov_Name
         txtre_termcode.Text = lov_TCM
@@ -359,7 +359,7 @@ Partial Public Class frmRptPara
             lov_Table = "tbTerm"
 
             Dim frmObj As New me_LOV
-            frmObj.ShowDialog()
+            If frmObj.ShowDialog() <> DialogResult.OK Then Exit Sub
             txtre_termcode.Text = lov_ID
         Else
             lov_Stu_ID = txtre_StudNo.Text
@@ -369,7 +369,7 @@ Partial Public Class frmRptPara
             lov_Table = "tbEnrolledStudent"
 
             Dim frmObj As New me_LOV
-            frmObj.ShowDialog()
+            If frmObj.ShowDialog() <> DialogResult.OK Then Exit Sub
             txtre_termcode.Text = lov_ID
         End If
     End Sub
@@ -380,7 +380,7 @@ Partial Public Class frmRptPara
 
         lov_add = False
         Dim frmObj As New me_LOV
-        frmObj.ShowDialog()
+        If frmObj.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' For attitude, conduct and interest, the name is kept rather than the ID, because only
         ' the name appears in the field.
         txtre_attitude.Text = lov_Name
@@ -392,7 +392,7 @@ Partial Public Class frmRptPara
 
         lov_add = False
         Dim frmObj As New me_LOV
-        frmObj.ShowDialog()
+        If frmObj.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtre_conduct.Text = lov_Name
     End Sub
 
@@ -402,7 +402,7 @@ Partial Public Class frmRptPara
 
         lov_add = False
         Dim frmObj As New me_LOV
-        frmObj.ShowDialog()
+        If frmObj.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtre_interest.Text = lov_Name
     End Sub
 
@@ -622,7 +622,7 @@ Partial Public Class frmRptPara
         lov_Table = "tbAccount"
         lov_add = False
         Dim frmObj As New me_LOV
-        frmObj.ShowDialog()
+        If frmObj.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtAccountID.Text = lov_ID
         txtAccountName.Text = lov_Name
     End Sub
@@ -643,7 +643,7 @@ Partial Public Class frmRptPara
         lov_Table = "tbStudent"
         lov_add = False
         Dim frmObj As New me_LOV
-        frmObj.ShowDialog()
+        If frmObj.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtacc_studentID.Text = lov_ID
         txtacc_TermCode.Text = lov_TCM
         lblStudentNom.Text = lov_Name
@@ -657,7 +657,7 @@ Partial Public Class frmRptPara
             lov_type = "Term"
             lov_Table = "tbTerm"
             Dim frmObj As New me_LOV
-            frmObj.ShowDialog()
+            If frmObj.ShowDialog() <> DialogResult.OK Then Exit Sub
             txtacc_TermCode.Text = lov_ID
         Else
             lov_Stu_ID = txtacc_studentID.Text
@@ -667,7 +667,7 @@ Partial Public Class frmRptPara
             lov_Table = "tbEnrolledStudent"
 
             Dim frmObj As New me_LOV
-            frmObj.ShowDialog()
+            If frmObj.ShowDialog() <> DialogResult.OK Then Exit Sub
             txtacc_TermCode.Text = lov_ID
         End If
     End Sub
@@ -725,7 +725,7 @@ Partial Public Class frmRptPara
         ' below adds it to the combo only once, then selects it.
         lov_add = True
         Dim frmObj As New me_LOV
-        frmObj.ShowDialog()
+        If frmObj.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' Contains compares the whole item, so a name already in the list is never added a second
         ' time.
         If cmbMaritalStatus.Items.Contains(lov_Name) Then
@@ -742,7 +742,7 @@ Partial Public Class frmRptPara
         lov_Table = "tbReligion"
         lov_add = True
         Dim frmObj As New me_LOV
-        frmObj.ShowDialog()
+        If frmObj.ShowDialog() <> DialogResult.OK Then Exit Sub
         If cmbReligion.Items.Contains(lov_Name) Then
             'Do not do anything.
         Else
@@ -756,7 +756,7 @@ Partial Public Class frmRptPara
         lov_Table = "tbEmployeeType"
         lov_add = True
         Dim frmObj As New me_LOV
-        frmObj.ShowDialog()
+        If frmObj.ShowDialog() <> DialogResult.OK Then Exit Sub
         If cmbEmpType.Items.Contains(lov_Name) Then
             'Do not do anything.
         Else
@@ -770,7 +770,7 @@ Partial Public Class frmRptPara
         lov_Table = "tbSubjectInterest"
         lov_add = True
         Dim frmObj As New me_LOV
-        frmObj.ShowDialog()
+        If frmObj.ShowDialog() <> DialogResult.OK Then Exit Sub
         If cmbInterest.Items.Contains(lov_Name) Then
             'Do not do anything.
         Else
@@ -785,7 +785,7 @@ Partial Public Class frmRptPara
 
         lov_Table = "tbNationality"
         Dim frmObj As New me_LOV
-        frmObj.ShowDialog()
+        If frmObj.ShowDialog() <> DialogResult.OK Then Exit Sub
         If cmbNationality.Items.Contains(lov_Name) Then
             'Do not do anything.
         Else
@@ -799,7 +799,7 @@ Partial Public Class frmRptPara
         lov_Table = "tbSuburb"
         lov_add = True
         Dim frmObj As New me_LOV
-        frmObj.ShowDialog()
+        If frmObj.ShowDialog() <> DialogResult.OK Then Exit Sub
         If cmbSuburb.Items.Contains(lov_Name) Then
             'Do not do anything.
         Else
@@ -813,7 +813,7 @@ Partial Public Class frmRptPara
         lov_type = "Employees"
         lov_Table = "tbEmployee"
         Dim frmObj As New me_LOV
-        frmObj.ShowDialog()
+        If frmObj.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtEmpID.Text = lov_ID
         ' The employee name is shown in the same label used for student names.
         lblStudentNom.Text = lov_Name

@@ -337,7 +337,7 @@ Public Class frmSubjTeacher
         lov_type = "Term"
         lov_Table = "tbTerm"
         Dim lov As New me_LOV
-        lov.ShowDialog()
+        If lov.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         ' The code is added before Text is set because cmbTermCode is a DropDownList and ignores
         ' text that matches no item.
@@ -427,7 +427,7 @@ Public Class frmSubjTeacher
         lov_type = "Active Employees"
         lov_Table = "tbEmployee"
         Dim lov As New me_LOV
-        lov.ShowDialog()
+        If lov.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         If cmbSubjTeacher.Items.Contains(lov_Name) Then
 

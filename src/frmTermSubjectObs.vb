@@ -14,7 +14,7 @@ Public Class frmTermSubjectObs
         lov_type = "Term"
         lov_Table = "tbTerm"
         Dim f As New me_LOV
-        f.ShowDialog()
+        If f.ShowDialog() <> DialogResult.OK Then Exit Sub
         If cmbTermCode.Items.Contains(lov_ID) = False Then
             cmbTermCode.Items.Add(lov_ID)
         End If
@@ -540,7 +540,7 @@ Public Class frmTermSubjectObs
         lov_type = "Term"
         lov_Table = "tbTerm"
         Dim f As New me_LOV
-        f.ShowDialog()
+        If f.ShowDialog() <> DialogResult.OK Then Exit Sub
         If cmbTCD.Items.Contains(lov_ID) = False Then
             cmbTCD.Items.Add(lov_ID)
         End If

@@ -419,7 +419,7 @@ Partial Public Class frmTermTimeTable
         lov_type = "Time Table Period"
         lov_Table = "tbTimeTablePeriod"
         Dim lovwindow As New me_LOV()
-        lovwindow.ShowDialog()
+        If lovwindow.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' The name returned by the dialog is added only if it is not already listed, so reopening
         ' the dialog does not duplicate entries. It is selected either way.
         If cmbTimePeriod.Items.Contains(lov_Name) Then

@@ -214,7 +214,7 @@ Partial Public Class frmTermTimeTable
         ' me_LOV reads the lov_ settings set above and returns its choice through lov_ID and
         ' lov_Name.
         Dim lovform As New me_LOV
-        lovform.ShowDialog()
+        If lovform.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' The item is added only when it is missing, so repeated lookups do not duplicate entries.
         If cmbTCD.Items.Contains(lov_ID) Then
             'Do Nothing
@@ -355,7 +355,7 @@ Partial Public Class frmTermTimeTable
         lov_add = True
 
         Dim lovform As New me_LOV
-        lovform.ShowDialog()
+        If lovform.ShowDialog() <> DialogResult.OK Then Exit Sub
         If cmbS_1.Items.Contains(lov_ID) Then
             'Do Nothing
         Else
@@ -457,7 +457,7 @@ Partial Public Class frmTermTimeTable
         lov_Table = "tbEmployee"
 
         Dim lovform As New me_LOV
-        lovform.ShowDialog()
+        If lovform.ShowDialog() <> DialogResult.OK Then Exit Sub
 
 
         ' The chosen employee's ID and name replace the current teacher fields.

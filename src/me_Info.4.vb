@@ -59,7 +59,7 @@ Partial Public Class me_Info
         ' lov_type and lov_Table must be set before the dialog opens. lov_Name and lov_ID are read
         ' only after the modal dialog closes.
         Dim myfrm1 As New me_LOV
-        myfrm1.ShowDialog()
+        If myfrm1.ShowDialog() <> DialogResult.OK Then Exit Sub
         txtMaternal.Text = lov_Name
         txtMotherID.Text = lov_ID
         SetCategory()
