@@ -51,11 +51,6 @@ Public Class frmSendManuelSales
         My.Settings._smtpHost = Trim(txtSmtpHost.Text)
         My.Settings._smtpPort = CInt(txtSmtpPort.Text)
         My.Settings._smtpSender = Trim(txtSender.Text)
-        ' Save writes a setting that was never set as empty under Mono, so every setting is set to
-        ' itself to keep it.
-        For Each setting As System.Configuration.SettingsProperty In My.Settings.Properties
-            My.Settings(setting.Name) = My.Settings(setting.Name)
-        Next
         My.Settings.Save()
         MsgBox("Smtp settings successfully updated.", MsgBoxStyle.Information, "Smtp Settings")
     End Sub

@@ -37,11 +37,6 @@ Public Class frmServerDetails
                 conn.Open()
             End Using
             My.Settings._dbcon = connection
-            ' Save writes a setting that was never set as empty under Mono, so every setting is
-            ' set to itself to keep it.
-            For Each setting As System.Configuration.SettingsProperty In My.Settings.Properties
-                My.Settings(setting.Name) = My.Settings(setting.Name)
-            Next
             My.Settings.Save()
             appServer = connection
             lblConnection.Text = appServer
