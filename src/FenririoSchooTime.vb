@@ -146,6 +146,13 @@ Public Module FenririoSchooTime
         End Using
     End Sub
 
+    ''' <summary>Shows a stored value in a list, adding it first where the list lacks it.</summary>
+    Public Sub ShowItem(ByVal list As ComboBox, ByVal value As Object)
+        Dim text As String = Convert.ToString(value)
+        If list.Items.Contains(text) = False Then list.Items.Add(text)
+        list.Text = text
+    End Sub
+
     Public Function isEmailField(ByVal emalAddress As String) As Boolean
         Dim vaildCheck As New System.Text.RegularExpressions.Regex("^[a-zA-Z][\w\.-]*[a-zA-Z0-9]@[a-zA-Z0-9][\w\.-]*[a-zA-Z0-9]\.[a-zA-Z][a-zA-Z\.]*[a-zA-Z]$")
 

@@ -277,13 +277,6 @@ Partial Public Class frmAdministration
         End Try
     End Sub
 
-    ''' <summary>Shows a stored value in a list, adding it when the list does not hold it.</summary>
-    Private Sub ShowItem(ByVal list As ComboBox, ByVal value As Object)
-        Dim text As String = Convert.ToString(value)
-        If list.Items.Contains(text) = False Then list.Items.Add(text)
-        list.Text = text
-    End Sub
-
     Private Sub cmdSavePicture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSavePicture.Click
         GetPicture(picSchoolCrest, "Select the school crest")
     End Sub

@@ -424,23 +424,23 @@ Partial Public Class frmEmployee
             txtMotherID.Text = Convert.ToString(row("fMother"))
             txtFatherID.Text = Convert.ToString(row("fFather"))
             lblByUser.Text = Convert.ToString(row("fUserID"))
-            ShowOption(cmbGender, row("fGender"))
-            ShowOption(cmbSuburb, row("fSuburb"))
-            ShowOption(cmbMaritalStatus, row("fMaritalStatus"))
-            ShowOption(cmbReligion, row("fReligion"))
-            ShowOption(cmbEduLevel, row("fEduLevel"))
-            ShowOption(cmbQInstitution, row("fQualificationSch"))
-            ShowOption(cmbInterest, row("fSubjectArea"))
-            ShowOption(cmbHealthStatus, row("fHealthStatus"))
-            ShowOption(cmbBloodGroup, row("fBloodGroup"))
-            ShowOption(cmbSickler, row("fSickler"))
-            ShowOption(cmbAllergies, row("fAllergies"))
-            ShowOption(cmbSpecialDiet, row("fSpecialDiet"))
-            ShowOption(cmbNationality, row("fNationality"))
-            ShowOption(cmbRegion, row("fRegion"))
-            ShowOption(cmbDistrict, row("fDistrict"))
-            ShowOption(cmbCityTown, row("fCityTown"))
-            ShowOption(cmbEmpType, row("fEmpType"))
+            ShowItem(cmbGender, row("fGender"))
+            ShowItem(cmbSuburb, row("fSuburb"))
+            ShowItem(cmbMaritalStatus, row("fMaritalStatus"))
+            ShowItem(cmbReligion, row("fReligion"))
+            ShowItem(cmbEduLevel, row("fEduLevel"))
+            ShowItem(cmbQInstitution, row("fQualificationSch"))
+            ShowItem(cmbInterest, row("fSubjectArea"))
+            ShowItem(cmbHealthStatus, row("fHealthStatus"))
+            ShowItem(cmbBloodGroup, row("fBloodGroup"))
+            ShowItem(cmbSickler, row("fSickler"))
+            ShowItem(cmbAllergies, row("fAllergies"))
+            ShowItem(cmbSpecialDiet, row("fSpecialDiet"))
+            ShowItem(cmbNationality, row("fNationality"))
+            ShowItem(cmbRegion, row("fRegion"))
+            ShowItem(cmbDistrict, row("fDistrict"))
+            ShowItem(cmbCityTown, row("fCityTown"))
+            ShowItem(cmbEmpType, row("fEmpType"))
             ' A date not given shows today, as the form starts, not the last employee's date.
             dateDOB.Value = If(IsDBNull(row("fDOB")), Now, CDate(row("fDOB")))
             dateEmp.Value = If(IsDBNull(row("fDateEmployed")), Now, CDate(row("fDateEmployed")))
@@ -454,12 +454,6 @@ Partial Public Class frmEmployee
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Find Employee")
         End Try
-    End Sub
-
-    ''' <summary>A drop-down list shows only its items, so a stored value missing from it is added first.</summary>
-    Private Sub ShowOption(ByVal cmb As ComboBox, ByVal value As Object)
-        If Not cmb.Items.Contains(Convert.ToString(value)) Then cmb.Items.Add(Convert.ToString(value))
-        cmb.Text = Convert.ToString(value)
     End Sub
 
 End Class
