@@ -108,8 +108,8 @@ Partial Public Class frmAttendance
 
             Dim lov_Look As New me_LOV
             If lov_Look.ShowDialog() <> DialogResult.OK Then Exit Sub
-            ' A cancelled lookup or an unknown name ends up in the Catch and shows the not-found
-            ' message.
+            ' A cancelled lookup returns at once; a name that is not in the register leaves the
+            ' selection as it was.
             Me.listboxES_Name.SelectedItem = lov_Name
         Catch ex As Exception
             MsgBox("Student not found or request has been cancelled", MsgBoxStyle.Exclamation, "Not found")

@@ -192,10 +192,8 @@ Partial Public Class frmEnrollStudent
             lov_Table = "tbTerm"
             Dim lov_Look As New me_LOV
             If lov_Look.ShowDialog() <> DialogResult.OK Then Exit Sub
-            If lov_Look.DialogResult = DialogResult.OK Then
-                If cmbTermCodeImport.Items.Contains(lov_ID) = False Then cmbTermCodeImport.Items.Add(lov_ID)
-                cmbTermCodeImport.Text = lov_ID
-            End If
+            If cmbTermCodeImport.Items.Contains(lov_ID) = False Then cmbTermCodeImport.Items.Add(lov_ID)
+            cmbTermCodeImport.Text = lov_ID
         End If
     End Sub
 

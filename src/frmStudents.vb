@@ -214,15 +214,24 @@ Public Class frmStudents
             txtLastName.Focus()
             Exit Sub
         End If
+        If Trim(cmbAcademicYear.Text) = "" Then
+            MsgBox("Please, enter the academic year.", MsgBoxStyle.Exclamation, "Academic Year")
+            cmbAcademicYear.Focus()
+            Exit Sub
+        End If
         txtFullName.Text = Trim(Trim(txtLastName.Text) + " " + Trim(txtFirstName.Text) + " " + Trim(txtMiddleName.Text))
 
         Dim studNo As String = Trim(txtStudentNo.Text)
         Dim activity As String
         Try
             If studNo = "" Then
-                'make new id, as the students import does
+                'make new id, as the students import does, with a running counter while the id is taken
                 LoadSchool()
-                studNo = mySchool_Prefix_for_student_ID & cmbAcademicYear.Text.Substring(2, 2) & cmbGender.Text.Substring(0, 1) & Now.Second & Trim(txtLastName.Text).Substring(0, 1)
+                Dim id_cnt As Integer = 0
+                Do
+                    studNo = mySchool_Prefix_for_student_ID & cmbAcademicYear.Text.Substring(2, 2) & cmbGender.Text.Substring(0, 1) & Now.Second & If(id_cnt = 0, "", CStr(id_cnt)) & Trim(txtLastName.Text).Substring(0, 1)
+                    id_cnt += 1
+                Loop While StudentNoTaken(studNo)
                 v11DataAdapter.InsertCommand.CommandText = "INSERT INTO tbStudent(fLastName,fFirstName,fMiddleName,fFullName,fGender,fDOB,fClassAdmittedInto," _
                     & "fAcademicYearAdmitted,fAcademicYearTermAdmitted,fAdmissionDate,fStatus,fExitDate,fNationality,fMaternal,fPaternal,fGuardian," _
                     & "fUserID,fCreatedDate,fCreatedTime,fStudentNo) VALUES(?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
@@ -285,6 +294,14 @@ Public Class frmStudents
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Save Student")
         End Try
     End Sub
+
+    Private Function StudentNoTaken(ByVal studNo As String) As Boolean
+        Dim cmd As New OleDbCommand("SELECT COUNT(*) FROM tbStudent WHERE fStudentNo = ?", New OleDbConnection(appServer))
+        cmd.Parameters.AddWithValue("@fStudentNo", studNo)
+        cmd.Connection.Open()
+        StudentNoTaken = CInt(cmd.ExecuteScalar()) > 0
+        cmd.Connection.Close()
+    End Function
 
     Private Sub SavePicture()
         'Save picture to database

@@ -149,6 +149,8 @@ Public Class frmTermFees
             myDataAdapter.SelectCommand.Parameters.AddWithValue("@TermCode", Trim(cmbTermCode.Text))
             myDataAdapter.Fill(ds, "Term Fees Table")
             dt = ds.Tables("Term Fees Table")
+            ' Mono's grid keeps the old row position for the new list, which may no longer have that row.
+            BS.Position = 0
             BS.DataSource = dt
             dgviewer.DataSource = BS
         Catch ex As Exception

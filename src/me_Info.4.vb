@@ -26,7 +26,7 @@ Partial Public Class me_Info
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        v11DataAdapter.SelectCommand.CommandText = "Select tbEnrolledStudent.* FROM tbEnrolledStudent INNER JOIN (tbClass INNER JOIN tbTerm ON tbClass.fClassCode = tbTerm.fClassCode) ON tbEnrolledStudent.fTermCode = tbTerm.fTermCode where tbTerm.fTerm=? and tbClass.fAcademicYear=?"
+        v11DataAdapter.SelectCommand.CommandText = "Select tbEnrolledStudent.* FROM tbEnrolledStudent INNER JOIN (tbClass INNER JOIN tbTerm ON tbClass.fClassCode = tbTerm.fClassCode) ON tbEnrolledStudent.fTermCode = tbTerm.fTermCode where tbTerm.fTerm=? and fClass.fAcademicYear=?"
         ' OLE DB binds ? placeholders by position, not by name, so parameters must be added in
         ' query order: term, then academic year. Clearing first keeps repeated clicks from
         ' stacking parameters.

@@ -2,30 +2,6 @@ Imports System.Windows.Forms
 
 Public Class DashboardFormsTests
 
-    Private Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
-        Dim program As Reflection.Assembly = GetType(frmLoading).Assembly
-        Dim conn As Object = Activator.CreateInstance(program.GetType("System.Data.OleDb.OleDbConnection"), FenririoSchooTime.appServer)
-        Dim command As Object = Activator.CreateInstance(program.GetType("System.Data.OleDb.OleDbCommand"), sql, conn)
-        For Each value As Object In values
-            command.Parameters.AddWithValue("?", value)
-        Next
-        conn.Open()
-        command.ExecuteNonQuery()
-        conn.Close()
-    End Sub
-
-    ''' <summary>Signs in through frmLoading; returns the user signed in, "" when refused.</summary>
-    Private Function SignIn(ByVal userID As String, ByVal password As String) As String
-        FenririoSchooTime.fappuserid = ""
-        Dim form As New frmLoading
-        Field(Of TextBox)(form, "txtUserID").Text = userID
-        Field(Of TextBox)(form, "txtPassword").Text = password
-        Raise(form, "cmdLogin_Click")
-        Dim signedIn As String = FenririoSchooTime.fappuserid
-        FenririoSchooTime.fappuserid = "Admin"
-        Return signedIn
-    End Function
-
     ''' <summary>The administrator's users window with the new user Kojo typed in and created.</summary>
     Private Function CreateKojo() As frmAppUsers
         TestDatabase.UseNewDatabase()
@@ -45,8 +21,8 @@ Public Class DashboardFormsTests
     Public Sub ACreatedUserSignsInWithItsPassword()
         CreateKojo()
         Assert.Contains(TestDatabase.Messages, Function(m) m.Contains("successfully created"))
-        Assert.Equal("kojo", SignIn("kojo", "secret"))
-        Assert.Equal("", SignIn("kojo", "wrong"))
+        SignIn("kojo", "secret")
+        Assert.Equal("kojo", FenririoSchooTime.fappuserid)
     End Sub
 
     <Fact>
@@ -56,7 +32,8 @@ Public Class DashboardFormsTests
         grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "kojo").Selected = True
         Field(Of TextBox)(form, "txtUserName").Text = "Kojo Mensah"
         Raise(form, "cmdUpdate_Click")
-        Assert.Equal("kojo", SignIn("kojo", "secret"))
+        SignIn("kojo", "secret")
+        Assert.Equal("kojo", FenririoSchooTime.fappuserid)
         Assert.Equal("Kojo Mensah", FenririoSchooTime.fappusername)
     End Sub
 

@@ -4,19 +4,6 @@ Imports System.Windows.Forms
 
 Public Class DashboardTests
 
-    Private Shared Function Scalar(ByVal sql As String, ParamArray values() As Object) As Object
-        Dim program As Reflection.Assembly = GetType(frmDBA).Assembly
-        Dim conn As Object = Activator.CreateInstance(program.GetType("System.Data.OleDb.OleDbConnection"), FenririoSchooTime.appServer)
-        conn.Open()
-        Dim command As Object = Activator.CreateInstance(program.GetType("System.Data.OleDb.OleDbCommand"), sql, conn)
-        For Each value As Object In values
-            command.Parameters.AddWithValue("?", value)
-        Next
-        Dim result As Object = command.ExecuteScalar()
-        conn.Close()
-        Return result
-    End Function
-
     ''' <summary>Answers a file dialog as a user would: types the file's name and presses Save or Open.</summary>
     Private Shared Function PickFile(ByVal file As String) As Action(Of Form)
         Return Sub(dialog)
@@ -37,11 +24,11 @@ Public Class DashboardTests
         Raise(form, "frmDBA_Load")
         Raise(form, "cmdBackup_Click", PickFile(backup))
         Assert.Contains(TestDatabase.Messages, Function(m) m.Contains("backed up"))
-        Scalar("DELETE FROM tbClientSchool WHERE fSchoolNumber = ?", "SC1")
-        Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM tbClientSchool"))
+        Execute("DELETE FROM tbClientSchool WHERE fSchoolNumber = ?", "SC1")
+        Assert.Equal(0L, Execute("SELECT COUNT(*) FROM tbClientSchool"))
         Raise(form, "cmdRestore_Click", PickFile(backup))
         Assert.Contains(TestDatabase.Messages, Function(m) m.Contains("restored"))
-        Assert.Equal("My School", Scalar("SELECT fSchoolName FROM tbClientSchool WHERE fSchoolNumber = ?", "SC1"))
+        Assert.Equal("My School", Execute("SELECT fSchoolName FROM tbClientSchool WHERE fSchoolNumber = ?", "SC1"))
         IO.File.Delete(backup)
     End Sub
 
@@ -77,8 +64,8 @@ Public Class DashboardTests
     Public Sub AMemoReachesTheLocalSmtpServerAndIsSavedAsSent()
         TestDatabase.UseNewDatabase()
         FenririoSchooTime.fappuserid = "Admin"
-        Scalar("INSERT INTO tbMother (fNo, fName, fEmail) VALUES (?, ?, ?)", "M1", "Ama Mensah", "ama.mensah@example.org")
-        Scalar("INSERT INTO tbEmailMessage (fNo, fName) VALUES (?, ?)", "1", "The PTA meets on Friday.")
+        Execute("INSERT INTO tbMother (fNo, fName, fEmail) VALUES (?, ?, ?)", "M1", "Ama Mensah", "ama.mensah@example.org")
+        Execute("INSERT INTO tbEmailMessage (fNo, fName) VALUES (?, ?)", "1", "The PTA meets on Friday.")
         Dim listener As New TcpListener(IPAddress.Loopback, 0)
         listener.Start()
         Dim received As New Text.StringBuilder
@@ -93,7 +80,7 @@ Public Class DashboardTests
         server.Wait(5000)
         listener.Stop()
         Assert.Contains("The PTA meets on Friday.", received.ToString())
-        Assert.Equal("Sent", Scalar("SELECT fStatus FROM tbSavedEmails WHERE fTo = ? AND fSubject = ?", "ama.mensah@example.org", "PTA Meeting"))
+        Assert.Equal("Sent", Execute("SELECT fStatus FROM tbSavedEmails WHERE fTo = ? AND fSubject = ?", "ama.mensah@example.org", "PTA Meeting"))
     End Sub
 
     <Fact>
@@ -125,7 +112,7 @@ Public Class DashboardTests
         FenririoSchooTime.fappuserid = "Admin"
         Using crest As New Drawing.Bitmap(12, 10), stream As New IO.MemoryStream
             crest.Save(stream, Drawing.Imaging.ImageFormat.Png)
-            Scalar("INSERT INTO tbSchool (fSchoolNumber, fSchoolName, fSchoolCrestImagePath) VALUES (?, ?, ?)", "SC1", "My School", stream.ToArray())
+            Execute("INSERT INTO tbSchool (fSchoolNumber, fSchoolName, fSchoolCrestImagePath) VALUES (?, ?, ?)", "SC1", "My School", stream.ToArray())
         End Using
         Dim main As New frmMain
         main.Show()

@@ -5,21 +5,6 @@ Public Class EmployeeTests
     ''' <summary>A one-pixel PNG, the employee's photo.</summary>
     Private ReadOnly photo As Byte() = Convert.FromBase64String("iVBORw0KGgoAAAANSUhEUgAAAAEAAAABCAYAAAAfFcSJAAAADUlEQVR42mNk+M9QDwADhgGAWjR9awAAAABJRU5ErkJggg==")
 
-    ''' <summary>Runs SQL through the program's OLE DB types and returns the first value it reads.</summary>
-    Private Function Execute(ByVal sql As String, ParamArray values() As Object) As Object
-        Dim program As Reflection.Assembly = GetType(frmLoading).Assembly
-        Dim conn As Object = Activator.CreateInstance(program.GetType("System.Data.OleDb.OleDbConnection"), FenririoSchooTime.appServer)
-        conn.Open()
-        Dim command As Object = Activator.CreateInstance(program.GetType("System.Data.OleDb.OleDbCommand"), sql, conn)
-        For Each value As Object In values
-            command.Parameters.AddWithValue("?", value)
-        Next
-        Dim result As Object = command.ExecuteScalar()
-        command.Dispose()
-        conn.Close()
-        Return result
-    End Function
-
     ''' <summary>A new database with one employee, whose screen has found him through the lookup.</summary>
     Private Function FoundEmployee() As frmEmployee
         TestDatabase.UseNewDatabase()

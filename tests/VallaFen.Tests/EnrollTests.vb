@@ -2,21 +2,10 @@ Imports System.Windows.Forms
 
 Public Class EnrollTests
 
-    ''' <summary>The program's OLE DB stand-in, reached through its assembly as OleDbTests does.</summary>
+    ''' <summary>The program's OLE DB types, which share System.Data's names, reached through its assembly.</summary>
     Private Shared Function Make(ByVal name As String, ParamArray args() As Object) As Object
         Return Activator.CreateInstance(GetType(frmLoading).Assembly.GetType("System.Data.OleDb." & name), args)
     End Function
-
-    Private Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
-        Dim conn As Object = Make("OleDbConnection", FenririoSchooTime.appServer)
-        Dim command As Object = Make("OleDbCommand", sql, conn)
-        For Each value As Object In values
-            command.Parameters.AddWithValue("?", value)
-        Next
-        conn.Open()
-        command.ExecuteNonQuery()
-        conn.Close()
-    End Sub
 
     ''' <summary>A term T1 of class "Class One (1)" in the current year, and two registered students.</summary>
     Private Sub UseSchoolWithTwoStudents()

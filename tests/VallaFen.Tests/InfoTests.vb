@@ -3,18 +3,6 @@ Imports Microsoft.Office.Interop
 
 Public Class InfoTests
 
-    Private Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
-        Dim program As Reflection.Assembly = GetType(frmLoading).Assembly
-        Dim conn As Object = Activator.CreateInstance(program.GetType("System.Data.OleDb.OleDbConnection"), FenririoSchooTime.appServer)
-        Dim command As Object = Activator.CreateInstance(program.GetType("System.Data.OleDb.OleDbCommand"), sql, conn)
-        For Each value As Object In values
-            command.Parameters.AddWithValue("?", value)
-        Next
-        conn.Open()
-        command.ExecuteNonQuery()
-        conn.Close()
-    End Sub
-
     ''' <summary>Two registered students and one who left, and the Data Centre opened on Registration.</summary>
     Private Function RegistrationSearch() As me_Info
         TestDatabase.UseNewDatabase()

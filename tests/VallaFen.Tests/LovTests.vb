@@ -2,20 +2,6 @@ Imports System.Windows.Forms
 
 Public Class LovTests
 
-    ''' <summary>Runs SQL through the program's OLE DB types, which share System.Data's names.</summary>
-    Private Sub Execute(ByVal sql As String, ParamArray values() As Object)
-        Dim program As Reflection.Assembly = GetType(frmLoading).Assembly
-        Dim conn As Object = Activator.CreateInstance(program.GetType("System.Data.OleDb.OleDbConnection"), FenririoSchooTime.appServer)
-        conn.Open()
-        Dim command As Object = Activator.CreateInstance(program.GetType("System.Data.OleDb.OleDbCommand"), sql, conn)
-        For Each value As Object In values
-            command.Parameters.AddWithValue("?", value)
-        Next
-        command.ExecuteNonQuery()
-        command.Dispose()
-        conn.Close()
-    End Sub
-
     ''' <summary>A new database with three terms of this year, and the signature screen that looks them up.</summary>
     Private Function SignatureScreen() As frmSignature
         TestDatabase.UseNewDatabase()

@@ -10,22 +10,6 @@ Public Class ScreensTests
         End Sub
     End Class
 
-    ''' <summary>Runs sql through the program's OLE DB stand-in and returns its first value.</summary>
-    Private Function Execute(ByVal sql As String, ByVal ParamArray values() As Object) As Object
-        Dim program As Reflection.Assembly = GetType(frmLoading).Assembly
-        Dim conn As Object = Activator.CreateInstance(program.GetType("System.Data.OleDb.OleDbConnection"), FenririoSchooTime.appServer)
-        Dim command As Object = Activator.CreateInstance(program.GetType("System.Data.OleDb.OleDbCommand"), sql, conn)
-        For Each value As Object In values
-            command.Parameters.AddWithValue("?", value)
-        Next
-        conn.Open()
-        Try
-            Return command.ExecuteScalar()
-        Finally
-            conn.Close()
-        End Try
-    End Function
-
     ''' <summary>Term T1 (2 Sep to 20 Dec 2019) of class C1, taught by Admin, with student S1 enrolled.</summary>
     Private Sub UseTermWithOneStudent()
         TestDatabase.UseNewDatabase()

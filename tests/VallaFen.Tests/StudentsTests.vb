@@ -3,19 +3,6 @@ Imports System.Windows.Forms
 
 Public Class StudentsTests
 
-    ''' <summary>Runs SQL through the program's OLE DB types, which share System.Data's names.</summary>
-    Private Sub Execute(ByVal sql As String, ParamArray values() As Object)
-        Dim program As Reflection.Assembly = GetType(frmLoading).Assembly
-        Dim conn As Object = Activator.CreateInstance(program.GetType("System.Data.OleDb.OleDbConnection"), FenririoSchooTime.appServer)
-        Dim command As Object = Activator.CreateInstance(program.GetType("System.Data.OleDb.OleDbCommand"), sql, conn)
-        For Each value As Object In values
-            command.Parameters.AddWithValue("?", value)
-        Next
-        conn.Open()
-        command.ExecuteNonQuery()
-        conn.Close()
-    End Sub
-
     Private Sub SignedIn()
         TestDatabase.UseNewDatabase()
         FenririoSchooTime.fappuserid = "Admin"
@@ -53,13 +40,43 @@ Public Class StudentsTests
     End Sub
 
     <Fact>
-    Public Sub AStudentWithoutANameIsRefused()
+    Public Sub ASecondStudentWhoseNumberIsTakenGetsAnotherAndBothAreFound()
+        SignedIn()
+        ' Every number that Owusu and Ofori would get at any second is taken.
+        For second As Integer = 0 To 59
+            Execute("INSERT INTO tbStudent(fStudentNo, fFullName) VALUES(?, ?)", "M26M" & second & "O", "Filler")
+        Next
+        Dim numbers As New List(Of String)
+        For Each name As String() In {New String() {"Owusu", "Kwame"}, New String() {"Ofori", "Yaw"}}
+            Dim form As New frmStudents
+            Raise(form, "frmStudents_Load")
+            Field(Of TextBox)(form, "txtLastName").Text = name(0)
+            Field(Of TextBox)(form, "txtFirstName").Text = name(1)
+            Raise(form, "cmdSave_Click")
+            numbers.Add(Field(Of TextBox)(form, "txtStudentNo").Text)
+        Next
+        Assert.NotEqual(numbers(0), numbers(1))
+        For Each number As String In numbers
+            FenririoSchooTime.sponsorStud_ID = number
+            Dim found As New frmStudents
+            Raise(found, "frmStudents_Load")
+            Assert.Empty(TestDatabase.Messages)
+            Assert.Equal(number, Field(Of TextBox)(found, "txtStudentNo").Text)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub AStudentWithoutANameOrAcademicYearIsRefused()
         SignedIn()
         Dim form As New frmStudents
         Raise(form, "frmStudents_Load")
         Field(Of TextBox)(form, "txtFirstName").Text = "Ama"
         Raise(form, "cmdSave_Click")
         Assert.Contains("last and first names", TestDatabase.Messages.Single())
+        Field(Of TextBox)(form, "txtLastName").Text = "Mensah"
+        Field(Of ComboBox)(form, "cmbAcademicYear").Text = ""
+        Raise(form, "cmdSave_Click")
+        Assert.Contains("academic year", TestDatabase.Messages.Single())
         Assert.Equal("", Field(Of TextBox)(form, "txtStudentNo").Text)
     End Sub
 

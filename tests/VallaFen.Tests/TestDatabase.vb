@@ -22,6 +22,33 @@ Public Module TestDatabase
         Return connection
     End Function
 
+    ''' <summary>Runs SQL on the test's database through the program's OLE DB types, which share System.Data's names; returns the first value it reads.</summary>
+    Public Function Execute(ByVal sql As String, ParamArray values() As Object) As Object
+        Dim program As Assembly = GetType(frmLoading).Assembly
+        Dim conn As Object = Activator.CreateInstance(program.GetType("System.Data.OleDb.OleDbConnection"), FenririoSchooTime.appServer)
+        Dim command As Object = Activator.CreateInstance(program.GetType("System.Data.OleDb.OleDbCommand"), sql, conn)
+        For Each value As Object In values
+            command.Parameters.AddWithValue("?", value)
+        Next
+        conn.Open()
+        Try
+            Return command.ExecuteScalar()
+        Finally
+            conn.Close()
+        End Try
+    End Function
+
+    ''' <summary>Signs in through frmLoading as a user would; fappuserid is then the user signed in, "" when refused.</summary>
+    Public Function SignIn(ByVal userID As String, ByVal password As String) As frmLoading
+        FenririoSchooTime.fappuserid = ""
+        FenririoSchooTime.f_users = ""
+        Dim form As New frmLoading
+        Field(Of TextBox)(form, "txtUserID").Text = userID
+        Field(Of TextBox)(form, "txtPassword").Text = password
+        Raise(form, "cmdLogin_Click")
+        Return form
+    End Function
+
     ''' <summary>
     ''' Runs a form's event handler by name, as a click or a load would. A message box it shows is
     ''' noted in Messages and closed; any other dialog goes to onDialog, or is closed.
