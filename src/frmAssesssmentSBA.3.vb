@@ -66,7 +66,7 @@ Partial Public Class frmAssesssmentSBA
             End If
 
         Catch ex As Exception
-
+            MsgBox("Exception - Get Grade Scheme Type: " + ex.Message, MsgBoxStyle.Exclamation, "Get Grade Scheme Type")
         End Try
     End Sub
     Private Sub cmdLookupStudent_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdLookupStudent.Click
@@ -504,6 +504,7 @@ Partial Public Class frmAssesssmentSBA
         '--- Check Login
         Dim pwd As New frmPassword
         pwd.ShowDialog()
+        pwd.Dispose()
         If tempPass <> Decode_Password(fappuserpass) Then
             panel_SBA.Visible = False
             cmdImportSBA.Visible = True
