@@ -115,10 +115,11 @@ Partial Public Class frmAssesssmentSBA
             v11DataAdapter.SelectCommand.Parameters.Clear()
             Dim dTable4 As DataTable = dSet4.Tables(0)
             Dim rCount4 As Integer = dTable4.Rows.Count
-            ' When no employee matches, classSubjectTeacherLogin keeps the value from the previous
-            ' lookup.
+            ' When no employee matches, classSubjectTeacherLogin is cleared.
             If rCount4 > 0 Then
                 classSubjectTeacherLogin = Convert.ToString(dTable4.Rows(0).Item(0))
+            Else
+                classSubjectTeacherLogin = ""
             End If
         End If
 
@@ -360,7 +361,7 @@ Partial Public Class frmAssesssmentSBA
             If v11Connection.State = ConnectionState.Open Then
                 v11Connection.Close()
             End If
-            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Is SBA Saved?")
+            Throw
         End Try
     End Function
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
