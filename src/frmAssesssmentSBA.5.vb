@@ -415,7 +415,7 @@ Partial Public Class frmAssesssmentSBA
         ' Weighted mark = achieved / test total × group limit, shown to 2 decimals, e.g. 15 of 20
         ' with a limit of 30 gives 22.50. The operands are Doubles, so a zero total does not throw
         ' at the division.
-        cmbMarks1.Text = FormatNumber(Val(cmbAchieved_1.Text) / Val(cmbTestTotal_1.Text) * Val(cmbL1.Text), 2)
+        cmbMarks1.Text = FormatNumber(If(Val(cmbTestTotal_1.Text) = 0, 0.0, Val(cmbAchieved_1.Text) / Val(cmbTestTotal_1.Text) * Val(cmbL1.Text)), 2)
         ' The achieved total is recomputed from all four boxes in every handler, so it stays
         ' correct whichever box changes.
         txtTotalTestAchieved.Text = Val(cmbAchieved_1.Text) + Val(cmbAchieved_2.Text) + Val(cmbAchieved_3.Text) + Val(cmbAchieved_4.Text)
