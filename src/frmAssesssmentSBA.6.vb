@@ -4,7 +4,7 @@ Partial Public Class frmAssesssmentSBA
     Private Sub cmbTestTotal_2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTestTotal_2.TextChanged
         ' Weighted mark is achieved over test total, times the cmbL2 value. Example: 15 of 20 with
         ' cmbL2 at 30 gives 22.50. Val reads the leading number and gives 0 for empty text.
-        cmbMarks2.Text = FormatNumber((Val(cmbAchieved_2.Text) / Val(cmbTestTotal_2.Text)) * Val(cmbL2.Text), 2)
+        cmbMarks2.Text = If(Val(cmbTestTotal_2.Text) = 0, FormatNumber(0, 2), FormatNumber((Val(cmbAchieved_2.Text) / Val(cmbTestTotal_2.Text)) * Val(cmbL2.Text), 2))
         ' Summed on each change. Example: 20 + 20 + 30 + 30 gives 100.
         txtTotalTest.Text = Val(cmbTestTotal_1.Text) + Val(cmbTestTotal_2.Text) + Val(cmbTestTotal_3.Text) + Val(cmbTestTotal_4.Text)
 
