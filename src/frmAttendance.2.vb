@@ -75,6 +75,7 @@ Partial Public Class frmAttendance
         Me.txtAttendanceSummary.Text = "-- Attendance Summary --"
         Me.txtNote.Text = "-- Note --"
         InitialiseClassRegister()
+        If f_view_enroll <> "Yes" Then Exit Sub
 
         If isRegisterMarked(Me.cmbTermCode.Text, Me.dateCR) = True Then
             LookForClassRegister()
@@ -156,6 +157,7 @@ Partial Public Class frmAttendance
                 cmdSummary_Click(sender, e)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Attendance Status")
         End Try
     End Sub
 
@@ -403,7 +405,7 @@ Partial Public Class frmAttendance
             ' Every status is checked before any row is written, so an unmarked pupil stops the
             ' save with nothing written. The connection opened above is closed on this exit path.
             For i = 0 To Me.es_No - 1
-                If listboxStatus.Items(i) = "Not checked" Then
+                If String.Compare(CStr(listboxStatus.Items(i)), "Not checked", True) = 0 Then
                     MsgBox("You have not marked all students. Verify those with status 'Not checked' to continue.", MsgBoxStyle.Exclamation, "Mark Class Register")
                     v11Connection.Close()
                     Exit Sub
