@@ -74,8 +74,6 @@ Partial Public Class frmAttendance
                 v11Command.Parameters.AddWithValue("@fDateReg", dateCR.Value.Date)
                 If listboxStatus.Items(check) = forPresent Then
                     listboxCount.Items(check) = listboxCount.Items(check) + 1
-                Else
-                    listboxCount.Items(check) = listboxCount.Items(check) - 1
                 End If
                 v11Command.Parameters.AddWithValue("@fStatusCount", listboxCount.Items(check))
                 v11Command.Parameters.AddWithValue("@fDayName", cmbDay.Text)
@@ -214,6 +212,7 @@ Partial Public Class frmAttendance
         Dim i As Integer
         Dim find_query As String
         Dim myreader As OleDb.OleDbDataReader
+        Try
 
         ' One query, with its own open and close, runs per student, and each pass is one progress
         ' step.
@@ -238,8 +237,8 @@ Partial Public Class frmAttendance
                     ' GetString throws on a null column, so a stored null reason or status ends
                     ' the lookup with an exception.
                     es_Reason(i) = myreader.GetString(1)
-                    ' A count above the Int16 range raises an overflow exception, and no handler
-                    ' here catches it.
+                    ' A count above the Int16 range raises an overflow exception, which ends the
+                    ' lookup through the handler below.
                     listboxCount.Items(i) = Convert.ToInt16(myreader.GetInt32(2))
                 End While
             Else
@@ -283,6 +282,12 @@ Partial Public Class frmAttendance
         sortingreader.Close()
 
         v11Connection.Close()
+        Catch ex As Exception
+            If myreader IsNot Nothing AndAlso Not myreader.IsClosed Then myreader.Close()
+            If sortingreader IsNot Nothing AndAlso Not sortingreader.IsClosed Then sortingreader.Close()
+            If v11Connection.State = ConnectionState.Open Then v11Connection.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Class Register")
+        End Try
     End Sub
 
     ' command button to go back one day - date register
