@@ -58,7 +58,7 @@ Partial Public Class frmAttendance
             Else
                 cmbGender.Text = ""
                 dateDOB.Value = GetCurrentServerDateTime().Value
-                cmbAcademicYear.Text = ""
+                cmbAdmissionYear.Text = ""
                 cmbAdmissionTerm.Text = ""
                 dateAdmisstionDate.Value = GetCurrentServerDateTime().Value
                 cmbQuitSchool.Text = ""
@@ -127,13 +127,13 @@ Partial Public Class frmAttendance
                     Dim gende As String
                     Dim rows As Integer = gen_Table.Rows.Count
                     gende = ""
-                    ' A gender entry is added and counted only when exactly one student row is
-                    ' found.
+                    ' A gender entry is added for every student, but counted only when exactly one
+                    ' student row is found.
                     If rows = 1 Then
                         gende = System.Convert.ToString(gen_Table.Rows(0)(0))
-                        listboxGender.Items.Add(gende)
                         GenderCount(gende)
                     End If
+                    listboxGender.Items.Add(gende)
                     myProgressBar.PerformStep()
                 Next k
                 myProgressBar.Visible = False
@@ -150,10 +150,7 @@ Partial Public Class frmAttendance
             cmdEStudents.Text = "Enrolled Students  [ " & noEStudents & " ]"
         Catch ex As Exception
             If v11Connection.State = ConnectionState.Open Then v11Connection.Close()
-            MsgBox("This error message is normal." & vbCrLf & vbCrLf & _
-                   "This message means that some students who are no more at the school are included in the search." _
-                   & vbCrLf & "Choose the All Student option below to include all students who have left the school" _
-                    & " since you maybe selected a term from the past.", MsgBoxStyle.Critical, "Include all students")
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -275,9 +272,9 @@ Partial Public Class frmAttendance
     End Sub
 
     Private Sub FindStudentPicture(ByVal stud_id As String)
+        ' This uses its own connection from appServer rather than v11Connection.
+        Dim CN As OleDbConnection = New OleDbConnection()
         Try
-            ' This uses its own connection from appServer rather than v11Connection.
-            Dim CN As OleDbConnection = New OleDbConnection()
             CN.ConnectionString = appServer
             CN.Open()
 
@@ -293,6 +290,7 @@ Partial Public Class frmAttendance
                 ' The placeholder is shown first, so it stays visible when the picture column is
                 ' null.
                 picStudent.Image = My.Resources.passpoint
+                pic_Student2.Image = My.Resources.passpoint
                 If Not IsDBNull(dtStudent.Rows(0).Item("fpicturepath")) Then
                     stud = CType(dtStudent.Rows(0).Item("fpicturepath"), Byte())
                     For Each item As Byte In stud
@@ -309,6 +307,7 @@ Partial Public Class frmAttendance
             End If
             CN.Close()
         Catch ex As Exception
+            If CN.State = ConnectionState.Open Then CN.Close()
             picStudent.Image = My.Resources.passpoint
             pic_Student2.Image = My.Resources.passpoint
             MsgBox(ex.Message)
@@ -422,12 +421,18 @@ Partial Public Class frmAttendance
         v11Connection.Open() 'open the database connection
 
         'execute database update command
-        v11DataAdapter.UpdateCommand.ExecuteNonQuery()
-        v11Connection.Close()
+        Try
+            v11DataAdapter.UpdateCommand.ExecuteNonQuery()
+        Finally
+            v11Connection.Close()
+        End Try
         v11DataAdapter.UpdateCommand.Parameters.Clear()
     End Sub
 
+    Private registerCheckFailed As Boolean
+
     Public Function isRegisterMarked(ByVal term_code As String, ByVal datereg As DateTimePicker) As Boolean
+        registerCheckFailed = False
         Try
             ' The pickers turn the chosen day into a range from its start to 11:59 PM. For
             ' example, day 5 of month 3 gives "5-Mar-<year> 12:00 AM" to "5-Mar-<year> 11:59 PM".
@@ -459,6 +464,7 @@ Partial Public Class frmAttendance
             End If
         Catch ex As Exception
             If v11Connection.State = ConnectionState.Open Then v11Connection.Close()
+            registerCheckFailed = True
             MsgBox("" & ex.Message, MsgBoxStyle.Exclamation, "Is Register Marked")
         End Try
 
@@ -468,9 +474,10 @@ Partial Public Class frmAttendance
         ' Privileges are reloaded from the database on every save, so changes to the group take
         ' effect without reopening the form.
         GetUserPriv()   'Find the user's privileges
-        ' If the check fails with an error, it reports not marked, and the new-register path below
-        ' is taken.
-        If isRegisterMarked(cmbTermCode.Text, dateCR) = True Then
+        ' If the check fails with an error, nothing is saved.
+        Dim marked As Boolean = isRegisterMarked(cmbTermCode.Text, dateCR)
+        If registerCheckFailed Then Exit Sub
+        If marked = True Then
             UpdateMarkedRegister()
         Else
             LogUserActivityInMonitor("Mark Class Register")
