@@ -158,7 +158,7 @@ Public Class frmDutyRoster
         Dim tempX() As Byte
 
         Try
-            Dim myConnection As New OleDb.OleDbConnection
+            Using myConnection As New OleDb.OleDbConnection
             myConnection.ConnectionString = appServer
 
             myConnection.Open()
@@ -181,6 +181,7 @@ Public Class frmDutyRoster
                 Me.picEmployee.Image = My.Resources.passpoint
             End If
             myConnection.Close()
+            End Using
         Catch ex As Exception
             Me.picEmployee.Image = My.Resources.passpoint
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Find Employee Picture")
@@ -541,6 +542,9 @@ Public Class frmDutyRoster
                 MsgBox("Request was cancelled. No changes has been made.", MsgBoxStyle.Information, "Cancelled")
             End If
         Catch ex As Exception
+            If v11Connection.State = ConnectionState.Open Then
+                v11Connection.Close()
+            End If
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Delete Duty Roster")
 
         End Try
@@ -563,6 +567,7 @@ Public Class frmDutyRoster
         v11Command.Parameters.AddWithValue("@fLevel", cmbLevel.Text)
         v11Command.Parameters.AddWithValue("@fSession", cmbSession.Text)
 
+        Try
         v11Connection.Open()
         Dim v11Reader As OleDb.OleDbDataReader
         v11Reader = v11Command.ExecuteReader()
@@ -584,6 +589,12 @@ Public Class frmDutyRoster
             v11Connection.Close()
             v11Reader.Close()
         End If
+        Catch ex As Exception
+            If v11Connection.State = ConnectionState.Open Then
+                v11Connection.Close()
+            End If
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Search")
+        End Try
 
         ' When nothing was found the text is empty, and Split still returns one empty piece, so
         ' the list gets a single blank entry.
@@ -621,13 +632,13 @@ Public Class frmDutyRoster
         If itemIndex < 0 Then
             Exit Sub
         End If
-        ' Items after the first are taken to carry one leading character, which is dropped before
-        ' the name goes back into the picker.
+        ' Entries loaded from a stored roster keep the line feed that followed each comma, while
+        ' added entries are plain names, so String.Trim clears that white space either way.
         If (itemIndex = 0) Then
             cmbSelectTeacher.Text = lastWord
         Else
             newWordLength = lastWord.Length
-            cmbSelectTeacher.Text = lastWord.Substring(1, newWordLength - 1)
+            cmbSelectTeacher.Text = lastWord.Trim()
         End If
     End Sub
 
@@ -820,13 +831,15 @@ Public Class frmDutyRoster
 
         cmbLevel.Text = lov_level
         cmbSession.Text = lov_session
-        ' Setting the week recomputes the week dates from the term dates loaded at this moment;
-        ' the chosen term loads only afterwards, when the term ID is set.
+        txtTermDatesID.Text = lov_termID
+
+        ' Setting the week recomputes the week dates from the term dates loaded at this moment,
+        ' so the chosen term is loaded first, when the term ID is set.
         cmbWeekNo.Text = lov_week
+        ' The week text may be unchanged, so the week dates are recomputed from the new term.
+        cmbWeekNo_SelectedIndexChanged(cmbWeekNo, EventArgs.Empty)
 
         txtTeachersOnDuty.Text = lov_teacheronduty
-
-        txtTermDatesID.Text = lov_termID
 
         hasFirst = True
         meString = txtTeachersOnDuty.Text
@@ -918,6 +931,7 @@ Public Class frmDutyRoster
         sql_string = "SELECT * FROM tbDutyRoster  WHERE fID=@fID "
         v11Command = New OleDb.OleDbCommand(sql_string, v11Connection)
         v11Command.Parameters.AddWithValue("@fID", myID)
+        Try
         v11Connection.Open()
         Dim v11Reader As OleDb.OleDbDataReader
         v11Reader = v11Command.ExecuteReader()
@@ -941,6 +955,11 @@ Public Class frmDutyRoster
         End If
         v11Connection.Close()
         v11Reader.Close()
+        Finally
+            If v11Connection.State = ConnectionState.Open Then
+                v11Connection.Close()
+            End If
+        End Try
 
         ' When no row matched, meTerm is still 0, so the term ID box is set to "0".
         txtTermDatesID.Text = meTerm
