@@ -164,7 +164,9 @@ Partial Public Class frmEmployee
         ' If the dialog is cancelled, the current image (or none) is still saved below.
         If OpenPictureDialog.ShowDialog <> DialogResult.Cancel Then
             ' Image.FromFile keeps the file locked until the image is disposed.
+            Dim oldImage As Image = picEmployee.Image
             picEmployee.Image = Image.FromFile(OpenPictureDialog.FileName)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
 
         SavePicture()
@@ -189,7 +191,7 @@ Partial Public Class frmEmployee
             If Not IsNothing(picEmployee.Image) Then
                 ' RawFormat keeps the image's original encoding instead of converting it.
                 picEmployee.Image.Save(mstream, picEmployee.Image.RawFormat)
-                Bytes = mstream.GetBuffer
+                Bytes = mstream.ToArray()
                 vPictureACC = "?"
             Else
                 Bytes = Nothing
@@ -203,9 +205,13 @@ Partial Public Class frmEmployee
             ' The parameter name is irrelevant to OleDb. Only its position before the ID matters.
             If vPictureACC = "?" Then cmd.Parameters.Add(vPictureACC, OleDbType.Binary).Value = Bytes
             cmd.Parameters.AddWithValue("@fEmpID", Trim(txtEmpID.Text))
-            conn.Open()
-            cmd.ExecuteNonQuery()
-            conn.Close()
+            Try
+                conn.Open()
+                cmd.ExecuteNonQuery()
+            Finally
+                conn.Close()
+                conn.Dispose()
+            End Try
         Catch ex As Exception
             ' Errors are shown but not rethrown, so the caller carries on.
             MsgBox(ex.Message)
