@@ -429,8 +429,8 @@ Public Class frmEmployeeSchoolTime
 
     Private Sub FindEmployeePicture()
         'Tries to find a picture in the database for this employee
+        Dim Connection As OleDbConnection = Nothing
         Try
-            Dim Connection As OleDbConnection
             Dim DataAdapter As OleDbDataAdapter
             Dim dt As DataTable
 
@@ -466,6 +466,9 @@ Public Class frmEmployeeSchoolTime
             End If
             Connection.Close()
         Catch ex As Exception
+            If Connection IsNot Nothing AndAlso Connection.State = ConnectionState.Open Then
+                Connection.Close()
+            End If
             Me.picEmployee.Image = My.Resources.passpoint
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Find Employee Picture")
         End Try
@@ -569,7 +572,7 @@ Public Class frmEmployeeSchoolTime
             Else
                 rpassword = ""
             End If
-            If Decode_Password(rpassword) <> Trim(txtPassword.Text) Then
+            If Trim(txtPassword.Text) = "" OrElse Decode_Password(rpassword) <> Trim(txtPassword.Text) Then
                 MsgBox("The password you provided is not valid." + vbCrLf + vbCrLf + "Enter Admin password to continue. Contact the administrator for any assistance.", MsgBoxStyle.Exclamation, "Verification")
                 cmdv.Image = My.Resources.not_ok
                 lblResult.Text = "Admin not verified"
