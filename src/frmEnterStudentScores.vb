@@ -160,7 +160,7 @@ Public Class frmEnterStudentScores
             cmdv.Image = My.Resources.ok
             lblResult.Text = "Verified"
             panelScores.Visible = True
-            cmdImportScores.Visible = True
+            cmdImportScores.Visible = (f_manage_assess = "Yes" AndAlso f_manage_term = "Yes")
             cmbScoreType.Focus()
 
 
@@ -298,8 +298,8 @@ Public Class frmEnterStudentScores
     End Sub
 
     Private Sub FindStudentPicture(ByVal stud_id As String)
+        Dim conn As New OleDbConnection
         Try
-            Dim conn As New OleDbConnection
             conn.ConnectionString = appServer
             conn.Open()
             Dim imgByteArray() As Byte
@@ -327,6 +327,9 @@ Public Class frmEnterStudentScores
             End If
             conn.Close()
         Catch ex As Exception
+            If conn.State = ConnectionState.Open Then
+                conn.Close()
+            End If
             picStudent.Image = My.Resources.passpoint
             MsgBox(ex.Message)
 
@@ -550,7 +553,7 @@ Public Class frmEnterStudentScores
                 Exit Sub
             End If
 
-            v11DataAdapter.InsertCommand.CommandText = "INSERT INTO tbTermResults(fStudentNo, " & scoreField & " ,fTermCode) VALUES(@fStudentNo , '" & Val(txtRealScore.Text) & "',@fTermCode)"
+            v11DataAdapter.InsertCommand.CommandText = "INSERT INTO tbTermResults(fStudentNo, " & scoreField & ", " & subjTotalField & " ,fTermCode) VALUES(@fStudentNo , '" & Val(txtRealScore.Text) & "', '" & Val(txtRealScore.Text) + Val(txt2ndScore.Text) & "',@fTermCode)"
             v11DataAdapter.InsertCommand.Parameters.Clear()
             AddTextParameter(v11DataAdapter.InsertCommand, "@fStudentNo", cmbStudent.Text)
             AddTextParameter(v11DataAdapter.InsertCommand, "@fTermCode", subjTermCode)
@@ -702,6 +705,7 @@ Public Class frmEnterStudentScores
 
 
             v11Connection.Open()
+            Try
 
             For i As Integer = 0 To noEStudents - 1
 
@@ -751,7 +755,9 @@ Public Class frmEnterStudentScores
 
 
             Next
-            v11Connection.Close()
+            Finally
+                v11Connection.Close()
+            End Try
 
         End If
 
