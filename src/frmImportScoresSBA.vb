@@ -272,8 +272,8 @@ Public Class frmImportScoresSBA
         dgviewer.PreferredColumnWidth = dgviewer.Width / 6
         dt.Load(r)
         countR = dt.Rows.Count
-        ' This overwrites the row count that the export relies on, with a count from tbTermResults
-        ' rather than the previewed tbSBAScore rows.
+        ' This sets dgviewerRows with a count from tbTermResults rather than the previewed
+        ' tbSBAScore rows. The export recounts the rows bound to the grid.
         dgviewerRows = countR
         If countR = 1 Then
             lblNoStudents.Text = countR & " Student found"
@@ -334,9 +334,10 @@ Public Class frmImportScoresSBA
             v11Connection.Close()
 
         Catch q As Exception
-            ' Any failure of the query lands here, so this message about the labels appears
-            ' whatever the actual cause.
-            MsgBox("SBA Labels have not been set." & vbNewLine & vbNewLine & "Go to Tools --> Preferences --> Options, select Marks Exchange to set SBA Label parameters.", MsgBoxStyle.Exclamation, "Generation error")
+            If v11Connection.State <> ConnectionState.Closed Then v11Connection.Close()
+            ' Any failure of the query lands here, so the actual error is shown together with
+            ' the hint about the labels.
+            MsgBox(q.Message & vbNewLine & vbNewLine & "SBA Labels may not have been set." & vbNewLine & vbNewLine & "Go to Tools --> Preferences --> Options, select Marks Exchange to set SBA Label parameters.", MsgBoxStyle.Exclamation, "Generation error")
         End Try
 
 
@@ -368,6 +369,12 @@ Public Class frmImportScoresSBA
 
 
     End Sub
+    Private Function SafeFileName(ByVal name As String) As String
+        For Each ch As Char In IO.Path.GetInvalidFileNameChars()
+            name = name.Replace(ch, "_"c)
+        Next
+        Return name
+    End Function
     Private Sub cmdExportToExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExportToExcel.Click
         Try
 
@@ -392,9 +399,9 @@ Public Class frmImportScoresSBA
             Next
             'Add the data from the datagrid into the DATASET and DATATABLE
             Dim row As DataRow
-            ' dgviewerRows comes from whichever of PreviewTermData or cmdGenPreview_Click ran
-            ' last. It has to match the rows actually bound to the grid, or dgviewer(i, c) goes
-            ' out of range.
+            ' dgviewerRows is taken from the table bound to the grid, so dgviewer(i, c) stays
+            ' in range.
+            dgviewerRows = CType(dgviewer.DataSource, DataTable).Rows.Count
             For i As Integer = 0 To dgviewerRows - 1
                 row = ds.Tables(0).NewRow()
                 For c As Integer = 0 To dgviewerColumns - 1
@@ -441,7 +448,7 @@ Public Class frmImportScoresSBA
             ' Hour and minute are joined without padding; for example, 9:05 gives "95". Two
             ' exports of the same class, term and subject in the same minute get the same file
             ' name.
-            Dim sFile As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & cmbClass.Text & "-Term " & cmbTerm.Text & " - " & cmbAcademicYear.Text & "-" & txtS_1.Text & "-" & Now.Hour & Now.Minute & "_SBA.xls"
+            Dim sFile As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & SafeFileName(cmbClass.Text & "-Term " & cmbTerm.Text & " - " & cmbAcademicYear.Text & "-" & txtS_1.Text & "-" & Now.Hour & Now.Minute & "_SBA.xls")
 
             Dim myFileStream As System.IO.FileStream
             Dim Generated As Boolean = False
@@ -492,9 +499,8 @@ Public Class frmImportScoresSBA
                 .Filter = "Students Subject's SBA Score | *.xls*"
                 .Title = "VallaFen - Find Completed SBA Score Excel File"
             End With
-            OpenExcelDialog.ShowDialog()
-            ' If the dialog is cancelled, FileName is empty, the Open below fails, and the error
-            ' message reports an empty path.
+            If OpenExcelDialog.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
+            ' If the dialog is cancelled, nothing is imported.
             strFileName = OpenExcelDialog.FileName
             'Create Connection to Excel Workbook
             fConn = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" + strFileName + ";Extended Properties=Excel 12.0;")
@@ -555,7 +561,8 @@ Public Class frmImportScoresSBA
             v11Connection.Close()
             v11DataAdapter.UpdateCommand.Parameters.Clear()
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Save SBA Score Error")
+            If v11Connection.State <> ConnectionState.Closed Then v11Connection.Close()
+            Throw
         End Try
     End Sub
 
@@ -571,9 +578,8 @@ Public Class frmImportScoresSBA
     End Sub
 
     Private Sub PopulateDataVariables()
-        ' Errors are shown here and not rethrown, so cmdSave_Click goes on to SaveTermSBAScores
-        ' with whatever entries were filled before the failure. An empty cell in the grid is one
-        ' such case.
+        ' Errors are passed on to cmdSave_Click, which shows them and does not go on to
+        ' SaveTermSBAScores. An empty cell in the grid is one such case.
         Try
 
             ' xstud sets the row count here and in the save loop, not dgviewerRows. It must not
@@ -611,7 +617,7 @@ Public Class frmImportScoresSBA
             Next
 
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Popuate Data Variables")
+            Throw
         End Try
     End Sub
 
