@@ -60,8 +60,8 @@ Public Class frmMorePar
             date_from.Value = CDate(dateDOB.Value.Day & "-" & GetMonth(dateDOB.Value.Month) & "-" & dateDOB.Value.Year & " 12:00 AM")
             date_to.Value = CDate(dateDOB.Value.Day & "-" & GetMonth(dateDOB.Value.Month) & "-" & dateDOB.Value.Year & " 11:59 PM")
         Else
-            date_from.Value = CDate(dateDOB.Value.Day & "-" & GetMonth(dateDOB.Value.Month) & "-" & "1900" & " 12:00 AM")
-            date_to.Value = CDate(dateDOB.Value.Day & "-" & GetMonth(dateDOB.Value.Month) & "-" & "2100" & " 11:59 PM")
+            date_from.Value = CDate(Math.Min(dateDOB.Value.Day, Date.DaysInMonth(1900, dateDOB.Value.Month)) & "-" & GetMonth(dateDOB.Value.Month) & "-" & "1900" & " 12:00 AM")
+            date_to.Value = CDate(Math.Min(dateDOB.Value.Day, Date.DaysInMonth(2100, dateDOB.Value.Month)) & "-" & GetMonth(dateDOB.Value.Month) & "-" & "2100" & " 11:59 PM")
         End If
         ' The condition ends with a trailing "and", so the caller must append a further condition.
         ' An empty drop-down choice gives LIKE '%%', which matches any value of that field. Val
