@@ -171,7 +171,7 @@ Partial Public Class frmObservation
                 ' Only calendar years are subtracted, month and day are ignored: a birth year one
                 ' less than the current year gives 1 whatever the months.
                 Dim year As Int16 = Now.Year - s_dob.Year
-                If year < 1 Then
+                If year <= 1 Then
                     s_age = year & " year"
                 Else
                     s_age = year & " years"
@@ -218,10 +218,9 @@ Partial Public Class frmObservation
 
     Private Sub FindStudentPicture(ByVal stud_id As String)
 
+        ' Uses its own connection rather than the shared v11Connection.
+        Dim Connection As New OleDbConnection
         Try
-
-            ' Uses its own connection rather than the shared v11Connection.
-            Dim Connection As New OleDbConnection
             Connection.ConnectionString = appServer
             Connection.Open()
 
@@ -256,6 +255,7 @@ Partial Public Class frmObservation
         Catch ex As Exception
             ' Any failure, including bytes that are not a valid image, falls back to the
             ' placeholder.
+            Connection.Close()
             picStudent.Image = My.Resources.passpoint
             MsgBox(ex.Message)
         End Try
