@@ -265,11 +265,11 @@ Partial Public Class frmObservation
             _statement = "UPDATE tbTermObsResults set fStudentNo = @StudentNo ,fStudentEnrolledNo = @EnrolledNo ,fTermCode = @TermCode ," &
             "fSubjectCode = @SubjectCode ,fSubjectName = @SubjectName , fSubjectObsItem = @SubjObs , fGrade = @Grade  ,fUserID = @UserID  ," &
             "fCreatedDate = @CreatedDate  , fCreatedTime = @CreatedTime  where ftermcode=@WhereTermCode and fstudentno = @WhereStudentNo " &
-            "and fStudentEnrolledNo = @WhereEnrolledNo  and fSubjectObsItem=@WhereObsItem"
+            "and fStudentEnrolledNo = @WhereEnrolledNo  and fSubjectObsItem=@WhereObsItem and fSubjectCode=@WhereSubjectCode"
             'end of update string
             'Labeling command
             v11Command = New OleDbCommand(_statement, v11Connection)
-            ' OleDb binds by position, so the four @Where values come last because the WHERE
+            ' OleDb binds by position, so the five @Where values come last because the WHERE
             ' clause follows the SET list. Reordering either side writes values into the wrong
             ' columns.
             v11Command.Parameters.AddWithValue("@StudentNo", cmbStudent.Text)
@@ -286,6 +286,7 @@ Partial Public Class frmObservation
             v11Command.Parameters.AddWithValue("@WhereStudentNo", cmbStudent.Text)
             v11Command.Parameters.AddWithValue("@WhereEnrolledNo", txtEnrolledNo.Text)
             v11Command.Parameters.AddWithValue("@WhereObsItem", txtObs.Text)
+            v11Command.Parameters.AddWithValue("@WhereSubjectCode", lblSubjectCode.Text)
             v11Connection.Open()
             v11Command.ExecuteNonQuery()
             v11Connection.Close()
@@ -333,7 +334,7 @@ Partial Public Class frmObservation
                 ' Added in the order the placeholders appear in the UPDATE text, since OleDb
                 ' ignores the names. The @Where values must stay last.
                 .AddWithValue("@StudentName", If(stu_name_cmd, ""))
-                .AddWithValue("@Attendance", cmbAttendance.Text)
+                .AddWithValue("@Attendance", CStr(Val(cmbAttendance.Text)))
                 .AddWithValue("@ExpectedAttendance", CStr(refreshed_term_days))
                 .AddWithValue("@NextTermStartDate", CStr(dateNextTerm.Value))
                 .AddWithValue("@NextClass", cmbNextClass.Text)
@@ -415,17 +416,17 @@ Partial Public Class frmObservation
         cmdSave_Click(sender, e)
         Try
             v11DataSet.Reset()
-            ' A grade row is matched by term, student, enrolment number and observation item.
-            ' Subject code is not part of the match, the same key UpdateStudentObs uses in its
-            ' WHERE clause.
+            ' A grade row is matched by term, student, enrolment number, observation item and
+            ' subject code, the same key UpdateStudentObs uses in its WHERE clause.
             v11DataAdapter.SelectCommand.CommandText = "SELECT fStudentNo from tbTermObsResults WHERE fStudentNo =@StudentNo" & " and fTermCode=@TermCode" _
-            & " and fStudentEnrolledNo = @EnrolledNo" & " and fSubjectObsItem=@ObsItem"
+            & " and fStudentEnrolledNo = @EnrolledNo" & " and fSubjectObsItem=@ObsItem" & " and fSubjectCode=@SubjectCode"
             With v11DataAdapter.SelectCommand.Parameters
                 .Clear()
                 .AddWithValue("@StudentNo", cmbStudent.Text)
                 .AddWithValue("@TermCode", cmbTermCode.Text)
                 .AddWithValue("@EnrolledNo", txtEnrolledNo.Text)
                 .AddWithValue("@ObsItem", txtObs.Text)
+                .AddWithValue("@SubjectCode", lblSubjectCode.Text)
             End With
             v11DataAdapter.Fill(v11DataSet)
             v11DataAdapter.SelectCommand.Parameters.Clear()
