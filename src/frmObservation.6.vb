@@ -117,11 +117,12 @@ Partial Public Class frmObservation
 
         Try
             v11DataSet.Reset()
-            ' The lookup uses the enrolled number only, not the term. The DELETE below removes
-            ' every row with that number.
-            v11DataAdapter.SelectCommand.CommandText = "SELECT fStudentEnrolledNo from tbTermObs WHERE fStudentEnrolledNo = ?"
+            ' The lookup uses the enrolled number and the selected term. The DELETE below removes
+            ' only the rows with that number in that term.
+            v11DataAdapter.SelectCommand.CommandText = "SELECT fStudentEnrolledNo from tbTermObs WHERE fStudentEnrolledNo = ? and fTermCode = ?"
             v11DataAdapter.SelectCommand.Parameters.Clear()
             v11DataAdapter.SelectCommand.Parameters.AddWithValue("@fStudentEnrolledNo", Me.txtEnrolledNo.Text)
+            v11DataAdapter.SelectCommand.Parameters.AddWithValue("@fTermCode", Me.cmbTermCode.Text)
             v11DataAdapter.Fill(v11DataSet)
 
             Dim v11myTable As DataTable = v11DataSet.Tables(0)
@@ -132,9 +133,10 @@ Partial Public Class frmObservation
             If lCount > 0 Then
                 If MsgBox("Do you really want to delete this observation entry? This cannot be undone automatically.", MsgBoxStyle.YesNo, "Delete") = MsgBoxResult.Yes Then
                     'delete record
-                    v11DataAdapter.DeleteCommand.CommandText = "DELETE FROM tbTermObs WHERE fStudentEnrolledNo = ?"
+                    v11DataAdapter.DeleteCommand.CommandText = "DELETE FROM tbTermObs WHERE fStudentEnrolledNo = ? and fTermCode = ?"
                     v11DataAdapter.DeleteCommand.Parameters.Clear()
                     v11DataAdapter.DeleteCommand.Parameters.AddWithValue("@fStudentEnrolledNo", Trim(txtEnrolledNo.Text))
+                    v11DataAdapter.DeleteCommand.Parameters.AddWithValue("@fTermCode", Me.cmbTermCode.Text)
                     v11Connection.Open()
                     v11DataAdapter.DeleteCommand.ExecuteNonQuery()
                     v11Connection.Close()
@@ -166,6 +168,7 @@ Partial Public Class frmObservation
             NumberOfStudentAssessed()
 
         Catch ex As Exception
+            If v11Connection.State = ConnectionState.Open Then v11Connection.Close()
             MsgBox(ex.Message.ToString, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Delete Pupil's Observations")
 
         End Try
