@@ -58,9 +58,9 @@ ByVal hwnd As Integer, _
         FindSchoolCrest(school_ID)
     End Sub
     Private Sub FindSchoolCrest(ByVal school_ID As String)
+        Dim con1 As OleDb.OleDbConnection
+        con1 = New OleDb.OleDbConnection
         Try
-            Dim con1 As OleDb.OleDbConnection
-            con1 = New OleDb.OleDbConnection
             con1.ConnectionString = appServer
             con1.Open()
 
@@ -93,6 +93,8 @@ ByVal hwnd As Integer, _
             ' Any failure, including unreadable image bytes, is shown as a message and the
             ' dashboard still opens.
             MsgBox(ex.Message)
+        Finally
+            con1.Close()
         End Try
 
     End Sub
@@ -146,6 +148,7 @@ ByVal hwnd As Integer, _
                 ' The "Open" verb passes the file to whatever handler Windows has registered for
                 ' PDF.
                 q = ShellExecute(hiwnd, "Open", "C:\VallaFen\v1\__help\AST_v1_Tutorial.pdf", 0, 0, 1)
+                If q <= 32 Then MsgBox("Please install the latest version of Acrobat Reader to view the pdf help system.", MsgBoxStyle.Exclamation, "No Acrobat Reader Installed")
             End If
 
         Catch ex As Exception
