@@ -88,6 +88,8 @@ Public Class frmResultsMorePar
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Set Parameters")
+        Finally
+            v11Connection.Close()
         End Try
 
     End Sub
