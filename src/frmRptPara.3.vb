@@ -122,8 +122,11 @@ Partial Public Class frmRptPara
                 ' Fill opens and closes the connection by itself, but ExecuteNonQuery needs it
                 ' open, so each insert opens and closes it around the call.
                 v11Connection.Open()
-                v11DataAdapter.InsertCommand.ExecuteNonQuery()
-                v11Connection.Close()
+                Try
+                    v11DataAdapter.InsertCommand.ExecuteNonQuery()
+                Finally
+                    v11Connection.Close()
+                End Try
                 v11DataAdapter.InsertCommand.Parameters.Clear()
             Next
             myData.Dispose()
@@ -420,8 +423,11 @@ Partial Public Class frmRptPara
                 End With
 
                 v11Connection.Open()
-                v11DataAdapter.InsertCommand.ExecuteNonQuery()
-                v11Connection.Close()
+                Try
+                    v11DataAdapter.InsertCommand.ExecuteNonQuery()
+                Finally
+                    v11Connection.Close()
+                End Try
                 v11DataAdapter.InsertCommand.Parameters.Clear()
             Next
             myData.Dispose()
