@@ -142,9 +142,9 @@ Partial Public Class frmRptPara
            & "and fSuburb like ? " _
            & "and fUserID like ? " _
            & "and fAdmissionDate>= ? " _
-           & "and fAdmissionDate <= ? " _
+           & "and fAdmissionDate < ? " _
            & "and fCreatedDate>= ? " _
-           & "and fCreatedDate <= ? " _
+           & "and fCreatedDate < ? " _
            & "and fpayforbus='" & yesBusFee & "' " _
            & "and fpayforfeeding='" & yesFeedngFee & "'  " _
            & "and fpayforonlybooks='" & yesOnlyBooksFee & "'  " _
@@ -174,12 +174,12 @@ Partial Public Class frmRptPara
                 .AddWithValue("?", "%" & txtSt_Allergies_Name.Text & "%")
                 .AddWithValue("?", "%" & txtSt_Suburb_Name.Text & "%")
                 .AddWithValue("?", "%" & cmbUserID.Text & "%")
-                ' Both date ranges include their end points. DateTimePicker.Value carries a time
-                ' of day, so the To bound stops at that time on its date.
-                .Add("?", OleDbType.Date).Value = dateSt_RegDateFrom.Value
-                .Add("?", OleDbType.Date).Value = dateSt_RegDateTo.Value
-                .Add("?", OleDbType.Date).Value = dateFrom.Value
-                .Add("?", OleDbType.Date).Value = dateTo.Value
+                ' Both date ranges include their whole end dates. Each From bound starts at
+                ' midnight, and each To bound stops before midnight after its date.
+                .Add("?", OleDbType.Date).Value = dateSt_RegDateFrom.Value.Date
+                .Add("?", OleDbType.Date).Value = dateSt_RegDateTo.Value.Date.AddDays(1)
+                .Add("?", OleDbType.Date).Value = dateFrom.Value.Date
+                .Add("?", OleDbType.Date).Value = dateTo.Value.Date.AddDays(1)
             End With
             v11DataAdapter.Fill(v11ds)
 
@@ -233,8 +233,9 @@ Partial Public Class frmRptPara
             v11ds.Dispose()
 
         Catch ex As Exception
-            ' Any failure only shows a message. Rows already inserted are kept, and the earlier
+            ' Any failure closes the connection and shows a message. Rows already inserted are kept, and the earlier
             ' delete is not undone.
+            If myConnection.State = System.Data.ConnectionState.Open Then myConnection.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Get Student List")
         End Try
 
