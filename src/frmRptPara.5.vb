@@ -436,6 +436,7 @@ Partial Public Class frmRptPara
             ' img(i) lines up with fStudentNo(i). An entry left as Nothing means that student gets
             ' no photo.
             ReDim img(rc - 1)
+            Try
             For i As Integer = 0 To rc - 1
 
                 Dim mArray As Byte()
@@ -468,6 +469,9 @@ Partial Public Class frmRptPara
                 conn.Close()
 
             Next i
+            Finally
+                conn.Dispose()
+            End Try
 
             For i As Integer = 0 To rc - 1
                 Dim JobCardImag() As Byte
@@ -476,7 +480,8 @@ Partial Public Class frmRptPara
                 If Not IsNothing(img(i)) Then
                     ' The image is saved again in the same format it was read in.
                     img(i).Save(StudentPhoto, img(i).RawFormat)
-                    JobCardImag = StudentPhoto.GetBuffer()
+                    JobCardImag = StudentPhoto.ToArray()
+                    img(i).Dispose()
                     parmPhoto = "?"
                 Else : JobCardImag = Nothing
                     ' With no photo, the literal NULL goes into the SQL and no binary parameter is
@@ -507,6 +512,7 @@ Partial Public Class frmRptPara
             Next
 
         Catch ex As Exception
+            Me.myConnection.Close()
             MsgBox(ex.ToString, MsgBoxStyle.Exclamation, "Get Terminal Report")
         End Try
 
