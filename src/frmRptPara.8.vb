@@ -316,8 +316,11 @@ Partial Public Class frmRptPara
                     ' leaves it closed for the next Fill. Rows inserted before a failure stay in
                     ' the report table, since the catch only shows the message.
                     v11Connection.Open()
-                    v11DataAdapter.InsertCommand.ExecuteNonQuery()
-                    v11Connection.Close()
+                    Try
+                        v11DataAdapter.InsertCommand.ExecuteNonQuery()
+                    Finally
+                        v11Connection.Close()
+                    End Try
 
                 Next lCtr2
 
