@@ -96,8 +96,11 @@ Public Class frmSignature
         v11DataAdapter.UpdateCommand.Parameters.AddWithValue("?", If(fappuserid, ""))
         ' Fill opens and closes the connection itself, but ExecuteNonQuery needs it open.
         v11Connection.Open()
-        v11DataAdapter.UpdateCommand.ExecuteNonQuery()
-        v11Connection.Close()
+        Try
+            v11DataAdapter.UpdateCommand.ExecuteNonQuery()
+        Finally
+            v11Connection.Close()
+        End Try
     End Sub
 
     Private Sub SaveSignature(ByVal isNew As Boolean)
@@ -123,7 +126,9 @@ Public Class frmSignature
         ' rewrites the stored image, or writes NULL if none was shown.
         If OpenPictureDialog.ShowDialog() <> DialogResult.Cancel Then
             ' Image.FromFile holds the file open until the Image is disposed.
+            Dim oldImage As System.Drawing.Image = picElectronicSign.Image
             picElectronicSign.Image = System.Drawing.Image.FromFile(OpenPictureDialog.FileName)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
         ' UPDATE only touches existing rows, so a term code with no row gets an empty row inserted
         ' first. Otherwise the picture would not be stored.
@@ -150,6 +155,7 @@ Public Class frmSignature
             v11DataAdapter.InsertCommand.ExecuteNonQuery()
             v11Connection.Close()
         Catch ex As Exception
+            If v11Connection.State() = ConnectionState.Open Then v11Connection.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Save Electronic Details")
         End Try
     End Sub
@@ -173,7 +179,7 @@ Public Class frmSignature
                 ' RawFormat saves in the image's own encoding (jpg, png, bmp or the stored
                 ' format), not a re-encoded one.
                 picElectronicSign.Image.Save(ms, picElectronicSign.Image.RawFormat)
-                arrImage = ms.GetBuffer()
+                arrImage = ms.ToArray()
                 strPhotoBind = "?"
             Else
                 arrImage = Nothing
@@ -193,8 +199,11 @@ Public Class frmSignature
             cmdx.Parameters.AddWithValue("?", Trim(cmbTermCode.Text))
 
             cnnx.Open()
-            cmdx.ExecuteNonQuery()
-            cnnx.Close()
+            Try
+                cmdx.ExecuteNonQuery()
+            Finally
+                cnnx.Close()
+            End Try
         Catch myerror As Exception
             MsgBox(myerror.Message, MsgBoxStyle.Exclamation, "Update Picture")
         End Try
@@ -324,6 +333,7 @@ Public Class frmSignature
             Dim bytData() As Byte
             conn.ConnectionString = appServer
             conn.Open()
+            Try
             Dim m_strSQL As String
             Dim ms As New System.IO.MemoryStream
             m_strSQL = "SELECT fElectronicSignature FROM tbElectronicSignature  WHERE fTermCode=?"
@@ -342,7 +352,9 @@ Public Class frmSignature
                     picElectronicSign.Image = Image.FromStream(ms)
                 End If
             End If
-            conn.Close()
+            Finally
+                conn.Close()
+            End Try
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Find Electronic Signature")
