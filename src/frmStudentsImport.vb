@@ -122,6 +122,7 @@ Public Class frmStudentsImport
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Generation error")
         End Try
 
+        Dim app As Excel.ApplicationClass = Nothing
         Try
             'allocate columns into excel sheet
             AllocateFieldsinExcel()
@@ -131,7 +132,6 @@ Public Class frmStudentsImport
             Dim column As DataColumn
             Dim columnCount As Integer
             Dim rowCount As Integer
-            Dim app As Excel.ApplicationClass
             Dim workbook As Excel.Workbook
             Dim cellTrade As Excel.Worksheet
             Dim filename As String
@@ -209,6 +209,10 @@ Public Class frmStudentsImport
             lblImportedFile.Text = "Exported and saved to : " + filename
 
         Catch ex As Exception
+            If app IsNot Nothing AndAlso Not app.Visible Then
+                app.DisplayAlerts = False
+                app.Quit()
+            End If
             MsgBox(ex.Message + "The office suite on your system might not be supported.", MsgBoxStyle.Exclamation, "Error")
         End Try
 
@@ -218,6 +222,7 @@ Public Class frmStudentsImport
         lblNoStudents.Text = "..."
 
         Dim conString As String = ""
+        Dim cn As New System.Data.OleDb.OleDbConnection()
         Try
             dgviewer.DataSource = Nothing
             dgviewer.Refresh()
@@ -238,7 +243,7 @@ Public Class frmStudentsImport
 
             ' With the ACE Excel provider, the first sheet row is taken as column names by
             ' default. Student data therefore starts on the second row.
-            Dim cn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" + conString + ";Extended Properties=Excel 12.0;")
+            cn.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" + conString + ";Extended Properties=Excel 12.0;"
             Dim ds As New DataSet
 
             cn.Open()
@@ -261,6 +266,7 @@ Public Class frmStudentsImport
             lblImportedFile.Text = "Data was Imported from : " + conString
             cn.Close()
         Catch ex As Exception
+            cn.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Import error")
             lblImportedFile.Text = "There was an error trying to import Student information " + conString
         End Try
@@ -401,6 +407,8 @@ Public Class frmStudentsImport
             MsgBox("Imported Students successfully registered.", MsgBoxStyle.Information, "Imported Students - One Class")
         Catch ex As Exception
             MsgBox(ex.Message & vbNewLine & vbNewLine & error_Student_Full_Name & vbNewLine & "Try again please.", MsgBoxStyle.Exclamation, "Save Imported Students - One Class")
+        Finally
+            v11Connection.Close()
         End Try
 
     End Sub
@@ -447,7 +455,7 @@ Public Class frmStudentsImport
 
                 'get student's number
                 'make new id
-                studNo = mySchool_Prefix_for_student_ID & cmbAcademicYear.Text.Substring(2, 2) & dgviewer(id_cnt, 3).Substring(0, 1) & Now.Second & studLname.Substring(0, 1) & id_cnt
+                studNo = mySchool_Prefix_for_student_ID & cmbAcademicYear.Text.Substring(2, 2) & studGender.Substring(0, 1) & Now.Second & studLname.Substring(0, 1) & id_cnt
                 'make full name
                 error_Student_Full_Name = Trim(Trim(Trim(studLname) + " " + Trim(studFname) + " " + Trim(studMname)))
 
@@ -461,8 +469,8 @@ Public Class frmStudentsImport
                     .AddWithValue("@MiddleName", Trim(studMname))
                     .AddWithValue("@FullName", error_Student_Full_Name)
                     .AddWithValue("@Gender", Trim(studGender))
-                    ' The stored class is grid column 4 trimmed, read directly from the grid.
-                    .AddWithValue("@Class", Trim(dgviewer(id_cnt, 4)))
+                    ' The stored class is grid column 4 trimmed, or the fallback when it cannot be read.
+                    .AddWithValue("@Class", Trim(studCurrClass))
                     .AddWithValue("@UserID", fappuserid)
                     .AddWithValue("@CreatedDate", CStr(Now))
                     .AddWithValue("@CreatedTime", CStr(Now))
@@ -479,6 +487,8 @@ Public Class frmStudentsImport
             MsgBox("Imported Students successfully registered.", MsgBoxStyle.Information, "Imported Students")
         Catch ex As Exception
             MsgBox(ex.Message & vbNewLine & vbNewLine & error_Student_Full_Name & vbNewLine & "Try again please.", MsgBoxStyle.Exclamation, "Save Imported Students")
+        Finally
+            v11Connection.Close()
         End Try
 
     End Sub

@@ -11,6 +11,8 @@ Namespace Global.Microsoft.Office.Interop.Excel
 
         Public Property Visible As Boolean
 
+        Public Property DisplayAlerts As Boolean
+
         Friend Property ActiveWorkbook As Workbook
 
         Public ReadOnly Property Workbooks As Workbooks
@@ -25,6 +27,11 @@ Namespace Global.Microsoft.Office.Interop.Excel
                 Return ActiveWorkbook.ActiveSheet.Cells
             End Get
         End Property
+
+        ''' <summary>Ends this Excel: its workbook is let go.</summary>
+        Public Sub Quit()
+            ActiveWorkbook = Nothing
+        End Sub
     End Class
 
     Public Class Workbooks
