@@ -166,8 +166,11 @@ Public Class frmSubjTeacher
         v11DataAdapter.UpdateCommand.CommandText = "UPDATE tbUserMonitor SET fCurrentActivity =? WHERE fUserID = ?"
         SetQueryParameters(v11DataAdapter.UpdateCommand, activity, fappuserid)
         v11Connection.Open()
-        v11DataAdapter.UpdateCommand.ExecuteNonQuery()
-        v11Connection.Close()
+        Try
+            v11DataAdapter.UpdateCommand.ExecuteNonQuery()
+        Finally
+            v11Connection.Close()
+        End Try
 
     End Sub
 
@@ -490,9 +493,9 @@ Public Class frmSubjTeacher
 
     Private Sub FindEmployeePicture(ByVal fempid As String)
 
+        Dim thisConn As New OleDbConnection
         Try
 
-            Dim thisConn As New OleDbConnection
             thisConn.ConnectionString = appServer
             thisConn.Open()
             Dim photoMemoryStream As New MemoryStream()
@@ -521,6 +524,7 @@ Public Class frmSubjTeacher
             thisConn.Close()
 
         Catch myerror As Exception
+            thisConn.Close()
             picEmployee.Image = My.Resources.passpoint
             MsgBox(myerror.Message, MsgBoxStyle.Exclamation, "Find Employee Picture")
             Exit Sub
@@ -819,6 +823,9 @@ Public Class frmSubjTeacher
             lbSubjID.Items.Clear()
 
         Catch myerror As Exception
+            If v11Connection.State = ConnectionState.Open Then
+                v11Connection.Close()
+            End If
             MsgBox(myerror.Message, MsgBoxStyle.Exclamation, "Add subject teacher")
             Exit Sub
         End Try
@@ -951,6 +958,9 @@ Public Class frmSubjTeacher
         Catch myerror As Exception
             If myConnection.State = ConnectionState.Open Then
                 myConnection.Close()
+            End If
+            If v11Connection.State = ConnectionState.Open Then
+                v11Connection.Close()
             End If
             MsgBox(myerror.Message, MsgBoxStyle.Exclamation, "Delete subject entry")
             Exit Sub
