@@ -441,6 +441,20 @@ Public Class frmTermSubjectObs
         Next
         Return myid
     End Function
+    Private Function NextFreeObsID(ByVal prefix As String, ByVal taken() As String) As String
+        For i As Integer = 1 To 1000
+            Dim cand As String = prefix & CType(i, String)
+            If Array.IndexOf(taken, cand) < 0 Then
+                Dim ds As New DataSet
+                myDataAdapter.SelectCommand.Parameters.Clear()
+                myDataAdapter.SelectCommand.CommandText = "SELECT fNo FROM tbTermSubjectObs WHERE fNo = @No"
+                myDataAdapter.SelectCommand.Parameters.AddWithValue("@No", cand)
+                myDataAdapter.Fill(ds, "NO")
+                If ds.Tables("NO").Rows.Count = 0 Then Return cand
+            End If
+        Next
+        Return ""
+    End Function
     Private Sub LogUserActivityInMonitor(ByVal activity As String)
         v11DataAdapter.UpdateCommand.Parameters.Clear()
         v11DataAdapter.UpdateCommand.CommandText = "UPDATE tbUserMonitor SET fCurrentActivity = @Activity WHERE fUserID = @UserID"
@@ -499,11 +513,17 @@ Public Class frmTermSubjectObs
             GetTermSubjectObs()
         Catch ex As Exception
             If myConnection.State = ConnectionState.Open Then myConnection.Close()
+            If v11Connection.State = ConnectionState.Open Then v11Connection.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Delete subject obs entry")
         End Try
     End Sub
     Private Sub cmdUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUpdate.Click
         Dim id As String
+        GetUserPriv()
+        If f_manage_term <> "Yes" Then
+            MsgBox("You have no 'manage term' privilege to update subject observation entries. Contact the administrator for help.", MsgBoxStyle.Exclamation, "Not allowed")
+            Exit Sub
+        End If
         Try
             Dim c As Integer = dgviewer.CurrentCell.ColumnIndex
             Dim r As Integer = dgviewer.CurrentCell.RowIndex
@@ -517,6 +537,7 @@ Public Class frmTermSubjectObs
             v11Connection.Close()
             GetTermSubjectObs()
         Catch ex As Exception
+            If v11Connection.State = ConnectionState.Open Then v11Connection.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Update Observation")
         End Try
     End Sub
@@ -558,9 +579,8 @@ Public Class frmTermSubjectObs
             dt = ds.Tables("Term Subject Observation Table")
             Dim cntr As Integer = dt.Rows.Count
             Dim myids(cntr - 1) As String
-            Dim ns As String = GenerateTermSubjectObsID()
             For j As Integer = 0 To cntr - 1
-                myids(j) = ns.Substring(0, 2) & CType(Val(ns.Substring(2, ns.Length - 2)) + j, String)
+                myids(j) = NextFreeObsID(cmbTCD.Text, myids)
             Next
             Dim mysubjcode(cntr - 1) As String
             Dim mysubjname(cntr - 1) As String
@@ -583,10 +603,15 @@ Public Class frmTermSubjectObs
             Next
             v11Connection.Close()
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Import Observation Details")
+            If v11Connection.State = ConnectionState.Open Then v11Connection.Close()
+            Throw
         End Try
     End Sub
     Private Sub cmdAddCurrentObs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddCurrentObs.Click
+        If cmbTCD.Text = "" Then
+            MsgBox("Insufficient information for observation import.", MsgBoxStyle.Exclamation, "Import Observation Structure")
+            Exit Sub
+        End If
         If cmbTCD.Text = cmbTermCode.Text Then
             MsgBox("It is not allowed to import observation structure from the same Term.", MsgBoxStyle.Exclamation, "Import Observation Structure")
             Exit Sub
