@@ -506,9 +506,9 @@ Partial Public Class frmTermTimeTable
         Dim GTTTTable As System.Data.DataTable
         Try
 
-            ' A blank term code returns at once and leaves the grid showing whatever it held
-            ' before.
+            ' A blank term code clears the grid and returns at once.
             If cmbTermCode.Text = "" Then
+                dgviewer.DataSource = Nothing
                 Exit Sub
             End If
 
