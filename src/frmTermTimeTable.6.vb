@@ -96,6 +96,8 @@ Partial Public Class frmTermTimeTable
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Update Order")
+        Finally
+            v11Connection.Close()
         End Try
     End Sub
 
