@@ -429,9 +429,9 @@ Partial Public Class me_Info
                 ' this category.
                 v11DataAdapter.SelectCommand.CommandText = "SELECT fBaseAccountID as [Base Account ID],fBaseAccountName as [Base Account Name], fBaseAccountNote as [Description]  FROM " & lov_Table
                 ReDim ColumnHeader(Col - 1)
-                ColumnHeader(0) = "Term Code"
-                ColumnHeader(1) = "Term"
-                ColumnHeader(2) = "Term Name"
+                ColumnHeader(0) = "Base Account ID"
+                ColumnHeader(1) = "Base Account Name"
+                ColumnHeader(2) = "Description"
             ElseIf myTable = "Sub Accounts" Then
                 Col = 8
                 dgviewerColumns = Col
