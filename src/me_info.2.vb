@@ -133,8 +133,11 @@ Partial Public Class me_Info
         monitorCommand.Parameters.AddWithValue("@userid", If(fappuserid, String.Empty))
         ' The connection must be closed on entry, because Open throws if it is already open.
         v11Connection.Open()
-        monitorCommand.ExecuteNonQuery()
-        v11Connection.Close()
+        Try
+            monitorCommand.ExecuteNonQuery()
+        Finally
+            v11Connection.Close()
+        End Try
     End Sub
 
 End Class
