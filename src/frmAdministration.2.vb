@@ -88,8 +88,11 @@ Partial Public Class frmAdministration
         v11DataAdapter.UpdateCommand.Parameters.Clear()
         v11DataAdapter.UpdateCommand.Parameters.AddWithValue("@fUserID", fappuserid)
         v11Connection.Open()
-        v11DataAdapter.UpdateCommand.ExecuteNonQuery()
-        v11Connection.Close()
+        Try
+            v11DataAdapter.UpdateCommand.ExecuteNonQuery()
+        Finally
+            v11Connection.Close()
+        End Try
     End Sub
 #End Region
 
