@@ -237,8 +237,11 @@ Partial Public Class frmAdministration
 
         v11DataAdapter.UpdateCommand.CommandText = "UPDATE tbUserMonitor SET fCurrentActivity ='" & activity & "' WHERE fUserID = '" & fappuserid & "'"
         v11Connection.Open()
-        v11DataAdapter.UpdateCommand.ExecuteNonQuery()
-        v11Connection.Close()
+        Try
+            v11DataAdapter.UpdateCommand.ExecuteNonQuery()
+        Finally
+            v11Connection.Close()
+        End Try
 
     End Sub
 
@@ -291,7 +294,9 @@ Partial Public Class frmAdministration
         OpenPictureDialog.Title = title
         OpenPictureDialog.Filter = "Image file (*.jpg, *.bmp, *.png) | *.jpg; *.bmp; *.png| All files (*.*) | *.*"
         If OpenPictureDialog.ShowDialog() <> DialogResult.Cancel Then
+            Dim oldImage As System.Drawing.Image = picture.Image
             picture.Image = System.Drawing.Image.FromFile(OpenPictureDialog.FileName)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
     End Sub
 
