@@ -133,8 +133,11 @@ Partial Public Class frmAssesssmentSBA
         v11Connection.Open()
         ' ExecuteNonQuery needs an open connection and does not open one itself, unlike Fill,
         ' which opens and closes a closed connection on its own.
-        v11DataAdapter.UpdateCommand.ExecuteNonQuery()
-        v11Connection.Close()
+        Try
+            v11DataAdapter.UpdateCommand.ExecuteNonQuery()
+        Finally
+            v11Connection.Close()
+        End Try
         v11DataAdapter.UpdateCommand.Parameters.Clear()
 
     End Sub
@@ -524,10 +527,10 @@ Partial Public Class frmAssesssmentSBA
     End Function
 
     Private Sub FindStudentPicture(ByVal stud_id As String)
+        ' A separate connection and adapter are used so that the shared v11 adapter and
+        ' dataset are left untouched.
+        Dim cns As New OleDbConnection
         Try
-            ' A separate connection and adapter are used so that the shared v11 adapter and
-            ' dataset are left untouched.
-            Dim cns As New OleDbConnection
             Dim dap As OleDbDataAdapter
             Dim dt As DataTable
             Dim ms As System.IO.MemoryStream
@@ -557,6 +560,7 @@ Partial Public Class frmAssesssmentSBA
             End If
             cns.Close()
         Catch ex As Exception
+            cns.Close()
             picStudent.Image = My.Resources.passpoint
             MsgBox(ex.Message)
         End Try
