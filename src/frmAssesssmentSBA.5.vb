@@ -422,24 +422,24 @@ Partial Public Class frmAssesssmentSBA
     End Sub
 
     Private Sub cmbAchieved_2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbAchieved_2.TextChanged
-        cmbMarks2.Text = FormatNumber(Val(cmbAchieved_2.Text) / Val(cmbTestTotal_2.Text) * Val(cmbL2.Text), 2)
+        cmbMarks2.Text = FormatNumber(If(Val(cmbTestTotal_2.Text) = 0, 0.0, Val(cmbAchieved_2.Text) / Val(cmbTestTotal_2.Text) * Val(cmbL2.Text)), 2)
         txtTotalTestAchieved.Text = Val(cmbAchieved_1.Text) + Val(cmbAchieved_2.Text) + Val(cmbAchieved_3.Text) + Val(cmbAchieved_4.Text)
     End Sub
 
     Private Sub cmbAchieved_3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbAchieved_3.TextChanged
-        cmbMarks3.Text = FormatNumber(Val(cmbAchieved_3.Text) / Val(cmbTestTotal_3.Text) * Val(cmbL3.Text), 2)
+        cmbMarks3.Text = FormatNumber(If(Val(cmbTestTotal_3.Text) = 0, 0.0, Val(cmbAchieved_3.Text) / Val(cmbTestTotal_3.Text) * Val(cmbL3.Text)), 2)
         txtTotalTestAchieved.Text = Val(cmbAchieved_1.Text) + Val(cmbAchieved_2.Text) + Val(cmbAchieved_3.Text) + Val(cmbAchieved_4.Text)
     End Sub
 
     Private Sub cmbAchieved_4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbAchieved_4.TextChanged
-        cmbMarks4.Text = FormatNumber(Val(cmbAchieved_4.Text) / Val(cmbTestTotal_4.Text) * Val(cmbL4.Text), 2)
+        cmbMarks4.Text = FormatNumber(If(Val(cmbTestTotal_4.Text) = 0, 0.0, Val(cmbAchieved_4.Text) / Val(cmbTestTotal_4.Text) * Val(cmbL4.Text)), 2)
         txtTotalTestAchieved.Text = Val(cmbAchieved_1.Text) + Val(cmbAchieved_2.Text) + Val(cmbAchieved_3.Text) + Val(cmbAchieved_4.Text)
     End Sub
 
     Private Sub cmbTestTotal_1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbTestTotal_1.TextChanged
         ' The same weighting is rerun when the test total changes, because the mark depends on
         ' both achieved and total.
-        cmbMarks1.Text = FormatNumber(Val(cmbAchieved_1.Text) / Val(cmbTestTotal_1.Text) * Val(cmbL1.Text), 2)
+        cmbMarks1.Text = FormatNumber(If(Val(cmbTestTotal_1.Text) = 0, 0.0, Val(cmbAchieved_1.Text) / Val(cmbTestTotal_1.Text) * Val(cmbL1.Text)), 2)
         Me.txtTotalTest.Text = Val(Me.cmbTestTotal_1.Text) + Val(Me.cmbTestTotal_2.Text) + Val(Me.cmbTestTotal_3.Text) + Val(Me.cmbTestTotal_4.Text)
         Dim txt As String
         Dim l As Integer = Me.txt_sba_label_1.Text.Length
