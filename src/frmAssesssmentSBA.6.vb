@@ -23,7 +23,7 @@ Partial Public Class frmAssesssmentSBA
     End Sub
 
     Private Sub cmbTestTotal_3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTestTotal_3.TextChanged
-        cmbMarks3.Text = FormatNumber((Val(cmbAchieved_3.Text) / Val(cmbTestTotal_3.Text)) * Val(cmbL3.Text), 2)
+        cmbMarks3.Text = If(Val(cmbTestTotal_3.Text) = 0, FormatNumber(0, 2), FormatNumber((Val(cmbAchieved_3.Text) / Val(cmbTestTotal_3.Text)) * Val(cmbL3.Text), 2))
         txtTotalTest.Text = Val(cmbTestTotal_1.Text) + Val(cmbTestTotal_2.Text) + Val(cmbTestTotal_3.Text) + Val(cmbTestTotal_4.Text)
 
         Dim LabelLength = txt_sba_label_3.Text.Length
@@ -38,7 +38,7 @@ Partial Public Class frmAssesssmentSBA
     End Sub
 
     Private Sub cmbTestTotal_4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTestTotal_4.TextChanged
-        cmbMarks4.Text = FormatNumber((Val(cmbAchieved_4.Text) / Val(cmbTestTotal_4.Text)) * Val(cmbL4.Text), 2)
+        cmbMarks4.Text = If(Val(cmbTestTotal_4.Text) = 0, FormatNumber(0, 2), FormatNumber((Val(cmbAchieved_4.Text) / Val(cmbTestTotal_4.Text)) * Val(cmbL4.Text), 2))
         txtTotalTest.Text = Val(cmbTestTotal_1.Text) + Val(cmbTestTotal_2.Text) + Val(cmbTestTotal_3.Text) + Val(cmbTestTotal_4.Text)
 
         Dim LabelLength = txt_sba_label_4.Text.Length
@@ -90,7 +90,7 @@ Partial Public Class frmAssesssmentSBA
 
         ' Exam share is the raw score scaled to what the class score rate leaves of 100. Example:
         ' 45 of 60 with a rate of 30 gives 45 / 60 * 70 = 52.50.
-        txtExamScore.Text = FormatNumber(Val(cmbAchievedRawES.Text) / Val(cmbTotal_ES.Text) * (100 - Val(cmbClassScoreRate.Text)), 2)
+        txtExamScore.Text = If(Val(cmbTotal_ES.Text) = 0, FormatNumber(0, 2), FormatNumber(Val(cmbAchievedRawES.Text) / Val(cmbTotal_ES.Text) * (100 - Val(cmbClassScoreRate.Text)), 2))
 
     End Sub
 
@@ -111,7 +111,7 @@ Partial Public Class frmAssesssmentSBA
             Exit Sub
         End If
 
-        txtExamScore.Text = FormatNumber(Val(cmbAchievedRawES.Text) / Val(cmbTotal_ES.Text) * (100 - Val(cmbClassScoreRate.Text)), 2)
+        txtExamScore.Text = If(Val(cmbTotal_ES.Text) = 0, FormatNumber(0, 2), FormatNumber(Val(cmbAchievedRawES.Text) / Val(cmbTotal_ES.Text) * (100 - Val(cmbClassScoreRate.Text)), 2))
 
     End Sub
 
