@@ -43,7 +43,7 @@ Partial Public Class frmAttendance
             ' Every student must be marked before anything is written. A "Not checked" left by the
             ' lookup for an unsaved date blocks the save here.
             For k = 0 To es_No - 1
-                If listboxStatus.Items(k) = "Not checked" Then
+                If String.Compare(CStr(listboxStatus.Items(k)), "Not checked", True) = 0 Then
                     MsgBox("You have not marked all students. Verify those with status 'Not checked' to continue.", MsgBoxStyle.Exclamation, "Mark Class Register")
                     Exit Sub
                 End If
@@ -158,6 +158,7 @@ Partial Public Class frmAttendance
         txtAttendanceSummary.Text = "-- Attendance Summary --"
         txtNote.Text = "-- Note --"
         InitialiseClassRegister()
+        If f_view_enroll <> "Yes" Then Exit Sub
 
 
         ' Stored statuses, reasons and the summary load only when the date already has a register.
