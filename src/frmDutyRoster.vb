@@ -167,9 +167,10 @@ Public Class frmDutyRoster
             myCommand.SelectCommand.Parameters.AddWithValue("@fLoginID", fempid)
             Dim myTable As New DataTable
             myCommand.Fill(myTable)
-            ' If no employee matches, the placeholder picture is shown. A matching row with a null
-            ' picture leaves the previous picture in place.
+            ' If no employee matches, or the matching row has a null picture, the placeholder
+            ' picture is shown.
             If myTable.Rows.Count > 0 Then
+                Me.picEmployee.Image = My.Resources.passpoint
                 If IsDBNull(myTable.Rows(0).Item("fPicture")) = False Then
                     tempX = CType(myTable.Rows(0).Item("fPicture"), Byte())
                     For Each pictureByte As Byte In tempX
@@ -356,6 +357,7 @@ Public Class frmDutyRoster
         v11Command.Parameters.AddWithValue("@fWeekNumber", cmbWeekNo.Text)
         v11Command.Parameters.AddWithValue("@fLevel", cmbLevel.Text)
         v11Command.Parameters.AddWithValue("@fSession", cmbSession.Text)
+        Try
         v11Connection.Open()
         Dim v11Reader As OleDb.OleDbDataReader
         v11Reader = v11Command.ExecuteReader()
@@ -370,6 +372,11 @@ Public Class frmDutyRoster
         v11Connection.Close()
         v11Reader.Close()
         Return False
+        Finally
+            If v11Connection.State = ConnectionState.Open Then
+                v11Connection.Close()
+            End If
+        End Try
 
     End Function
     ''' <summary>
