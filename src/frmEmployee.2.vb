@@ -142,8 +142,11 @@ Partial Public Class frmEmployee
         v11DataAdapter.UpdateCommand.CommandText = "UPDATE tbUserMonitor SET fCurrentActivity =? WHERE fUserID = ?"
         SetCommandParameters(v11DataAdapter.UpdateCommand, activity, fappuserid)
         v11Connection.Open()
-        v11DataAdapter.UpdateCommand.ExecuteNonQuery()
-        v11Connection.Close()
+        Try
+            v11DataAdapter.UpdateCommand.ExecuteNonQuery()
+        Finally
+            v11Connection.Close()
+        End Try
     End Sub
 
     Private Sub SaveEmployeePicture()
