@@ -194,8 +194,11 @@ Public Class frmEmployeeSchoolTime
         v11DataAdapter.UpdateCommand.Parameters.AddWithValue("@Activity", If(activity, ""))
         v11DataAdapter.UpdateCommand.Parameters.AddWithValue("@UserID", If(checkin_id, ""))
         v11Connection.Open()
-        v11DataAdapter.UpdateCommand.ExecuteNonQuery()
-        v11Connection.Close()
+        Try
+            v11DataAdapter.UpdateCommand.ExecuteNonQuery()
+        Finally
+            v11Connection.Close()
+        End Try
     End Sub
 
     Private Sub SaveEmpTime()
