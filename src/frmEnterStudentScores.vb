@@ -68,8 +68,11 @@ Public Class frmEnterStudentScores
         AddTextParameter(v11DataAdapter.UpdateCommand, "@fCurrentActivity", activity)
         AddTextParameter(v11DataAdapter.UpdateCommand, "@fUserID", fappuserid)
         v11Connection.Open()
-        v11DataAdapter.UpdateCommand.ExecuteNonQuery()
-        v11Connection.Close()
+        Try
+            v11DataAdapter.UpdateCommand.ExecuteNonQuery()
+        Finally
+            v11Connection.Close()
+        End Try
     End Sub
 
     Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
