@@ -349,6 +349,7 @@ Public Class frmImportScores
             End If
             v11Connection.Close()
         Catch ex As Exception
+            If v11Connection.State <> ConnectionState.Closed Then v11Connection.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Generation error")
         End Try
 
@@ -359,8 +360,11 @@ Public Class frmImportScores
         v11DataAdapter.UpdateCommand.Parameters.AddWithValue("@Activity", activity)
         v11DataAdapter.UpdateCommand.Parameters.AddWithValue("@UserID", If(fappuserid, ""))
         v11Connection.Open()
-        v11DataAdapter.UpdateCommand.ExecuteNonQuery()
-        v11Connection.Close()
+        Try
+            v11DataAdapter.UpdateCommand.ExecuteNonQuery()
+        Finally
+            v11Connection.Close()
+        End Try
     End Sub
 
     Private Sub AllocateFieldsinExcel()
@@ -383,7 +387,15 @@ Public Class frmImportScores
 
     End Sub
 
+    Private Function SafeFileName(ByVal name As String) As String
+        For Each ch As Char In IO.Path.GetInvalidFileNameChars()
+            name = name.Replace(ch, "_"c)
+        Next
+        Return name
+    End Function
+
     Private Sub cmdExportToExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExportToExcel.Click
+        Dim excelX As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             Call LogUserActivityInMonitor("Exports " & cmbTermCode.Text & " data to excel")
 
@@ -408,6 +420,7 @@ Public Class frmImportScores
             Next
 
             'add row
+            dgviewerRows = CType(dgviewer.DataSource, DataTable).Rows.Count
             For row = 0 To dgviewerRows - 1
                 rown = DSResults.Tables(0).NewRow
                 For column = 0 To dgviewerColumns - 1
@@ -417,7 +430,6 @@ Public Class frmImportScores
             Next
 
 
-            Dim excelX As Microsoft.Office.Interop.Excel.ApplicationClass
             excelX = New Microsoft.Office.Interop.Excel.ApplicationClass
 
             Dim mWorkBooks As Microsoft.Office.Interop.Excel.Workbook = excelX.Workbooks.Add
@@ -452,7 +464,7 @@ Public Class frmImportScores
 
             mWorkSheets.Columns.AutoFit()
 
-            FileName = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & cmbClass.Text & "-Term " & cmbTerm.Text & " - " & cmbAcademicYear.Text & "-" & txtS_1.Text & "-" + Now.Hour.ToString() + Now.Minute.ToString + ".xls"
+            FileName = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & SafeFileName(cmbClass.Text & "-Term " & cmbTerm.Text & " - " & cmbAcademicYear.Text & "-" & txtS_1.Text & "-" + Now.Hour.ToString() + Now.Minute.ToString + ".xls")
 
             'Make sure that we have write permission to file otherwise stop and inform user.
             Dim os_writable As Boolean = False
@@ -476,6 +488,10 @@ Public Class frmImportScores
 
 
         Catch ex As Exception
+            If excelX IsNot Nothing AndAlso Not excelX.Visible Then
+                excelX.DisplayAlerts = False
+                excelX.Quit()
+            End If
             MsgBox(ex.Message & "The office suite on your system might not be supported.", MsgBoxStyle.Exclamation, "Not supported")
         End Try
     End Sub
@@ -496,7 +512,7 @@ Public Class frmImportScores
                 .Title = "VallaFen - Find Completed Score Excel File"
             End With
             'open excel Dialog
-            OpenExcelDialog.ShowDialog()
+            If OpenExcelDialog.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
             xfile = OpenExcelDialog.FileName
             Dim myConnection As OleDb.OleDbConnection
             Dim excelAdapter As OleDb.OleDbDataAdapter 'import excel file
@@ -540,7 +556,8 @@ Public Class frmImportScores
             Next
             v11Connection.Close()
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Save Score Function Error")
+            If v11Connection.State <> ConnectionState.Closed Then v11Connection.Close()
+            Throw
         End Try
     End Sub
 
@@ -584,7 +601,7 @@ Public Class frmImportScores
 
             Next x
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Popuate Data Variables")
+            Throw
         End Try
     End Sub
 
