@@ -348,8 +348,11 @@ Public Class frmImportScoresSBA
         v11DataAdapter.UpdateCommand.Parameters.AddWithValue("@activity", activity)
         v11DataAdapter.UpdateCommand.Parameters.AddWithValue("@userid", fappuserid)
         v11Connection.Open()
-        v11DataAdapter.UpdateCommand.ExecuteNonQuery()
-        v11Connection.Close()
+        Try
+            v11DataAdapter.UpdateCommand.ExecuteNonQuery()
+        Finally
+            v11Connection.Close()
+        End Try
         v11DataAdapter.UpdateCommand.Parameters.Clear()
     End Sub
     Private Sub AllocateFieldsinExcel()
@@ -376,6 +379,7 @@ Public Class frmImportScoresSBA
         Return name
     End Function
     Private Sub cmdExportToExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExportToExcel.Click
+        Dim excel As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
 
             ' This activity is logged before the empty-grid check, so it is recorded even when
@@ -411,7 +415,6 @@ Public Class frmImportScoresSBA
             Next
             'begin the export
             'create the EXCEL application
-            Dim excel As Microsoft.Office.Interop.Excel.ApplicationClass
             excel = New Microsoft.Office.Interop.Excel.ApplicationClass
             'Create the workbook
             Dim ewb As Microsoft.Office.Interop.Excel.Workbook
@@ -475,6 +478,10 @@ Public Class frmImportScoresSBA
             lblImportedFile.Text = "Exported and saved to : " & sFile
 
         Catch ex As Exception
+            If excel IsNot Nothing AndAlso Not excel.Visible Then
+                excel.DisplayAlerts = False
+                excel.Quit()
+            End If
             MsgBox(ex.Message & "The office suite on your system might not be supported.", MsgBoxStyle.Exclamation, "Not supported")
         End Try
 
