@@ -222,8 +222,11 @@ Partial Public Class frmObservation
         ' the explicit Open/Close. A user with no monitor row is updated zero times without error.
         v11DataAdapter.UpdateCommand.CommandText = "UPDATE tbUserMonitor SET fOpenedForms ='Assessment' WHERE fUserID = '" & Replace(fappuserid, "'", "''") & "'"
         v11Connection.Open()
-        v11DataAdapter.UpdateCommand.ExecuteNonQuery()
-        v11Connection.Close()
+        Try
+            v11DataAdapter.UpdateCommand.ExecuteNonQuery()
+        Finally
+            v11Connection.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Also stores the raw value in the shared field archive. "Open" returns False. So does a
