@@ -14,20 +14,20 @@ Partial Public Class frmRptPara
 
         ' declare picture
         Dim xSysPhoto() As Byte
+        Dim MyConnection As OleDbConnection
+        MyConnection = New OleDbConnection
 
 
         ' Any failure here, from opening the connection to a byte array that is not a valid image,
         ' falls through to the default picture in the catch.
         Try
 
-            Dim MyConnection As OleDbConnection
             Dim DtSet As DataTable
             Dim MyCommand As OleDbDataAdapter
             Dim objstream As MemoryStream
 
             ' create a connection with oledb provide with connection string
 
-            MyConnection = New OleDbConnection
             MyConnection.ConnectionString = appServer
             MyConnection.Open()
 
@@ -46,6 +46,7 @@ Partial Public Class frmRptPara
             MyCommand.Fill(DtSet)
 
             If DtSet.Rows.Count > 0 Then
+                pic_emp.Image = My.Resources.ContactsBIS
                 'get picture value
                 If Not IsDBNull(DtSet.Rows(0)("fPicture")) Then
 
@@ -71,6 +72,7 @@ Partial Public Class frmRptPara
             MyConnection.Close()
 
         Catch ex As Exception
+            If MyConnection.State = ConnectionState.Open Then MyConnection.Close()
             pic_emp.Image = My.Resources.ContactsBIS
         End Try
 
