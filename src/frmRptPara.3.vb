@@ -23,7 +23,7 @@ Partial Public Class frmRptPara
                                   " and fBusiness like ?" & _
                                   "  and fPlaceOfBusiness like ?" & _
                                   " and fUserID like ?" & _
-                                  " and fCreatedDate>= ? and fCreatedDate <= ? ORDER BY fProfession, fName"
+                                  " and fCreatedDate>= ? and fCreatedDate < ? ORDER BY fProfession, fName"
             ' OLE DB binds parameters by position and ignores the "?" names. These values must be
             ' added in the same order as the placeholders above: number, marital status,
             ' profession, place of work, business, place of business, user, then the two dates.
@@ -39,10 +39,10 @@ Partial Public Class frmRptPara
                 .AddWithValue("?", "%" & txtsp_BusinessID_Name.Text & "%")
                 .AddWithValue("?", "%" & txtsp_BusinessWorkPlace.Text & "%")
                 .AddWithValue("?", "%" & cmbUserID.Text & "%")
-                ' Both date bounds are inclusive and compare the full picker values, including the
-                ' time of day.
-                .Add("?", OleDbType.Date).Value = dateFrom.Value
-                .Add("?", OleDbType.Date).Value = dateTo.Value
+                ' Both date bounds cover whole days: From starts at midnight of its date, and To
+                ' stops before midnight after its date.
+                .Add("?", OleDbType.Date).Value = dateFrom.Value.Date
+                .Add("?", OleDbType.Date).Value = dateTo.Value.Date.AddDays(1)
             End With
             v11DataAdapter.Fill(myData)
             ' SelectCommand is shared with the other methods and with GetAccountName, which adds
@@ -200,8 +200,11 @@ Partial Public Class frmRptPara
                 End With
 
                 v11Connection.Open()
-                v11DataAdapter.InsertCommand.ExecuteNonQuery()
-                v11Connection.Close()
+                Try
+                    v11DataAdapter.InsertCommand.ExecuteNonQuery()
+                Finally
+                    v11Connection.Close()
+                End Try
                 v11DataAdapter.InsertCommand.Parameters.Clear()
             Next
             myData.Dispose()
@@ -288,8 +291,11 @@ Partial Public Class frmRptPara
                 End With
 
                 v11Connection.Open()
-                v11DataAdapter.InsertCommand.ExecuteNonQuery()
-                v11Connection.Close()
+                Try
+                    v11DataAdapter.InsertCommand.ExecuteNonQuery()
+                Finally
+                    v11Connection.Close()
+                End Try
                 v11DataAdapter.InsertCommand.Parameters.Clear()
             Next
             myData.Dispose()
@@ -332,20 +338,20 @@ Partial Public Class frmRptPara
                 v11DataAdapter.SelectCommand.CommandText = "SELECT * FROM " & my_table & _
                                   " WHERE fBaseAccount like ?" & _
                                   " and fUserID like ?" & _
-                                  " and fCreatedDate>= ? and fCreatedDate <= ?" & _
+                                  " and fCreatedDate>= ? and fCreatedDate < ?" & _
                                   "    ORDER BY  fBaseAccount,fPaidBy"
                 With v11DataAdapter.SelectCommand.Parameters
                     .Clear()
                     .AddWithValue("?", "%" & Trim(cmbBaseAccount.Text) & "%")
                     .AddWithValue("?", "%" & cmbUserID.Text & "%")
-                    .Add("?", OleDbType.Date).Value = dateFrom.Value
-                    .Add("?", OleDbType.Date).Value = dateTo.Value
+                    .Add("?", OleDbType.Date).Value = dateFrom.Value.Date
+                    .Add("?", OleDbType.Date).Value = dateTo.Value.Date.AddDays(1)
                 End With
             Else
                 v11DataAdapter.SelectCommand.CommandText = "SELECT * FROM " & my_table & _
                                   " WHERE fAccountID =? and  fBaseAccount like ?" & _
                                   " and fUserID like ?" & _
-                                  " and fCreatedDate>= ? and fCreatedDate <= ?" & _
+                                  " and fCreatedDate>= ? and fCreatedDate < ?" & _
                                   "    ORDER BY  fBaseAccount,fPaidBy"
                 ' This branch has one extra placeholder, for fAccountID, so its value goes first.
                 ' The rest follow the same order as the other branch.
@@ -354,8 +360,8 @@ Partial Public Class frmRptPara
                     .AddWithValue("?", Val(Trim(txtAccountID.Text)))
                     .AddWithValue("?", "%" & Trim(cmbBaseAccount.Text) & "%")
                     .AddWithValue("?", "%" & cmbUserID.Text & "%")
-                    .Add("?", OleDbType.Date).Value = dateFrom.Value
-                    .Add("?", OleDbType.Date).Value = dateTo.Value
+                    .Add("?", OleDbType.Date).Value = dateFrom.Value.Date
+                    .Add("?", OleDbType.Date).Value = dateTo.Value.Date.AddDays(1)
                 End With
             End If
             v11DataAdapter.Fill(myData)
