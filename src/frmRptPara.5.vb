@@ -507,8 +507,11 @@ Partial Public Class frmRptPara
                 End If
                 cmm1.Parameters.Add("fstudentno", OleDb.OleDbType.VarWChar).Value = fStudentNo(i)
                 conn1.Open()
-                cmm1.ExecuteNonQuery()
-                conn1.Close()
+                Try
+                    cmm1.ExecuteNonQuery()
+                Finally
+                    conn1.Close()
+                End Try
             Next
 
         Catch ex As Exception
