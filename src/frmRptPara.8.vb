@@ -51,8 +51,11 @@ Partial Public Class frmRptPara
                     "VALUES('" & lstudent_Names(lCtr2).Replace("'", "''") & "')"
 
                 v11Connection.Open()
-                v11DataAdapter.InsertCommand.ExecuteNonQuery()
-                v11Connection.Close()
+                Try
+                    v11DataAdapter.InsertCommand.ExecuteNonQuery()
+                Finally
+                    v11Connection.Close()
+                End Try
             Next lCtr2
 
             dsGetStudNames.Dispose()
@@ -190,8 +193,11 @@ Partial Public Class frmRptPara
                     lsubject_12.Replace("'", "''") & "')"
 
                 v11Connection.Open()
-                v11DataAdapter.InsertCommand.ExecuteNonQuery()
-                v11Connection.Close()
+                Try
+                    v11DataAdapter.InsertCommand.ExecuteNonQuery()
+                Finally
+                    v11Connection.Close()
+                End Try
             Next lCtr2
 
             dsGetSubjects.Dispose()
@@ -235,8 +241,8 @@ Partial Public Class frmRptPara
 
                 Dim dsEnrolledStudent_1_3 As New Data.DataSet
                 ' Each text filter is a substring match. An empty box matches any value, and
-                ' student number 12 also matches 312 or 1205. dateFrom and dateTo carry the
-                ' picker's time of day as well as the date, so both bounds include that time.
+                ' student number 12 also matches 312 or 1205. The date bounds cover whole days:
+                ' from midnight of dateFrom's date to before midnight after dateTo's date.
                 v11DataAdapter.SelectCommand.CommandText = _
                     "SELECT * FROM " & my_table & _
                     " WHERE fStudentNo like '%" & txten_studNo.Text.Replace("'", "''") & _
@@ -244,8 +250,8 @@ Partial Public Class frmRptPara
                     " and fAcademicYear like '%" & cmben_academicyear.Text.Replace("'", "''") & _
                     "%' and fTerm  like '%" & cmben_term.Text.Replace("'", "''") & _
                     "%' and fUserID like '%" & cmbUserID.Text.Replace("'", "''") & _
-                    "%' and fCreatedDate>= #" & dateFrom.Value & _
-                    "# and fCreatedDate <= #" & dateTo.Value & _
+                    "%' and fCreatedDate>= #" & dateFrom.Value.Date & _
+                    "# and fCreatedDate < #" & dateTo.Value.Date.AddDays(1) & _
                     "# ORDER BY fTermCode, fStudentName"
 
                 v11DataAdapter.Fill(dsEnrolledStudent_1_3)
@@ -492,8 +498,11 @@ Partial Public Class frmRptPara
                         luserclass_1_3(lCtr12).Replace("'", "''") & "')"
 
                     v11Connection.Open()
-                    v11DataAdapter.InsertCommand.ExecuteNonQuery()
-                    v11Connection.Close()
+                    Try
+                        v11DataAdapter.InsertCommand.ExecuteNonQuery()
+                    Finally
+                        v11Connection.Close()
+                    End Try
 
                 Next lCtr12
 
