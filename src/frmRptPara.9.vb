@@ -278,9 +278,9 @@ Partial Public Class frmRptPara
     ''' student lookup dialog has set lov_ID.
     ''' </summary>
     Private Sub FindStudentPicture()
+        Dim OleDbconn As New OleDb.OleDbConnection
         Try
             Dim ImageArray As Byte()
-            Dim OleDbconn As New OleDb.OleDbConnection
             OleDbconn.ConnectionString = appServer
             OleDbconn.Open()
             Dim tmpMS As New System.IO.MemoryStream
@@ -292,8 +292,12 @@ Partial Public Class frmRptPara
             Dim datTable As New DataTable
             OleDbDatad.Fill(datTable) 'Fill the picture data into the datatable
             If datTable.Rows.Count > 0 Then
-                ' A row whose picture is null leaves the four picture boxes showing whatever they
-                ' held before. The default image is used only when no student row matches.
+                ' The default image is shown first, so it stays in the four picture boxes when the
+                ' row's picture is null. It is also used when no student row matches.
+                studPic.Image = My.Resources.ContactsBIS
+                pic_Stud.Image = My.Resources.ContactsBIS
+                pic__stud.Image = My.Resources.ContactsBIS
+                pic_ssstu.Image = My.Resources.ContactsBIS
                 If Not IsDBNull(datTable.Rows(0)("fpicturepath")) Then
                     ImageArray = datTable.Rows(0)("fpicturepath")
 
@@ -315,6 +319,7 @@ Partial Public Class frmRptPara
             End If
             OleDbconn.Close()
         Catch ee As Exception
+            If OleDbconn.State = ConnectionState.Open Then OleDbconn.Close()
             MsgBox(ee.Message, vbExclamation, "Finding Student Picture")
         End Try
     End Sub
