@@ -192,7 +192,9 @@ Public Class frmStudents
         OpenPictureDialog.Title = "Select student's picture"
         OpenPictureDialog.Filter = "Image file (*.jpg, *.bmp, *.png) | *.jpg; *.bmp; *.png| All files (*.*) | *.*"
         If OpenPictureDialog.ShowDialog <> DialogResult.Cancel Then
+            Dim oldImage As Image = picStudent.Image
             picStudent.Image = Image.FromFile(OpenPictureDialog.FileName)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
     End Sub
 
