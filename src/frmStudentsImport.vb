@@ -73,8 +73,11 @@ Public Class frmStudentsImport
         v11DataAdapter.UpdateCommand.Parameters.AddWithValue("@activity", activity)
         v11DataAdapter.UpdateCommand.Parameters.AddWithValue("@userid", fappuserid)
         v11Connection.Open()
-        v11DataAdapter.UpdateCommand.ExecuteNonQuery()
-        v11Connection.Close()
+        Try
+            v11DataAdapter.UpdateCommand.ExecuteNonQuery()
+        Finally
+            v11Connection.Close()
+        End Try
 
     End Sub
 
@@ -90,6 +93,13 @@ Public Class frmStudentsImport
         ColumnHeader(4) = "Current Class"
 
     End Sub
+
+    Private Function SafeFileName(ByVal name As String) As String
+        For Each ch As Char In IO.Path.GetInvalidFileNameChars()
+            name = name.Replace(ch, "_"c)
+        Next
+        Return name
+    End Function
 
     Private Sub cmdExportToExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExportToExcel.Click
 
@@ -187,7 +197,7 @@ Public Class frmStudentsImport
             cellTrade.Columns.AutoFit()
 
             'save file
-            filename = My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\New Students " + cmbClass.Text + "-Term " + cmbTerm.Text + " - " + cmbAcademicYear.Text + "-" & Now.Hour & Now.Minute & ".xls"
+            filename = My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\" + SafeFileName("New Students " + cmbClass.Text + "-Term " + cmbTerm.Text + " - " + cmbAcademicYear.Text + "-" & Now.Hour & Now.Minute & ".xls")
             'check if file is write protected
             WriteAccess = False
             Try
@@ -237,7 +247,7 @@ Public Class frmStudentsImport
 
             End With
 
-            OpenExcelDialog.ShowDialog()
+            If OpenExcelDialog.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
 
             conString = OpenExcelDialog.FileName
 
