@@ -505,9 +505,9 @@ Public Class frmSubjTeacher
             SetQueryParameters(thisDA.SelectCommand, fempid)
             Dim thisDS As New DataTable()
             thisDA.Fill(thisDS)
-            ' A row with a null picture leaves the current image in place. Only a missing row or
-            ' an error shows the default image.
+            ' A missing row, a null picture or an error shows the default image.
             If thisDS.Rows.Count > 0 Then
+                picEmployee.Image = My.Resources.passpoint
                 If Not IsDBNull(thisDS.Rows(0)("fPicture")) Then
                     photoData = CType(thisDS.Rows(0)("fPicture"), Byte())
                     For Each photoDataByte In photoData
