@@ -461,8 +461,11 @@ Public Class frmTermSubjectObs
         v11DataAdapter.UpdateCommand.Parameters.AddWithValue("@Activity", activity)
         v11DataAdapter.UpdateCommand.Parameters.AddWithValue("@UserID", If(fappuserid, ""))
         v11Connection.Open()
-        v11DataAdapter.UpdateCommand.ExecuteNonQuery()
-        v11Connection.Close()
+        Try
+            v11DataAdapter.UpdateCommand.ExecuteNonQuery()
+        Finally
+            v11Connection.Close()
+        End Try
     End Sub
     Private Sub cmdRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRemove.Click
         Dim id As String
