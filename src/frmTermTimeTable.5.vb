@@ -76,6 +76,9 @@ Partial Public Class frmTermTimeTable
 
 
         Catch myerror As Exception
+            If myConnection.State = ConnectionState.Open Then
+                myConnection.Close()
+            End If
             If v11Connection.State = ConnectionState.Open Then
                 v11Connection.Close()
             End If
@@ -89,8 +92,11 @@ Partial Public Class frmTermTimeTable
     Private Sub LogUserActivityInMonitor(ByVal activity As String)
         v11DataAdapter.UpdateCommand.CommandText = "UPDATE tbUserMonitor SET fCurrentActivity ='" & Replace(activity, "'", "''") & "' WHERE fUserID = '" & Replace(fappuserid, "'", "''") & "'"
         v11Connection.Open()
-        v11DataAdapter.UpdateCommand.ExecuteNonQuery()
-        v11Connection.Close()
+        Try
+            v11DataAdapter.UpdateCommand.ExecuteNonQuery()
+        Finally
+            v11Connection.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Builds an ID from the current term code followed by the lowest unused number from 1 to 1000.
@@ -184,6 +190,9 @@ Partial Public Class frmTermTimeTable
             If myConnection.State = ConnectionState.Open Then
                 myConnection.Close()
             End If
+            If v11Connection.State = ConnectionState.Open Then
+                v11Connection.Close()
+            End If
 
             MsgBox(myerror.Message, MsgBoxStyle.Exclamation, "Delete time table entry")
 
@@ -240,19 +249,12 @@ Partial Public Class frmTermTimeTable
             ' With no source rows, these arrays are empty and the loops never run, so nothing is
             ' inserted.
             Dim newIDs(max_num - 1) As String
-            Dim new_ttNO As String
             Dim x As Integer = 0
 
-            ' GenerateTermTimeTableID reads cmbTermCode, the source term, so the copied IDs carry
-            ' the source term's code as prefix, while fTermCode below is set to cmbTCD.
-            new_ttNO = GenerateTermTimeTableID()
-
             While x <= max_num - 1
-                ' Each new ID takes the first two characters of the generated ID as its prefix and
-                ' counts up from the number after them. For example, "T15" gives "T15", "T16",
-                ' "T17" for three rows. Only the first ID is looked up as free; the rest are
-                ' derived by adding x.
-                newIDs(x) = new_ttNO.Substring(0, 2) & "" & Val(new_ttNO.Substring(2, new_ttNO.Length - 2)) + x
+                ' Each new ID is the target term's code followed by the first number that no
+                ' stored entry and no ID made before it in this copy has.
+                newIDs(x) = NextFreeTimeTableID(cmbTCD.Text, newIDs)
                 x += 1
             End While
 
@@ -298,12 +300,32 @@ Partial Public Class frmTermTimeTable
 
 
         Catch myerror As Exception
-            MsgBox(myerror.Message, MsgBoxStyle.Exclamation, "Import Term Time Table Details")
+            If myConnection.State = ConnectionState.Open Then myConnection.Close()
+            Throw
         End Try
     End Sub
+    Private Function NextFreeTimeTableID(ByVal prefix As String, ByVal taken() As String) As String
+        For i As Integer = 1 To 1000
+            Dim cand As String = prefix & i
+            If Array.IndexOf(taken, cand) < 0 Then
+                Dim ds As New DataSet
+                myDataAdapter.SelectCommand.CommandText = "SELECT fNo FROM tbClassTermTimeTable WHERE fNo = ?"
+                myDataAdapter.SelectCommand.Parameters.Clear()
+                myDataAdapter.SelectCommand.Parameters.AddWithValue("@No", cand)
+                myDataAdapter.Fill(ds)
+                myDataAdapter.SelectCommand.Parameters.Clear()
+                If ds.Tables(0).Rows.Count = 0 Then Return cand
+            End If
+        Next
+        Return ""
+    End Function
 
     Private Sub cmdAddCurrentStructure_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddCurrentStructure.Click
 
+        If cmbTCD.Text = "" Then
+            MsgBox("Insufficient information for time table import.", MsgBoxStyle.Exclamation, "Import Time Table Structure")
+            Exit Sub
+        End If
 
         ' The terms are compared as text, so copying a term onto itself is refused.
         If cmbTCD.Text = cmbTermCode.Text Then
@@ -321,8 +343,8 @@ Partial Public Class frmTermTimeTable
         End If
 
         Try
-            ' ImportTimeTableStructure shows its own errors and does not rethrow them. The log
-            ' entry and the success message below still run after a failed copy.
+            ' ImportTimeTableStructure passes its errors on, so a failed copy is shown below and
+            ' is neither logged nor reported as imported.
             ImportTimeTableStructure(cmbTermCode.Text)
 
             If floggingstatus = "Yes" Then
