@@ -74,6 +74,11 @@ Partial Public Class frmTermTimeTable
     End Sub
 
     Private Sub cmdUpdateOrder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUpdateOrder.Click
+        GetUserPriv()
+        If f_manage_term <> "Yes" Then
+            MsgBox("You have no privilege to update time table entries. Contact the administrator for help.", MsgBoxStyle.Exclamation, "Not allowed")
+            Exit Sub
+        End If
         Try
 
             Dim c As Integer
