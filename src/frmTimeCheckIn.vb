@@ -109,8 +109,11 @@ Public Class frmTimeCheckIn
         ' ExecuteNonQuery needs an open connection. Fill opens and closes a closed connection by
         ' itself.
         v11Connection.Open()
-        v11DataAdapter.UpdateCommand.ExecuteNonQuery()
-        v11Connection.Close()
+        Try
+            v11DataAdapter.UpdateCommand.ExecuteNonQuery()
+        Finally
+            v11Connection.Close()
+        End Try
     End Sub
 
     Private Sub GetSetStudentAttendance()
@@ -213,8 +216,11 @@ Public Class frmTimeCheckIn
         v11DataAdapter.UpdateCommand.Parameters.AddWithValue("@fCurrentActivity", If(activity, ""))
         v11DataAdapter.UpdateCommand.Parameters.AddWithValue("@fUserID", If(fappuserid, ""))
         v11Connection.Open()
-        v11DataAdapter.UpdateCommand.ExecuteNonQuery()
-        v11Connection.Close()
+        Try
+            v11DataAdapter.UpdateCommand.ExecuteNonQuery()
+        Finally
+            v11Connection.Close()
+        End Try
     End Sub
 
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
