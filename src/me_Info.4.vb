@@ -220,6 +220,7 @@ Partial Public Class me_Info
     ''' and opens it.
     ''' </summary>
     Private Sub cmdExportToExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExportToExcel.Click
+        Dim excelX As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             LogUserActivityInMonitor("Exports " & lov_type & " data to excel")
             If dgviewerRows = 0 Then
@@ -227,7 +228,7 @@ Partial Public Class me_Info
                 Exit Sub
             End If
 
-            Dim excelX As New Microsoft.Office.Interop.Excel.ApplicationClass
+            excelX = New Microsoft.Office.Interop.Excel.ApplicationClass
             Dim mWorkBooks As Microsoft.Office.Interop.Excel.Workbook = excelX.Workbooks.Add
             Dim mWorkSheets As Microsoft.Office.Interop.Excel.Worksheet = mWorkBooks.ActiveSheet
             For column As Integer = 0 To dgviewerColumns - 1
@@ -245,6 +246,10 @@ Partial Public Class me_Info
             excelX.Visible = True
             MsgBox("Exported and saved to : " & FileName, MsgBoxStyle.Information, "Export")
         Catch ex As Exception
+            If excelX IsNot Nothing AndAlso Not excelX.Visible Then
+                excelX.DisplayAlerts = False
+                excelX.Quit()
+            End If
             MsgBox(ex.Message & "The office suite on your system might not be supported.", MsgBoxStyle.Exclamation, "Not supported")
         End Try
     End Sub
