@@ -44,6 +44,51 @@ Public Class ScreensTests
         Assert.Equal("Not checked", Field(Of ListBox)(OpenRegister(New Date(2019, 10, 8)), "listboxStatus").Items(0))
     End Sub
 
+    <Fact>
+    Public Sub AnAbsentPupilKeepsTheCountOfPresentDays()
+        UseTermWithOneStudent()
+        Execute("INSERT INTO tbStudentAttendanceStatus(fNo, fName) VALUES(?, ?)", "1", "Present")
+        Execute("INSERT INTO tbStudentAttendanceStatus(fNo, fName) VALUES(?, ?)", "2", "Absent")
+        Dim form As frmAttendance = OpenRegister(New Date(2019, 10, 7))
+        Raise(New Act With {.Work = Sub() Field(Of ComboBox)(form, "cmbAll").Text = "Absent"}, "Run")
+        Raise(form, "cmdSave_Click")
+        Assert.Equal(0L, Execute("SELECT fStatusCount FROM tbDailyRegister WHERE fStudentID = ?", "S1"))
+    End Sub
+
+    <Fact>
+    Public Sub AnObservationGradedUnderTwoSubjectsKeepsBothGrades()
+        UseTermWithOneStudent()
+        Execute("INSERT INTO tbGradingSystemKey(fNo, fName) VALUES(?, ?)", "A", "Excellent")
+        Dim form As New frmObservation
+        Raise(form, "frmObservation_Load")
+        Raise(New Act With {.Work = Sub() Field(Of ComboBox)(form, "cmbTermCode").Text = "T1"}, "Run")
+        Raise(New Act With {.Work = Sub() Field(Of ComboBox)(form, "cmbStudent").Text = "S1"}, "Run")
+        Field(Of ComboBox)(form, "cmbGrade").Text = "A"
+        Field(Of TextBox)(form, "txtObs").Text = "Reads aloud"
+        For Each subject As String In {"1", "2"}
+            Field(Of Label)(form, "lblSubjectCode").Text = subject
+            Raise(form, "cmdGrade_Click")
+        Next
+        Assert.Equal(2L, Execute("SELECT COUNT(*) FROM tbTermObsResults WHERE fSubjectObsItem = ?", "Reads aloud"))
+    End Sub
+
+    <Fact>
+    Public Sub ImportedObservationsTakeTheTargetTermsNextIDs()
+        UseTermWithOneStudent()
+        For Each term As String In {"TMC1", "TMC2"}
+            Execute("INSERT INTO tbTerm(fTermCode, fTermName, fClassCode, fTerm, fStartDate, fEndDate, fNextTermDate) VALUES(?, ?, ?, ?, ?, ?, ?)", term, term & "_One_C1_2019-2020", "C1", "One", New Date(2019, 9, 2), New Date(2019, 12, 20), New Date(2020, 1, 7))
+        Next
+        Execute("INSERT INTO tbTermSubjectObs(fNo, fTermCode, fSubjectCode, fSubjectName, fObservation) VALUES(?, ?, ?, ?, ?)", "TMC11", "TMC1", "1", "English", "Reads aloud")
+        Execute("INSERT INTO tbTermSubjectObs(fNo, fTermCode, fSubjectCode, fSubjectName, fObservation) VALUES(?, ?, ?, ?, ?)", "TMC12", "TMC1", "1", "English", "Spells well")
+        Dim form As New frmTermSubjectObs
+        Raise(form, "frmTermFees_Load")
+        Raise(New Act With {.Work = Sub() Field(Of ComboBox)(form, "cmbTermCode").Text = "TMC1"}, "Run")
+        Field(Of ComboBox)(form, "cmbTCD").Items.Add("TMC2")
+        Field(Of ComboBox)(form, "cmbTCD").Text = "TMC2"
+        Raise(form, "cmdAddCurrentObs_Click")
+        Assert.Equal(2L, Execute("SELECT COUNT(*) FROM tbTermSubjectObs WHERE fTermCode = ? AND fNo IN (?, ?)", "TMC2", "TMC21", "TMC22"))
+    End Sub
+
     Private Function OpenSubject() As frmAssesssmentSBA
         Dim form As New frmAssesssmentSBA
         Raise(form, "frmStudentScores_Load")
@@ -73,6 +118,9 @@ Public Class ScreensTests
 
         form = OpenSubject()
         Assert.Equal({"20", "10", "40"}, {Field(Of ComboBox)(form, "cmbAchieved_1").Text, Field(Of TextBox)(form, "txtClassScore").Text, Field(Of TextBox)(form, "txtExamScore").Text})
+
+        Field(Of ComboBox)(form, "cmbTestTotal_1").Text = ""
+        Assert.Equal("0.00", Field(Of ComboBox)(form, "cmbMarks1").Text)
     End Sub
 
     <Fact>
