@@ -153,6 +153,14 @@ Public Module FenririoSchooTime
         list.Text = text
     End Sub
 
+    ''' <summary>A file name with every character that a file name may not hold replaced by "_".</summary>
+    Public Function SafeFileName(ByVal name As String) As String
+        For Each ch As Char In IO.Path.GetInvalidFileNameChars()
+            name = name.Replace(ch, "_"c)
+        Next
+        Return name
+    End Function
+
     Public Function isEmailField(ByVal emalAddress As String) As Boolean
         Dim vaildCheck As New System.Text.RegularExpressions.Regex("^[a-zA-Z][\w\.-]*[a-zA-Z0-9]@[a-zA-Z0-9][\w\.-]*[a-zA-Z0-9]\.[a-zA-Z][a-zA-Z\.]*[a-zA-Z]$")
 

@@ -94,13 +94,6 @@ Public Class frmStudentsImport
 
     End Sub
 
-    Private Function SafeFileName(ByVal name As String) As String
-        For Each ch As Char In IO.Path.GetInvalidFileNameChars()
-            name = name.Replace(ch, "_"c)
-        Next
-        Return name
-    End Function
-
     Private Sub cmdExportToExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExportToExcel.Click
 
         'show data into table
