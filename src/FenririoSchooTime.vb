@@ -161,10 +161,10 @@ Public Module FenririoSchooTime
         Return name
     End Function
 
-    Public Function isEmailField(ByVal emalAddress As String) As Boolean
-        Dim vaildCheck As New System.Text.RegularExpressions.Regex("^[a-zA-Z][\w\.-]*[a-zA-Z0-9]@[a-zA-Z0-9][\w\.-]*[a-zA-Z0-9]\.[a-zA-Z][a-zA-Z\.]*[a-zA-Z]$")
+    Public Function isEmailField(ByVal emailAddress As String) As Boolean
+        Dim validCheck As New System.Text.RegularExpressions.Regex("^[a-zA-Z][\w\.-]*[a-zA-Z0-9]@[a-zA-Z0-9][\w\.-]*[a-zA-Z0-9]\.[a-zA-Z][a-zA-Z\.]*[a-zA-Z]$")
 
-        If vaildCheck.IsMatch(emalAddress) = True Then
+        If validCheck.IsMatch(emailAddress) = True Then
             Return True
         Else
             Return False
