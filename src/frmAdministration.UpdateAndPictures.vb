@@ -14,8 +14,10 @@ Partial Public Class frmAdministration
             Dim m As Integer
             v11DataSet.Reset()
 
-            v11DataAdapter.SelectCommand.CommandText = "SELECT * FROM " & Me.tabTable & " WHERE " & Me.tabID & " ='" & Trim(Me.tabIDTextBox.Text) & "'"
+            v11DataAdapter.SelectCommand.CommandText = "SELECT * FROM " & Me.tabTable & " WHERE " & Me.tabID & " = ?"
+            SetCommandParameters(v11DataAdapter.SelectCommand, Trim(Me.tabIDTextBox.Text))
             v11DataAdapter.Fill(v11DataSet)
+            v11DataAdapter.SelectCommand.Parameters.Clear()
             dt = v11DataSet.Tables(0)
 
             If dt.Rows.Count <> 1 Then
@@ -39,15 +41,18 @@ Partial Public Class frmAdministration
                     Exit Sub
                 End If
                 v11DataAdapter.UpdateCommand.CommandText = "UPDATE  " & tabTable & _
-                          " SET fSchoolName='" & Trim(Me.txtSchoolName.Text) & "', fLocation='" & Trim(Me.txtSchoolLocation.Text) & _
-                          "', fPostalAddress='" & Trim(Me.txtSchoolPostal.Text) & "', fContactName='" & Trim(Me.txtContactName.Text) & _
-                          "', fTelephone='" & Trim(Me.txtTelephone.Text) & "', fUserID='" & fappuserid & _
-                          "', fCreatedDate='" & GetCurrentServerDateTime() & "', fCreatedTime='" & GetCurrentServerDateTime() & "', fFax='" & Trim(Me.txtSchoolFax.Text) & _
-                          "', fMission='" & Trim(Me.txtMission.Text) & "', fMotto='" & Trim(Me.txtMotto.Text) & "', fVision='" & Trim(Me.txtVision.Text) & _
-                          "', fSchoolTypeNumber='" & Trim(Me.cmbSchoolType.Text) & "', fAcademicYearFounded='" & Trim(Me.cmbFirstAcaYear.Text) & _
-                          "', fDateFounded='" & Me.dateDateFounded.Value & _
-                          "', fNote='" & Trim(Me.txtSchoolNote.Text) & "', fEmail='" & Trim(Me.txtEmail.Text) & _
-                          "' WHERE fSchoolNumber= '" & Trim(Me.txtSchoolCode.Text) & "'"
+                          " SET fSchoolName=?, fLocation=?" & _
+                          ", fPostalAddress=?, fContactName=?" & _
+                          ", fTelephone=?, fUserID=?" & _
+                          ", fCreatedDate='" & GetCurrentServerDateTime() & "', fCreatedTime='" & GetCurrentServerDateTime() & "', fFax=?" & _
+                          ", fMission=?, fMotto=?, fVision=?" & _
+                          ", fSchoolTypeNumber=?, fAcademicYearFounded=?" & _
+                          ", fDateFounded='" & Me.dateDateFounded.Value & _
+                          "', fNote=?, fEmail=?" & _
+                          " WHERE fSchoolNumber= ?"
+                SetCommandParameters(v11DataAdapter.UpdateCommand, Trim(Me.txtSchoolName.Text), Trim(Me.txtSchoolLocation.Text), Trim(Me.txtSchoolPostal.Text), Trim(Me.txtContactName.Text), _
+                          Trim(Me.txtTelephone.Text), fappuserid, Trim(Me.txtSchoolFax.Text), Trim(Me.txtMission.Text), Trim(Me.txtMotto.Text), Trim(Me.txtVision.Text), _
+                          Trim(Me.cmbSchoolType.Text), Trim(Me.cmbFirstAcaYear.Text), Trim(Me.txtSchoolNote.Text), Trim(Me.txtEmail.Text), Trim(Me.txtSchoolCode.Text))
 
             ElseIf adminType = "Class" Then
 
@@ -71,32 +76,35 @@ Partial Public Class frmAdministration
                 End If
 
                 v11DataAdapter.UpdateCommand.CommandText = "UPDATE  " & tabTable & _
-" SET fClassName='" & Trim(Me.txtClassName.Text) & _
-"', fAcademicYear='" & Trim(Me.cmbAcademicYear.Text) & _
-"', fDefaultSize='" & Val(Me.cmbDefaultSize.Text) & _
-"', fDefaultTeachers='" & Val(Me.cmbDefaultNoTeachers.Text) & "', fUserID='" & fappuserid & "', fCreatedDate='" & GetCurrentServerDateTime() & "', fCreatedTime='" & GetCurrentServerDateTime() & _
+" SET fClassName=?" & _
+", fAcademicYear=?" & _
+", fDefaultSize='" & Val(Me.cmbDefaultSize.Text) & _
+"', fDefaultTeachers='" & Val(Me.cmbDefaultNoTeachers.Text) & "', fUserID=?, fCreatedDate='" & GetCurrentServerDateTime() & "', fCreatedTime='" & GetCurrentServerDateTime() & _
 "', fNoDoors='" & Val(Me.cmbDoors.Text) & _
 "', fNoWindows='" & Val(Me.cmbWindows.Text) & _
 "', fNoAirConditioner='" & Val(Me.cmbAirConditioner.Text) & _
 "', fNoFans='" & Val(Me.cmbFans.Text) & _
-"', fBoardType='" & Trim(Me.cmbBoardType.Text) & _
-"', fMarkerType='" & Trim(Me.cmbMarkerType.Text) & _
-"', fNoChairs='" & Val(Me.cmbChairs.Text) & _
+"', fBoardType=?" & _
+", fMarkerType=?" & _
+", fNoChairs='" & Val(Me.cmbChairs.Text) & _
 "', fNoTables='" & Val(Me.cmbTables.Text) & _
 "', fNoBookShelf='" & Val(Me.cmbBookShelves.Text) & _
 "', fNoLight='" & Val(Me.cmbLights.Text) & _
 "', fNoTeacherTable='" & Val(Me.cmbTeacherTables.Text) & _
 "', fNoTeacherChair='" & Val(Me.cmbTeacherChairs.Text) & _
-"', fFloorType='" & Trim(Me.cmbFloorType.Text) & _
-"', fWallColour='" & Trim(Me.cmbWallColour.Text) & _
-"', fNoWallClock='" & Val(Me.cmbWallClocks.Text) & _
-"', fNote='" & Trim(Me.txtClassNote.Text) & _
-"', fArchive='" & Trim(Me.cmbArchive.Text) & _
-"', fClass='" & Trim(Me.cmbClass.Text) & _
-"', fClassTelephone='" & Trim(Me.txtClassTelephone.Text) & _
-"', fClassEmail='" & Trim(Me.txtClassEmail.Text) & _
-"', fClassMaster='" & Trim(Me.cmbClassMaster.Text) & _
-           "' WHERE fClassCode= '" & Trim(Me.txtClassCode.Text) & "'"
+"', fFloorType=?" & _
+", fWallColour=?" & _
+", fNoWallClock='" & Val(Me.cmbWallClocks.Text) & _
+"', fNote=?" & _
+", fArchive=?" & _
+", fClass=?" & _
+", fClassTelephone=?" & _
+", fClassEmail=?" & _
+", fClassMaster=?" & _
+           " WHERE fClassCode= ?"
+                SetCommandParameters(v11DataAdapter.UpdateCommand, Trim(Me.txtClassName.Text), Trim(Me.cmbAcademicYear.Text), fappuserid, Trim(Me.cmbBoardType.Text), Trim(Me.cmbMarkerType.Text), _
+                           Trim(Me.cmbFloorType.Text), Trim(Me.cmbWallColour.Text), Trim(Me.txtClassNote.Text), Trim(Me.cmbArchive.Text), Trim(Me.cmbClass.Text), _
+                           Trim(Me.txtClassTelephone.Text), Trim(Me.txtClassEmail.Text), Trim(Me.cmbClassMaster.Text), Trim(Me.txtClassCode.Text))
 
             ElseIf adminType = "Term" Then
 
@@ -113,54 +121,61 @@ Partial Public Class frmAdministration
                 End If
 
                 v11DataAdapter.UpdateCommand.CommandText = "UPDATE  " & Me.tabTable & _
-                        " SET fTermName='" & Trim(Me.txtTermName.Text) & _
-                        "', fClassCode='" & Trim(Me.cmbClassCode.Text) & _
-                        "', fStartDate='" & Me.dateTermStart.Value & _
+                        " SET fTermName=?" & _
+                        ", fClassCode=?" & _
+                        ", fStartDate='" & Me.dateTermStart.Value & _
                         "', fEndDate='" & Me.dateTermEnd.Value & _
                         "', fNoDays='" & Val(Me.cmbTermDays.Text) & _
                         "', fHolidays='" & Val(Me.cmbHolidays.Text) & _
                         "', fNoWeeks='" & Val(Me.cmbNoWeeks.Text) & _
                         "', fMidTermDate='" & Me.dateMidTermStart.Value & _
-                        "', fUserID='" & fappuserid & "', fCreatedDate='" & GetCurrentServerDateTime() & "', fCreatedTime='" & GetCurrentServerDateTime() & _
-                        "', fPromotionClass='" & Me.cmbPromotionClass.Text & _
-                        "', fDemotionClass='" & Me.cmbDemotionClass.Text & _
-                        "', fNextTermDate='" & Me.dateNextTerm.Value & _
+                        "', fUserID=?, fCreatedDate='" & GetCurrentServerDateTime() & "', fCreatedTime='" & GetCurrentServerDateTime() & _
+                        "', fPromotionClass=?" & _
+                        ", fDemotionClass=?" & _
+                        ", fNextTermDate='" & Me.dateNextTerm.Value & _
                         "', fNoMidDays='" & Val(Me.cmbMidTermDays.Text) & _
-                        "', fNote='" & Trim(Me.txtTermNote.Text) & _
-                        "', fArchive='" & Trim(Me.cmbTermArchive.Text) & _
-                        "', fTerm='" & Trim(Me.cmbTerm.Text) & _
-                        "', fSubject_1_Name='" & Trim(Me.txtS1.Text) & _
-                        "', fSubject_2_Name='" & Trim(Me.txtS2.Text) & _
-                        "', fSubject_3_Name='" & Trim(Me.txtS3.Text) & _
-                        "', fSubject_4_Name='" & Trim(Me.txtS4.Text) & _
-                        "', fSubject_5_Name='" & Trim(Me.txtS5.Text) & _
-                        "', fSubject_6_Name='" & Trim(Me.txtS6.Text) & _
-                        "', fSubject_7_Name='" & Trim(Me.txtS7.Text) & _
-                        "', fSubject_8_Name='" & Trim(Me.txtS8.Text) & _
-                        "', fSubject_9_Name='" & Trim(Me.txtS9.Text) & _
-                        "', fSubject_10_Name='" & Trim(Me.txtS10.Text) & _
-                        "', fSubject_11_Name='" & Trim(Me.txtS11.Text) & _
-                        "', fSubject_12_Name='" & Trim(Me.txtS12.Text) & _
-                        "', fNoSubjects='" & Trim(Me.cmbNoSubjects.Text) & _
-                        "', fSubject_1='" & Trim(Me.cmbS1.Text) & _
-                       "', fSubject_2='" & Trim(Me.cmbS2.Text) & _
-                       "', fSubject_3='" & Trim(Me.cmbS3.Text) & _
-                       "', fSubject_4='" & Trim(Me.cmbS4.Text) & _
-                       "', fSubject_5='" & Trim(Me.cmbS5.Text) & _
-                       "', fSubject_6='" & Trim(Me.cmbS6.Text) & _
-                       "', fSubject_7='" & Trim(Me.cmbS7.Text) & _
-                       "', fSubject_8='" & Trim(Me.cmbS8.Text) & _
-                       "', fSubject_9='" & Trim(Me.cmbS9.Text) & _
-                       "', fSubject_10='" & Trim(Me.cmbS10.Text) & _
-                       "', fSubject_11='" & Trim(Me.cmbS11.Text) & _
-                       "', fSubject_12='" & Trim(Me.cmbS12.Text) & _
-                       "' WHERE fTermCode= '" & Trim(Me.txtTermCode.Text) & "'"
+                        "', fNote=?" & _
+                        ", fArchive=?" & _
+                        ", fTerm=?" & _
+                        ", fSubject_1_Name=?" & _
+                        ", fSubject_2_Name=?" & _
+                        ", fSubject_3_Name=?" & _
+                        ", fSubject_4_Name=?" & _
+                        ", fSubject_5_Name=?" & _
+                        ", fSubject_6_Name=?" & _
+                        ", fSubject_7_Name=?" & _
+                        ", fSubject_8_Name=?" & _
+                        ", fSubject_9_Name=?" & _
+                        ", fSubject_10_Name=?" & _
+                        ", fSubject_11_Name=?" & _
+                        ", fSubject_12_Name=?" & _
+                        ", fNoSubjects=?" & _
+                       ", fSubject_1=?" & _
+                       ", fSubject_2=?" & _
+                       ", fSubject_3=?" & _
+                       ", fSubject_4=?" & _
+                       ", fSubject_5=?" & _
+                       ", fSubject_6=?" & _
+                       ", fSubject_7=?" & _
+                       ", fSubject_8=?" & _
+                       ", fSubject_9=?" & _
+                       ", fSubject_10=?" & _
+                       ", fSubject_11=?" & _
+                       ", fSubject_12=?" & _
+                       " WHERE fTermCode= ?"
+                SetCommandParameters(v11DataAdapter.UpdateCommand, Trim(Me.txtTermName.Text), Trim(Me.cmbClassCode.Text), fappuserid, Me.cmbPromotionClass.Text, Me.cmbDemotionClass.Text, _
+                        Trim(Me.txtTermNote.Text), Trim(Me.cmbTermArchive.Text), Trim(Me.cmbTerm.Text), _
+                        Trim(Me.txtS1.Text), Trim(Me.txtS2.Text), Trim(Me.txtS3.Text), Trim(Me.txtS4.Text), Trim(Me.txtS5.Text), Trim(Me.txtS6.Text), _
+                        Trim(Me.txtS7.Text), Trim(Me.txtS8.Text), Trim(Me.txtS9.Text), Trim(Me.txtS10.Text), Trim(Me.txtS11.Text), Trim(Me.txtS12.Text), Trim(Me.cmbNoSubjects.Text), _
+                        Trim(Me.cmbS1.Text), Trim(Me.cmbS2.Text), Trim(Me.cmbS3.Text), Trim(Me.cmbS4.Text), Trim(Me.cmbS5.Text), Trim(Me.cmbS6.Text), _
+                        Trim(Me.cmbS7.Text), Trim(Me.cmbS8.Text), Trim(Me.cmbS9.Text), Trim(Me.cmbS10.Text), Trim(Me.cmbS11.Text), Trim(Me.cmbS12.Text), Trim(Me.txtTermCode.Text))
 
             End If
 
             v11Connection.Open()
             v11DataAdapter.UpdateCommand.ExecuteNonQuery()
             v11Connection.Close()
+            v11DataAdapter.UpdateCommand.Parameters.Clear()
 
             If adminType = "School" Then
                 Call SaveSchoolCrest()
@@ -176,10 +191,12 @@ Partial Public Class frmAdministration
             If floggingstatus = "Yes" Then   'Logging
                 Dim activity As String = adminType & " updated successfully"
                 v11DataAdapter.InsertCommand.CommandText = "INSERT INTO tbLog(fuserid, frecordid, factivity,ftime,  fdate)" & _
-                           "VALUES('" & fappuserid & "' , '" & schoolcode & "' , '" & activity & "' , '" & GetCurrentServerDateTime() & "' , '" & GetCurrentServerDateTime() & "')"
+                           "VALUES(? , ? , ? , '" & GetCurrentServerDateTime() & "' , '" & GetCurrentServerDateTime() & "')"
+                SetCommandParameters(v11DataAdapter.InsertCommand, fappuserid, schoolcode, activity)
                 v11Connection.Open()
                 v11DataAdapter.InsertCommand.ExecuteNonQuery()
                 v11Connection.Close()
+                v11DataAdapter.InsertCommand.Parameters.Clear()
             End If
 
         Catch ex As Exception
@@ -188,6 +205,17 @@ Partial Public Class frmAdministration
             End If
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Update " & adminType)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Puts the values behind the ? marks of a command, in their order; the adapter's commands are
+    ''' shared, so the old values are cleared first.
+    ''' </summary>
+    Private Sub SetCommandParameters(ByVal cmd As OleDb.OleDbCommand, ByVal ParamArray values() As String)
+        cmd.Parameters.Clear()
+        For i As Integer = 0 To values.Length - 1
+            cmd.Parameters.AddWithValue("@p" & i, If(values(i), ""))
+        Next
     End Sub
 
     Private Sub GenerateID()
