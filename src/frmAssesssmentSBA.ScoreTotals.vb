@@ -79,11 +79,10 @@ Partial Public Class frmAssesssmentSBA
             Next
         End If
 
-        ' Compares with Val, so the check is numeric, not by text. Resetting the achieved score to
-        ' "0" fires cmbAchievedRawES_TextChanged once more, which then passes its check.
+        ' Compares with Val, so the check is numeric, not by text. A total typed digit by digit
+        ' passes through smaller values, so the achieved score is kept here; the exam score waits
+        ' for a total that holds it, and cmbAchievedRawES_TextChanged warns when the score is typed.
         If Val(cmbAchievedRawES.Text) > Val(cmbTotal_ES.Text) Then
-            MsgBox("Achieved Score cannot be greater than the Total Expected Marks.", MsgBoxStyle.Exclamation, "Exam Score")
-            cmbAchievedRawES.Text = "0"
             txtExamScore.Text = "0"
             Exit Sub
         End If
@@ -99,8 +98,8 @@ Partial Public Class frmAssesssmentSBA
     End Sub
 
     ''' <summary>
-    ''' Repeats the check and formula from cmbRawESTotal_TextChanged, so editing either the score or
-    ''' the total rechecks the limit.
+    ''' Repeats the check and formula from cmbRawESTotal_TextChanged. Only a typed score above the
+    ''' total warns and resets the score.
     ''' </summary>
     Private Sub cmbAchievedRawES_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbAchievedRawES.TextChanged
 
