@@ -113,9 +113,8 @@ Partial Public Class frmOptions
                     " WHERE fAcademicYear= ? "
                 v11DataAdapter.SelectCommand.Parameters.AddWithValue("fAcademicYear", Trim(cmbAY.Text))
             ElseIf cmbSelectOption.Text = "Applicant Notice" Then
-                ' This existence check always reads tbApplicantNotice by fID, whichever table
-                ' chkCustomNotice later picks for the UPDATE.
-                v11DataAdapter.SelectCommand.CommandText = "SELECT * FROM tbApplicantNotice WHERE fID= ? "
+                ' This existence check reads the table that chkCustomNotice picks for the UPDATE.
+                v11DataAdapter.SelectCommand.CommandText = "SELECT * FROM " & If(chkCustomNotice.Checked, "tbNotice", "tbApplicantNotice") & " WHERE fID= ? "
                 v11DataAdapter.SelectCommand.Parameters.AddWithValue("fID", Trim(txtAN_ID.Text))
             Else
                 v11DataAdapter.SelectCommand.CommandText = "SELECT * FROM " & table_Option & _
