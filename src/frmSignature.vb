@@ -404,7 +404,7 @@ Public Class frmSignature
         lov_Table = "tbTerm"
         Dim lovForm As me_LOV
         lovForm = New me_LOV
-        lovForm.ShowDialog()
+        If lovForm.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' cmbTermCode is a DropDownList, so setting Text can only select an item already in the
         ' list. Adding lov_ID first lets the assignment select it and raise SelectedIndexChanged,
         ' which loads the term's details.

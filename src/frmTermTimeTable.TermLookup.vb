@@ -24,8 +24,8 @@ Partial Public Class frmTermTimeTable
         lov_type = "Term"
         lov_Table = "tbTerm"
         Dim frm = New me_LOV
-        ' ShowDialog is modal, so lov_ID is read only after the lookup window closes.
-        frm.ShowDialog()
+        ' ShowDialog is modal, so lov_ID is read only after a term is chosen in the lookup window.
+        If frm.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' If the item does not exists in the list add it
         If cmbTermCode.Items.Contains(lov_ID) = False Then
             ' Add the code for the new term
