@@ -134,7 +134,9 @@ Partial Public Class frmTermTimeTable
         Dim z As String
 
 
+        ' CurrentRowIndex is -1 when the grid has no rows.
         y = dgviewer.CurrentRowIndex
+        If y < 0 Then Exit Sub
         ' Column 0 of the grid holds fNo, the entry ID used for the lookup and the delete.
         z = dgviewer.Item(y, 0)
 
