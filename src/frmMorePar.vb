@@ -65,7 +65,7 @@ Public Class frmMorePar
         End If
         ' The condition ends with a trailing "and", so the caller must append a further condition.
         ' An empty drop-down choice gives LIKE '%%', which matches any value of that field. Val
-        ' turns blank text into 0, so a blank upper bound gives fheight <= 0.
+        ' turns blank text into 0, and an upper bound of 0 sets no upper limit.
         more_parameters = " fnote like '%" & Replace(Trim(txtNote.Text), "'", "''") & "%' and " & _
         " fDOB>=#" & date_from.Value & "# and  " & _
        " fDOB<=#" & date_to.Value & "# and " & _
@@ -74,8 +74,8 @@ Public Class frmMorePar
        " fcomplexion like '%" & cmbComplexion.Text & "%' and  " & _
        " feyelenses like '%" & cmbEyeLenses.Text & "%' and " & _
        " fleftie like '%" & cmbLeftie.Text & "%' and " & _
-       "fheight >= " & Val(txtHeight.Text) & "  and fheight <= " & Val(txtHeight_to.Text) & _
-        "  and fweight >= " & Val(txtWeight.Text) & "  and fweight <= " & Val(txtWeight_to.Text) & " and "
+       "fheight >= " & Val(txtHeight.Text) & "  and (fheight <= " & Val(txtHeight_to.Text) & " or " & Val(txtHeight_to.Text) & " = 0)" & _
+        "  and fweight >= " & Val(txtWeight.Text) & "  and (fweight <= " & Val(txtWeight_to.Text) & " or " & Val(txtWeight_to.Text) & " = 0) and "
 
     End Sub
     ''' <summary>
