@@ -374,7 +374,7 @@ Public Class frmStudentsImport
 
                 'get student's number
                 'make new id
-                studNo = mySchool_Prefix_for_student_ID & cmbAcademicYear.Text.Substring(2, 2) & studGender.Substring(0, 1) & Now.Second & id_cnt & studLname.Substring(0, 1)
+                studNo = mySchool_Prefix_for_student_ID & cmbAcademicYear.Text.Substring(2, 2) & studGender.Substring(0, 1) & Now.Second & studLname.Substring(0, 1) & id_cnt
                 'make full name
                 error_Student_Full_Name = Trim(Trim(Trim(studLname) + " " + Trim(studFname) + " " + Trim(studMname)))
                 ' OLE DB binds "?" by position and ignores the parameter names. The 15
