@@ -58,6 +58,19 @@ Public Class AdministrationTests
     End Sub
 
     <Fact>
+    Public Sub ASchoolNameWithAnApostropheIsUpdated()
+        TestDatabase.UseNewDatabase()
+        Dim form As frmAdministration = OpenForm("Admin", 0)
+        Field(Of TextBox)(form, "txtSchoolName").Text = "Hill School"
+        Raise(form, "cmdSave_Click")
+        Field(Of TextBox)(form, "txtSchoolName").Text = "St Mary's"
+        Raise(form, "cmdUpdate_Click")
+        Assert.Contains(TestDatabase.Messages, Function(m) m.Contains("School successfully updated."))
+        Assert.Equal("St Mary's", Execute("SELECT fSchoolName FROM tbSchool WHERE fSchoolNumber = ?", "SC1"))
+        form.Close()
+    End Sub
+
+    <Fact>
     Public Sub AUserWithoutTheRightCannotCreateAClass()
         TestDatabase.UseNewDatabase()
         Execute("INSERT INTO tbApplicationUserGroups (fusergroup, f_manage_school, f_manage_class, f_manage_term) VALUES (?, ?, ?, ?)", "Clerks", "Yes", "No", "Yes")

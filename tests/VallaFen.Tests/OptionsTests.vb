@@ -40,6 +40,17 @@ Public Class OptionsTests
     End Sub
 
     <Fact>
+    Public Sub ANewNoticeIsUpdatedInItsOwnTable()
+        Dim form As frmOptions = OpenOptions("Applicant Notice")
+        Execute("INSERT INTO tbNotice(fID, fHeading) VALUES(?, ?)", "1", "Fees")
+        Field(Of CheckBox)(form, "chkCustomNotice").Checked = True
+        Field(Of TextBox)(form, "txtAN_ID").Text = "1"
+        Field(Of TextBox)(form, "txtAN_Heading").Text = "School fees"
+        Raise(form, "cmdUpdate_Click")
+        Assert.Equal("School fees", Execute("SELECT fHeading FROM tbNotice WHERE fID = ?", "1"))
+    End Sub
+
+    <Fact>
     Public Sub AGradeSchemeEntryKeepsItsMinAndMax()
         Dim form As frmOptions = OpenOptions("Grade Scheme")
         Field(Of TextBox)(form, "txtIDNo").Text = "A"

@@ -121,6 +121,41 @@ Public Class ScreensTests
 
         Field(Of ComboBox)(form, "cmbTestTotal_1").Text = ""
         Assert.Equal("0.00", Field(Of ComboBox)(form, "cmbMarks1").Text)
+
+        ' An exam total typed digit by digit keeps the achieved score.
+        Raise(New Act With {.Work = Sub()
+                                        For Each typed As String In {"1", "10", "100"}
+                                            Field(Of ComboBox)(form, "cmbTotal_ES").Text = typed
+                                        Next
+                                    End Sub}, "Run")
+        Assert.Empty(Messages)
+        Assert.Equal("80", Field(Of ComboBox)(form, "cmbAchievedRawES").Text)
+    End Sub
+
+    <Fact>
+    Public Sub TheTimeTableTakesNoTermFromACancelledLookupAndRemovesNothingFromAnEmptyGrid()
+        UseTermWithOneStudent()
+        Dim form As New frmTermTimeTable
+        Raise(form, "frmTermFees_Load")
+        FenririoSchooTime.lov_ID = "S1"
+        Raise(form, "cmdLookupTerm_Click", Sub(dialog) Field(Of Button)(dialog, "cmdCancel").PerformClick())
+        Assert.DoesNotContain("S1", Field(Of ComboBox)(form, "cmbTermCode").Items.Cast(Of Object)().Select(Function(item) CStr(item)))
+
+        Raise(form, "cmdRemove_Click")
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub BlankUpperBoundsOfHeightAndWeightLimitNoStudent()
+        TestDatabase.UseNewDatabase()
+        Execute("INSERT INTO tbStudent(fStudentNo, fNote, fDOB, fbatch, fstatus, fcomplexion, feyelenses, fleftie, fheight, fweight) VALUES(?, ?, ?, ?, ?, ?, ?, ?, ?, ?)",
+                "S1", "", New Date(2012, 3, 4), "", "Registered", "Fair", "No", "No", 1.2, 30)
+        Dim form As New frmMorePar
+        Raise(form, "frmMorePar_Load")
+        Field(Of TextBox)(form, "txtHeight_to").Text = ""
+        Field(Of TextBox)(form, "txtWeight_to").Text = ""
+        Raise(form, "cmdOk_Click")
+        Assert.Equal(1L, Execute("SELECT COUNT(*) FROM tbStudent WHERE " & FenririoSchooTime.more_parameters & " fStudentNo = ?", "S1"))
     End Sub
 
     <Fact>
